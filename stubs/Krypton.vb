@@ -1,0 +1,331 @@
+' Stand-in for the Krypton Toolkit (ComponentFactory.Krypton.Toolkit), which can't be had here.
+' Written from the project's designers and code: the controls are plain Windows Forms controls
+' that show their Values text, extra text and image and raise the usual events. Palettes, styles
+' and state trees only styled the real renderer: here they take the designers' values and change
+' nothing.
+Imports System.ComponentModel
+Imports System.Dynamic
+
+Namespace ComponentFactory.Krypton.Toolkit
+
+    Public Enum PaletteMode
+        [Global]
+        ProfessionalSystem
+        ProfessionalOffice2003
+        Office2007Blue
+        Office2007Silver
+        Office2010Blue
+        Office2010Silver
+        Office2010Black
+        SparkleOrange
+        SparklePurple
+        Custom
+    End Enum
+
+    Public Enum PaletteModeManager
+        ProfessionalSystem
+        Custom
+    End Enum
+
+    Public Enum ButtonStyle
+        Standalone
+        Alternate
+        Custom2
+        Gallery
+        NavigatorOverflow
+        ButtonSpec
+    End Enum
+
+    Public Enum LabelStyle
+        NormalControl
+        BoldControl
+        TitlePanel
+    End Enum
+
+    Public Enum PaletteBackStyle
+        PanelStandardBezel
+        PanelCustom1
+        InputControlStandardBezel
+        GridBackgroundList
+        GridBackgroundSheet
+        GridBackgroundCustom1
+    End Enum
+
+    Public Enum PaletteBorderStyle
+        InputControlStandardBezel
+    End Enum
+
+    Public Enum PaletteColorStyle
+        Solid
+        LinearVertical
+    End Enum
+
+    <Flags()> Public Enum PaletteDrawBorders
+        None = 0
+        Top = 1
+        Bottom = 2
+        Left = 4
+        Right = 8
+        All = 15
+    End Enum
+
+    ''' <summary>A style tree: any member read is a further branch, any member set is kept.</summary>
+    Public Class StyleValues
+        Inherits DynamicObject
+        Private ReadOnly values As New Dictionary(Of String, Object)
+
+        Public Overrides Function TryGetMember(ByVal binder As GetMemberBinder, ByRef result As Object) As Boolean
+            If Not values.TryGetValue(binder.Name, result) Then
+                result = New StyleValues
+                values(binder.Name) = result
+            End If
+            Return True
+        End Function
+
+        Public Overrides Function TrySetMember(ByVal binder As SetMemberBinder, ByVal value As Object) As Boolean
+            values(binder.Name) = value
+            Return True
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The texts and image of a control. Each change is handed to the control's show action
+    ''' as the visible text (the non-empty texts side by side) and the image.
+    ''' </summary>
+    Public Class ContentValues
+        Private ReadOnly show As Action(Of String, Image)
+        Private t As String = "", extra As String = "", h As String = "", d As String = ""
+        Private img As Image
+        Public ReadOnly Property ImageStates As Object = New StyleValues
+
+        Friend Sub New(ByVal show As Action(Of String, Image))
+            Me.show = show
+        End Sub
+
+        Public Property Text As String
+            Get
+                Return t
+            End Get
+            Set(ByVal value As String)
+                t = value
+                Refresh()
+            End Set
+        End Property
+
+        Public Property ExtraText As String
+            Get
+                Return extra
+            End Get
+            Set(ByVal value As String)
+                extra = value
+                Refresh()
+            End Set
+        End Property
+
+        Public Property Heading As String
+            Get
+                Return h
+            End Get
+            Set(ByVal value As String)
+                h = value
+                Refresh()
+            End Set
+        End Property
+
+        Public Property Description As String
+            Get
+                Return d
+            End Get
+            Set(ByVal value As String)
+                d = value
+                Refresh()
+            End Set
+        End Property
+
+        Public Property Image As Image
+            Get
+                Return img
+            End Get
+            Set(ByVal value As Image)
+                img = value
+                Refresh()
+            End Set
+        End Property
+
+        Private Sub Refresh()
+            show(String.Join("  ", New String() {t, h, extra, d}.Where(Function(s) Not String.IsNullOrEmpty(s))), img)
+        End Sub
+    End Class
+
+    Public Class KryptonButton
+        Inherits Button
+        Public ReadOnly Property Values As New ContentValues(Sub(s, i)
+                                                               MyBase.Text = s
+                                                               Image = i
+                                                           End Sub)
+        Public Property ButtonStyle As ButtonStyle
+        Public Property PaletteMode As PaletteMode
+
+        Public Sub New()
+            TextImageRelation = TextImageRelation.ImageBeforeText
+            BackColor = SystemColors.Control
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return If(Values Is Nothing, "", Values.Text)
+            End Get
+            Set(ByVal value As String)
+                If Values IsNot Nothing Then Values.Text = value
+            End Set
+        End Property
+    End Class
+
+    Public Class KryptonLabel
+        Inherits Label
+        Public ReadOnly Property Values As New ContentValues(Sub(s, i)
+                                                               MyBase.Text = s
+                                                               Image = i
+                                                               ImageAlign = ContentAlignment.MiddleLeft
+                                                           End Sub)
+        Public Property LabelStyle As LabelStyle
+        Public Property Palette As KryptonPalette
+        Public Property PaletteMode As PaletteMode
+
+        Public Sub New()
+            BackColor = SystemColors.Control
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return If(Values Is Nothing, "", Values.Text)
+            End Get
+            Set(ByVal value As String)
+                If Values IsNot Nothing Then Values.Text = value
+            End Set
+        End Property
+    End Class
+
+    Public Class KryptonHeader
+        Inherits Label
+        Public ReadOnly Property Values As New ContentValues(Sub(s, i)
+                                                               MyBase.Text = s
+                                                               Image = i
+                                                               ImageAlign = ContentAlignment.MiddleLeft
+                                                           End Sub)
+        Public Property PaletteMode As PaletteMode
+
+        Public Sub New()
+            Font = New Font(Font, FontStyle.Bold)
+            BackColor = SystemColors.ActiveCaption
+            TextAlign = ContentAlignment.MiddleLeft
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return If(Values Is Nothing, "", Values.Heading)
+            End Get
+            Set(ByVal value As String)
+                If Values IsNot Nothing Then Values.Heading = value
+            End Set
+        End Property
+    End Class
+
+    Public Class KryptonPanel
+        Inherits Panel
+        Public Property Palette As KryptonPalette
+        Public Property PaletteMode As PaletteMode
+        Public Property PanelBackStyle As PaletteBackStyle
+        Public ReadOnly Property StateNormal As Object = New StyleValues
+        Public ReadOnly Property StateDisabled As Object = New StyleValues
+    End Class
+
+    ''' <summary>A group: a bordered box whose Panel holds the controls.</summary>
+    Public Class KryptonGroup
+        Inherits Panel
+        Public ReadOnly Property Panel As New KryptonPanel With {.Dock = DockStyle.Fill}
+
+        Public Sub New()
+            BorderStyle = BorderStyle.FixedSingle
+            Controls.Add(Panel)
+        End Sub
+    End Class
+
+    ''' <summary>A group with a primary header above its Panel and a secondary one below.</summary>
+    Public Class KryptonHeaderGroup
+        Inherits KryptonGroup
+        Private ReadOnly primary As New KryptonHeader With {.Dock = DockStyle.Top}
+        Private ReadOnly secondary As New KryptonHeader With {.Dock = DockStyle.Bottom}
+        Public ReadOnly Property ValuesPrimary As ContentValues = primary.Values
+        Public ReadOnly Property ValuesSecondary As ContentValues = secondary.Values
+
+        Public Sub New()
+            Controls.Add(primary)
+            Controls.Add(secondary)
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return If(ValuesPrimary Is Nothing, "", ValuesPrimary.Heading)
+            End Get
+            Set(ByVal value As String)
+                If ValuesPrimary IsNot Nothing Then ValuesPrimary.Heading = value
+            End Set
+        End Property
+    End Class
+
+    Public Class KryptonListBox
+        Inherits ListBox
+        Public Property BackStyle As PaletteBackStyle
+        Public Property ItemStyle As ButtonStyle
+        Public Property PaletteMode As PaletteMode
+        Public Shadows Property BorderStyle As PaletteBorderStyle
+        Public ReadOnly Property StateCommon As Object = New StyleValues
+        Public ReadOnly Property StateNormal As Object = New StyleValues
+    End Class
+
+    Public Class KryptonForm
+        Inherits Form
+        Private extra As String = ""
+        Public Property PaletteMode As PaletteMode
+
+        ''' <summary>Extra text shown in the title bar after the form's text.</summary>
+        Public Property TextExtra As String
+            Get
+                Return extra
+            End Get
+            Set(ByVal value As String)
+                Dim title As String = Text
+                If extra <> "" AndAlso title.EndsWith(" - " & extra) Then title = title.Substring(0, title.Length - extra.Length - 3)
+                extra = value
+                Text = If(value = "", title, title & " - " & value)
+            End Set
+        End Property
+    End Class
+
+    Public Class KryptonPalette
+        Inherits Component
+        Public Property BasePaletteMode As PaletteMode
+        Public ReadOnly Property Cargo As Object = New StyleValues
+        Public ReadOnly Property DragDrop As Object = New StyleValues
+        Public ReadOnly Property GridStyles As Object = New StyleValues
+        Public ReadOnly Property LabelStyles As Object = New StyleValues
+        Public ReadOnly Property PanelStyles As Object = New StyleValues
+        Public ReadOnly Property Ribbon As Object = New StyleValues
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+    End Class
+
+    Public Class KryptonManager
+        Inherits Component
+        Public Property GlobalPalette As KryptonPalette
+        Public Property GlobalPaletteMode As PaletteModeManager
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+    End Class
+
+End Namespace

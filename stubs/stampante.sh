@@ -1,0 +1,9 @@
+#!/bin/sh
+# Stand-in for the printer (a device): starts CUPS and makes Debian's cups-pdf the default
+# printer, so that print and preview work. Prints land as PDF files in $STAMPE (/tmp/stampe).
+out=${STAMPE:-/tmp/stampe}
+mkdir -p "$out" && chmod 1777 "$out"
+sed -i "s|^Out .*|Out $out|;s|^#\?AnonDirName .*|AnonDirName $out|" /etc/cups/cups-pdf.conf
+pgrep -x cupsd >/dev/null || cupsd
+for i in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
+lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E && lpadmin -d PDF
