@@ -169,10 +169,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Sub New()
             TextImageRelation = TextImageRelation.ImageBeforeText
             BackColor = SystemColors.Control
+            ForeColor = SystemColors.ControlText ' not the parent's, which may be light too
+        End Sub
+
+        Private painting As Boolean
+
+        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            painting = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                painting = False
+            End Try
         End Sub
 
         Public Overrides Property Text As String
             Get
+                If painting Then Return MyBase.Text
                 Return If(Values Is Nothing, "", Values.Text)
             End Get
             Set(ByVal value As String)
@@ -196,8 +210,21 @@ Namespace ComponentFactory.Krypton.Toolkit
             BackColor = SystemColors.Control
         End Sub
 
+        Private painting As Boolean
+
+        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            painting = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                painting = False
+            End Try
+        End Sub
+
         Public Overrides Property Text As String
             Get
+                If painting Then Return MyBase.Text
                 Return If(Values Is Nothing, "", Values.Text)
             End Get
             Set(ByVal value As String)
@@ -221,8 +248,21 @@ Namespace ComponentFactory.Krypton.Toolkit
             TextAlign = ContentAlignment.MiddleLeft
         End Sub
 
+        Private painting As Boolean
+
+        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            painting = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                painting = False
+            End Try
+        End Sub
+
         Public Overrides Property Text As String
             Get
+                If painting Then Return MyBase.Text
                 Return If(Values Is Nothing, "", Values.Heading)
             End Get
             Set(ByVal value As String)
@@ -233,16 +273,23 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonPanel
         Inherits Panel
+        Implements ISupportInitialize
         Public Property Palette As KryptonPalette
         Public Property PaletteMode As PaletteMode
         Public Property PanelBackStyle As PaletteBackStyle
         Public ReadOnly Property StateNormal As Object = New StyleValues
         Public ReadOnly Property StateDisabled As Object = New StyleValues
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     ''' <summary>A group: a bordered box whose Panel holds the controls.</summary>
     Public Class KryptonGroup
-        Inherits Panel
+        Inherits KryptonPanel
         Public ReadOnly Property Panel As New KryptonPanel With {.Dock = DockStyle.Fill}
 
         Public Sub New()
@@ -282,6 +329,11 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Shadows Property BorderStyle As PaletteBorderStyle
         Public ReadOnly Property StateCommon As Object = New StyleValues
         Public ReadOnly Property StateNormal As Object = New StyleValues
+
+        ''' <summary>Mono's ListBox takes its parent's colour (a dark panel under black text): white as on Windows.</summary>
+        Public Sub New()
+            BackColor = SystemColors.Window
+        End Sub
     End Class
 
     Public Class KryptonForm

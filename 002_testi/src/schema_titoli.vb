@@ -170,14 +170,14 @@ Public Class schema_titoli
 
         ' This first assignment replaces any earlier sheet text, so every print starts from the
         ' name line.
-        schema_sta.RichTextBoxPrintCtrl1.Text = "Cognome e nome: _______________________________________" & Environment.NewLine & Environment.NewLine
-        schema_sta.RichTextBoxPrintCtrl1.Text = schema_sta.RichTextBoxPrintCtrl1.Text & "Scrivi un testo osservando lo schema seguente:" & Environment.NewLine & Environment.NewLine
+        Stamparepo.RichTextBoxPrintCtrl1.Text = "Cognome e nome: _______________________________________" & Environment.NewLine & Environment.NewLine
+        Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & "Scrivi un testo osservando lo schema seguente:" & Environment.NewLine & Environment.NewLine
         For xx = 0 To rplTitoli.Items.Count - 1
-            schema_sta.RichTextBoxPrintCtrl1.Text = schema_sta.RichTextBoxPrintCtrl1.Text + rplTitoli.Items(xx) + Environment.NewLine
+            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + rplTitoli.Items(xx) + Environment.NewLine
 
         Next xx
 
-        schema_sta.ShowDialog()
+        Stamparepo.ShowDialog()
     End Sub
 
     Private Sub StampaToolStripButton_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StampaToolStripButton.MouseEnter

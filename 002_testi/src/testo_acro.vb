@@ -324,7 +324,7 @@ Public Class testo_acro
         Savefi.FileName = "Stampa"
         txtText.SaveFile(Savefi.FileName, RichTextBoxStreamType.RichText)
         Savefi = Nothing
-        Stamparepoacro.ShowDialog()
+        Stampa_co.ShowDialog()
     End Sub
 
 

@@ -109,7 +109,7 @@ Public Class voca
                 ' The pattern is the first half of the word, wrapped in %. Len/2 is a Double, and
                 ' converting it for Left rounds to even. "CASA" (4) gives "%CA%", 5 letters give
                 ' 2, 7 letters give 4. A 1-letter word gives 0 and so "%%".
-                Dim stParam As String = "%" & Left(UCase(ricerca), (Len(ricerca) / 2)) & "%"
+                Dim stParam As String = "%" & Strings.Left(UCase(ricerca), (Len(ricerca) / 2)) & "%"
                 ' On failure only the message is shown. The loop below then scans whatever rows
                 ' the grid still holds.
                 Try
