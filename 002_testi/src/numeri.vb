@@ -26,11 +26,23 @@ Public Class numeri
         Dim punt As String = "!()?'-.,:;'"
         Dim valid As String = "ABCDEFGHILAMNOPQRSTUVZWYXKJ"
         Dim acca As String = "éèòàùì"
-        ' Letter counts are reset on every activation, while the punctuation counters and the
-        ' lists are reset only in Load.
+        ' Counts and lists are reset on every activation, so coming back from Stampa_co or grafo
+        ' leaves the report as it was.
         For cz = 0 To 25
             car(cz) = 0
         Next
+        virgola = 0
+        punto = 0
+        puntovirgola = 0
+        duepunti = 0
+        domanda = 0
+        esclama = 0
+        apo = 0
+        altro = 0
+        rplFrasi.Items.Clear()
+        rplLettere.Items.Clear()
+        rplParole.Items.Clear()
+        rplPunteg.Items.Clear()
         mitest = Replace(mitest, vbLf, " ")
         mitest = Replace(mitest, vbCr, " ")
         mitest = Replace(mitest, "-", " ")
@@ -178,20 +190,8 @@ Public Class numeri
         Cursor = Cursors.AppStarting
         HelpProvider1.HelpNamespace = mypath & "\i_testi.chm"
         etiNome.Text = nfile
-        virgola = 0
-        punto = 0
-        puntovirgola = 0
-        duepunti = 0
-        domanda = 0
-        esclama = 0
-        apo = 0
-        altro = 0
 
         txtNume.Clear()
-        rplFrasi.Items.Clear()
-        rplLettere.Items.Clear()
-        rplParole.Items.Clear()
-        rplPunteg.Items.Clear()
         ' Activated rewrites this trimmed copy, never miotesto itself.
         mitest = Trim(miotesto)
     End Sub

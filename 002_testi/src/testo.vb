@@ -218,10 +218,10 @@ Public Class testo
             End Select
             LenNm = Len(OpenFileDialog1.FileName)
             LenFn = 0
-            ' This scans back from the end for the last backslash. cz ends on its position, or 0
+            ' This scans back from the end for the last path separator. cz ends on its position, or 0
             ' if there is none, and LenFn is the length of the part after it. Example:
             ' "C:\a\b.rtf" has length 10 and its last "\" at 5, so LenFn = 5 and nome = "b.rtf".
-            Slash = "\"
+            Slash = IO.Path.DirectorySeparatorChar
             cz = LenNm
             Do While cz >= 1
                 If Mid(OpenFileDialog1.FileName, cz, 1) = Slash Then
@@ -274,7 +274,7 @@ Public Class testo
             Dim LenFn As Short
             LenNm = Len(SaveFileDialog1.FileName)
             LenFn = 0
-            Slash = "\"
+            Slash = IO.Path.DirectorySeparatorChar
             cz = LenNm
             Do While cz >= 1
                 If Mid(SaveFileDialog1.FileName, cz, 1) = Slash Then
@@ -403,6 +403,7 @@ Public Class testo
 
     Private Sub cmdTito_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTito.Click
         Me.Cursor = Cursors.AppStarting
+        quale_testo = 1
         titoli.ShowDialog()
     End Sub
 End Class

@@ -185,12 +185,12 @@ Public Class testo_acro
             Dim Tipo, trova As String
             Dim n, conta, conta1 As Short
             Dim letti As String
-            ' This keeps what follows the last backslash. For example, "C:\x\poesia.acr" (15
+            ' This keeps what follows the last path separator. For example, "C:\x\poesia.acr" (15
             ' characters) stops at position 5, and the file name becomes the right 10 characters,
             ' "poesia.acr".
             n = ApFile.FileName.Length
             conta1 = 0 : conta = 0
-            Tipo = "\"
+            Tipo = IO.Path.DirectorySeparatorChar
             For i As Integer = n To 0 Step -1
                 trova = Mid(ApFile.FileName, i, 1)
                 If trova = Tipo Then
@@ -262,7 +262,7 @@ Public Class testo_acro
             letFi = Savefi.FileName
             txtText.SaveFile(Savefi.FileName, RichTextBoxStreamType.RichText)
             lunglet = 0 : conta = 0
-            tipofil = "\"
+            tipofil = IO.Path.DirectorySeparatorChar
             ' This has the same result as the loop in cmdApri: for "C:\x\poesia.acr", conta stops
             ' at 5 and lunglet is 15 - 5 = 10.
             For i As Integer = lung To 1 Step -1
@@ -310,7 +310,7 @@ Public Class testo_acro
 
     ''' <summary>
     ''' The text is written as RichText to a file named Stampa in the current directory. The dialog
-    ''' object only carries that name and is never shown. Stamparepoacro is opened afterwards.
+    ''' object only carries that name and is never shown. Stampa_co is opened afterwards.
     ''' </summary>
     Private Sub cmdSta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSta.Click
         If crnAcro.Visible = True Then

@@ -398,8 +398,8 @@ Public Class testo_componi
             txtText.LoadFile(file_dialogo.FileName, RichTextBoxStreamType.RichText)
             lengt = CShort(file_dialogo.FileName.Length())
             istart = 0
-            stringa = "\"
-            ' This scans backwards for the last backslash. For "C:\a\storia.cpn" the loop stops at
+            stringa = IO.Path.DirectorySeparatorChar
+            ' This scans backwards for the last path separator. For "C:\a\storia.cpn" the loop stops at
             ' position 5 with istart 9, and Right(…, 10) gives "storia.cpn".
             For y = lengt To 1 Step -1
                 If Mid(file_dialogo.FileName, y, 1) = stringa Then
@@ -490,7 +490,7 @@ Public Class testo_componi
             Dim lengt As Short
             lengt = CShort(sfile_dialogo.FileName.Length())
             istart = 0
-            str = "\"
+            str = IO.Path.DirectorySeparatorChar
             For y = lengt To 1 Step -1
                 If Mid(sfile_dialogo.FileName, y, 1) = str Then
                     Exit For
@@ -498,7 +498,7 @@ Public Class testo_componi
 
                 End If
             Next y
-            istart = CShort(lengt - cz)
+            istart = CShort(lengt - y)
             nome = Microsoft.VisualBasic.Right(sfile_dialogo.FileName, istart)
             salva = False
             cmdConta.Visible = True

@@ -284,10 +284,10 @@ Public Class testo_sor
             lunga = Apri.FileName.Length
             ult = 0
             barra = 0
-            PH1 = "\"
+            PH1 = IO.Path.DirectorySeparatorChar
             Dim app As Integer
-            ' barra keeps the position just after each non-backslash character, so it ends one
-            ' past the last backslash. Example: "C:\a\b.sor" has length 10 and a backslash at 5,
+            ' barra keeps the position just after each character that is not a path separator, so it
+            ' ends one past the last separator. Example: "C:\a\b.sor" has length 10 and a backslash at 5,
             ' so barra is 6, ult is 5 and Right gives "b.sor".
             For app = lunga To 0 Step -1
                 If Mid(Apri.FileName, app, 1) = PH1 Then
@@ -373,9 +373,9 @@ Public Class testo_sor
             lunga = salvalo.FileName.Length
             ult = 0
             barra = 0
-            PH1 = "\"
+            PH1 = IO.Path.DirectorySeparatorChar
             Dim app As Integer
-            ' Here barra stops on the last backslash itself, so ult = lunga - barra. With the same
+            ' Here barra stops on the last path separator itself, so ult = lunga - barra. With the same
             ' example this also gives 5.
             For app = lunga To 1 Step -1
                 If Mid(salvalo.FileName, app, 1) = PH1 Then
@@ -491,6 +491,7 @@ Public Class testo_sor
     Private Sub cmdTito_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdTito.Click
         '''apre la finestra dei titoli''''''''''''''
         Cursor = Cursors.AppStarting
+        quale_testo = 2
         titoli.ShowDialog()
     End Sub
 
