@@ -153,7 +153,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
 
         Private Sub Refresh()
-            show(String.Join("  ", New String() {t, h, extra, d}.Where(Function(s) Not String.IsNullOrEmpty(s))), img)
+            show(String.Join("  ", New String() {t, h, extra}.Where(Function(s) Not String.IsNullOrEmpty(s))), img)
         End Sub
     End Class
 
@@ -172,22 +172,10 @@ Namespace ComponentFactory.Krypton.Toolkit
             ForeColor = SystemColors.ControlText ' not the parent's, which may be light too
         End Sub
 
-        Private painting As Boolean
-
-        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            painting = True
-            Try
-                MyBase.OnPaint(e)
-            Finally
-                painting = False
-            End Try
-        End Sub
-
+        ''' <summary>Shows the text and extra text; setting it sets Values.Text.</summary>
         Public Overrides Property Text As String
             Get
-                If painting Then Return MyBase.Text
-                Return If(Values Is Nothing, "", Values.Text)
+                Return MyBase.Text
             End Get
             Set(ByVal value As String)
                 If Values IsNot Nothing Then Values.Text = value
@@ -210,22 +198,10 @@ Namespace ComponentFactory.Krypton.Toolkit
             BackColor = SystemColors.Control
         End Sub
 
-        Private painting As Boolean
-
-        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            painting = True
-            Try
-                MyBase.OnPaint(e)
-            Finally
-                painting = False
-            End Try
-        End Sub
-
+        ''' <summary>Shows the text and extra text; setting it sets Values.Text.</summary>
         Public Overrides Property Text As String
             Get
-                If painting Then Return MyBase.Text
-                Return If(Values Is Nothing, "", Values.Text)
+                Return MyBase.Text
             End Get
             Set(ByVal value As String)
                 If Values IsNot Nothing Then Values.Text = value
@@ -233,12 +209,14 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
     End Class
 
+    ''' <summary>A header bar: the heading on the left, the description on the right.</summary>
     Public Class KryptonHeader
         Inherits Label
         Public ReadOnly Property Values As New ContentValues(Sub(s, i)
                                                                MyBase.Text = s
                                                                Image = i
                                                                ImageAlign = ContentAlignment.MiddleLeft
+                                                               Invalidate()
                                                            End Sub)
         Public Property PaletteMode As PaletteMode
 
@@ -248,27 +226,20 @@ Namespace ComponentFactory.Krypton.Toolkit
             TextAlign = ContentAlignment.MiddleLeft
         End Sub
 
-        Private painting As Boolean
-
-        ''' <summary>Mono's painter reads Text: while it paints, Text is the shown text (all the Values texts).</summary>
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            painting = True
-            Try
-                MyBase.OnPaint(e)
-            Finally
-                painting = False
-            End Try
-        End Sub
-
+        ''' <summary>The heading; setting it sets Values.Heading.</summary>
         Public Overrides Property Text As String
             Get
-                If painting Then Return MyBase.Text
-                Return If(Values Is Nothing, "", Values.Heading)
+                Return MyBase.Text
             End Get
             Set(ByVal value As String)
                 If Values IsNot Nothing Then Values.Heading = value
             End Set
         End Property
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            TextRenderer.DrawText(e.Graphics, Values.Description, Font, ClientRectangle, ForeColor, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
     Public Class KryptonPanel
