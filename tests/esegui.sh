@@ -3,7 +3,7 @@
 # missing, builds everything and runs the tests.
 set -e
 cd "$(dirname "$0")/.."
-pkgs="mono-complete xvfb openbox fonts-liberation cups printer-driver-cups-pdf xdotool locales"
+pkgs="mono-complete xvfb openbox fonts-liberation cups printer-driver-cups-pdf xdotool locales faketime poppler-utils"
 if ! dpkg -s $pkgs >/dev/null 2>&1; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $pkgs >/dev/null

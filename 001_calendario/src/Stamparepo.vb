@@ -31,6 +31,8 @@ Public Class Stamparepo
    End Sub
    Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintPreview.Click
       PrintPreviewDialog1.ShowDialog()
+      ' Mono's preview leaves its own controller on the document: a later Print would only preview.
+      PrintDocument1.PrintController = New StandardPrintController()
    End Sub
 
    Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click

@@ -196,26 +196,31 @@ Partial Public Class avvio
         ' the timer on return.
         Me.tmrSec.Enabled = False
         confronti.ShowDialog()
+        avvio_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdLeggi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLeggi.Click
         Me.tmrSec.Enabled = False
         leggi.ShowDialog()
+        avvio_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdRego_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRego.Click
         Me.tmrSec.Enabled = False
         orologio_aggiorna.ShowDialog()
+        avvio_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdSta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSta.Click
         Me.tmrSec.Enabled = False
         stampa_modello.ShowDialog()
+        avvio_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdAggqua_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAggqua.Click
         Me.tmrSec.Enabled = False
         orologio_aggioqua.ShowDialog()
+        avvio_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
 End Class

@@ -106,7 +106,7 @@ Public Class confronti
                 days = feval.Day
                 months = feval.Month
                 years = 0
-                Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & "Durata del periodo di tempo:" & Environment.NewLine & "giorni: " & days & Environment.NewLine & Environment.NewLine & "mesi: " & months
+                Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & "Durata del periodo di tempo:" & Environment.NewLine & "giorni: " & days & Environment.NewLine & Environment.NewLine & "mesi: " & months & Environment.NewLine & Environment.NewLine
                 etiDura.Text = "mesi: " & months & Environment.NewLine & Environment.NewLine & "giorni: " & days
             ' Example: 400 gives 0002-02-05, then 0002-02-04, 0002-01-04, 0001-01-04: years 1,
             ' months 1, days 4.
@@ -140,6 +140,7 @@ Public Class confronti
         ' Each click appends another timestamp; the print text is rebuilt only by cmdOk.
         Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & Environment.NewLine & Environment.NewLine & etiTempo.Text
         Stamparepo.ShowDialog()
+        confronti_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click

@@ -106,7 +106,7 @@ Partial Class leggi
         Me.etiOra.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.etiOra.Location = New System.Drawing.Point(22, 71)
         Me.etiOra.Name = "etiOra"
-        Me.etiOra.Size = New System.Drawing.Size(294, 32)
+        Me.etiOra.Size = New System.Drawing.Size(294, 37)
         Me.etiOra.TabIndex = 17
         Me.etiOra.Text = "Label2"
         Me.etiOra.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

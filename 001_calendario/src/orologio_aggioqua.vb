@@ -301,6 +301,9 @@ Public Class orologio_aggioqua
             My.Computer.Audio.Play("cuckoocl.wav")
             myMin = min
             myHour = ora
+            FirstDamnedTick = True
+            MinTick = True
+            HourTick = True
             plClock.Refresh()
             contaerro = contaerro + 1
         End If

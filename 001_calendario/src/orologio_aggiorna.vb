@@ -212,6 +212,9 @@ Public Class orologio_aggiorna
             mySec = sec
             myMin = min
             myHour = ora
+            FirstDamnedTick = True
+            MinTick = True
+            HourTick = True
             Me.plClock.Refresh()
             Me.etiOra.ForeColor = Color.Red
             contaerro = contaerro + 1
@@ -271,6 +274,8 @@ Public Class orologio_aggiorna
     Private Sub cmdOmeno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOmeno.Click
         myHour -= 1
         If myHour < 0 Then myHour = 11
+        cmin = True
+        csec = True
         My.Computer.Audio.Play("ore.wav")
         FirstDamnedTick = True  ' tick element changed
         MinTick = -1
