@@ -51,7 +51,11 @@ Public Class Stampa_compo
     End Sub
 
     Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintPreview.Click
+        ' Mono's preview keeps the controller that a print left on the document, and prints with it; it
+        ' leaves its own there: a later Print would only preview.
+        PrintDocument1.PrintController = New StandardPrintController()
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = New StandardPrintController()
     End Sub
 
     Private Sub cmdFine_Click(sender As System.Object, e As System.EventArgs) Handles cmdFine.Click

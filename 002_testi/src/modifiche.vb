@@ -5,10 +5,12 @@ Public Class modifiche
     End Sub
 
     ''' <summary>
-    ''' The edited text goes back to testo, whose TextChanged then counts it as not saved.
+    ''' The edited text goes back to testo, whose TextChanged then counts it as not saved (Mono raises
+    ''' it for SelectedRtf, not for Rtf).
     ''' </summary>
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        testo.txtText.Rtf = txtModi.Rtf
+        testo.txtText.SelectAll()
+        testo.txtText.SelectedRtf = txtModi.Rtf
         Me.Close()
     End Sub
 End Class

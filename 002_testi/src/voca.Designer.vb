@@ -96,8 +96,8 @@ Partial Class voca
         '
         'ContrariBindingSource
         '
-        Me.ContrariBindingSource.DataMember = "{5714A690-9E19-4785-B7FD-56760E67F858}"
         Me.ContrariBindingSource.DataSource = Me.PAROLEBindingSource
+        Me.ContrariBindingSource.DataMember = "{5714A690-9E19-4785-B7FD-56760E67F858}"
         '
         'PAROLEBindingSource
         '
@@ -111,8 +111,8 @@ Partial Class voca
         '
         'SinonimiBindingSource
         '
-        Me.SinonimiBindingSource.DataMember = "{244E37E5-E351-44A3-9E49-389589544465}"
         Me.SinonimiBindingSource.DataSource = Me.PAROLEBindingSource
+        Me.SinonimiBindingSource.DataMember = "{244E37E5-E351-44A3-9E49-389589544465}"
         '
         'IDLabel1
         '
@@ -171,6 +171,7 @@ Partial Class voca
         Me.PAROLEDataGridView.Location = New System.Drawing.Point(3, 31)
         Me.PAROLEDataGridView.Name = "PAROLEDataGridView"
         Me.PAROLEDataGridView.ReadOnly = True
+        Me.PAROLEDataGridView.RowTemplate.Height = 24
         Me.PAROLEDataGridView.Size = New System.Drawing.Size(389, 250)
         Me.PAROLEDataGridView.TabIndex = 11
         '
@@ -290,6 +291,7 @@ Partial Class voca
         Me.PAROLEBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.PAROLEBindingNavigator.DeleteItem = Nothing
         Me.PAROLEBindingNavigator.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PAROLEBindingNavigator.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.PAROLEBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.PAROLEBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.ToolStripLabel1, Me.txtPa, Me.cmdFine, Me.cmdPiu, Me.cmdSta})
         Me.PAROLEBindingNavigator.Location = New System.Drawing.Point(0, 540)
@@ -466,6 +468,7 @@ Partial Class voca
         Me.SinonimiDataGridView.Location = New System.Drawing.Point(3, 3)
         Me.SinonimiDataGridView.Name = "SinonimiDataGridView"
         Me.SinonimiDataGridView.ReadOnly = True
+        Me.SinonimiDataGridView.RowTemplate.Height = 24
         Me.SinonimiDataGridView.Size = New System.Drawing.Size(376, 474)
         Me.SinonimiDataGridView.TabIndex = 11
         '
@@ -511,6 +514,7 @@ Partial Class voca
         Me.ContrariDataGridView.Name = "ContrariDataGridView"
         Me.ContrariDataGridView.ReadOnly = True
         Me.ContrariDataGridView.RowHeadersWidth = 51
+        Me.ContrariDataGridView.RowTemplate.Height = 24
         Me.ContrariDataGridView.Size = New System.Drawing.Size(376, 474)
         Me.ContrariDataGridView.TabIndex = 10
         '

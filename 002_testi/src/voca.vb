@@ -15,7 +15,6 @@ Public Class voca
 
             Me.Cursor = Cursors.AppStarting
             Me.KryptonHeader1.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Silver
-            txtPa.Text = ""
             Me.SinonimiTableAdapter.Fill(Me.FrasiDataSet.sinonimi)
             Me.ContrariTableAdapter.Fill(Me.FrasiDataSet.contrari)
             ' The related binding sources follow the current PAROLE row. The counts read below
@@ -64,9 +63,6 @@ Public Class voca
         ' leaves set once the dialog closes.
         Me.Cursor = Cursors.Default
         okvia = 1
-        '
-        ' Delete word to be searched
-        txtPa.Clear()
         ' SendKeys goes to whichever control has focus, so txtPa must be focused before the keys
         ' are sent.
         txtPa.Focus()
@@ -559,9 +555,8 @@ Public Class voca
             command = Nothing
             connection.Close()
             connection = Nothing
-            ' txtPa is cleared after every search and on every activation. In practice the
-            ' conjugation shows whenever verbi is non-empty and the box has not been typed into
-            ' since.
+            ' txtPa is cleared after every search. In practice the conjugation shows whenever
+            ' verbi is non-empty and the box has not been typed into since.
             If Not verbi = "" And (PAROLATextBox.Text = ricerca Or txtPa.Text = "") Then
                 MsgBox(verbi, MsgBoxStyle.Information, PAROLATextBox.Text)
             Else
@@ -578,7 +573,7 @@ Public Class voca
 
     Private Sub cmdSta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSta.Click
 
-        ' On return, voca_Activated runs again and clears txtPa.
+        ' On return, voca_Activated runs again and puts the caret back in txtPa.
         Stampavoca.ShowDialog()
     End Sub
 

@@ -111,6 +111,7 @@ Partial Class vocapiù
         Me.ContrariDataGridView.Name = "ContrariDataGridView"
         Me.ContrariDataGridView.ReadOnly = True
         Me.ContrariDataGridView.RowHeadersWidth = 51
+        Me.ContrariDataGridView.RowTemplate.Height = 24
         Me.ContrariDataGridView.Size = New System.Drawing.Size(295, 503)
         Me.ContrariDataGridView.TabIndex = 10
         Me.ContrariDataGridView.Visible = False
@@ -125,8 +126,8 @@ Partial Class vocapiù
         '
         'ContrariBindingSource
         '
-        Me.ContrariBindingSource.DataMember = "{5714A690-9E19-4785-B7FD-56760E67F858}"
         Me.ContrariBindingSource.DataSource = Me.PAROLEBindingSource
+        Me.ContrariBindingSource.DataMember = "{5714A690-9E19-4785-B7FD-56760E67F858}"
         '
         'PAROLEBindingSource
         '
@@ -165,6 +166,7 @@ Partial Class vocapiù
         Me.SinonimiDataGridView.Name = "SinonimiDataGridView"
         Me.SinonimiDataGridView.ReadOnly = True
         Me.SinonimiDataGridView.RowHeadersWidth = 51
+        Me.SinonimiDataGridView.RowTemplate.Height = 24
         Me.SinonimiDataGridView.Size = New System.Drawing.Size(298, 497)
         Me.SinonimiDataGridView.TabIndex = 11
         Me.SinonimiDataGridView.Visible = False
@@ -179,8 +181,8 @@ Partial Class vocapiù
         '
         'SinonimiBindingSource
         '
-        Me.SinonimiBindingSource.DataMember = "{244E37E5-E351-44A3-9E49-389589544465}"
         Me.SinonimiBindingSource.DataSource = Me.PAROLEBindingSource
+        Me.SinonimiBindingSource.DataMember = "{244E37E5-E351-44A3-9E49-389589544465}"
         '
         'cmdFinebis
         '

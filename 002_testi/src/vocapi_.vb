@@ -61,8 +61,7 @@ Public Class vocapiù
         odataread.Close()
         odataread = Nothing
         obdc = Nothing
-        ' rplId is reused for the contrari ids. From here on it holds only those, and the empty
-        ' check near the end of Load counts these alone.
+        ' rplId is reused for the contrari ids.
         rplId.Items.Clear()
         Dim obdc0 As OleDbCommand = New OleDbCommand("select * from contrari where contra = ?", vconn)
         obdc0.Parameters.AddWithValue("contra", etiParo.Text)
@@ -131,7 +130,7 @@ Public Class vocapiù
         '
         'se rplid conta 0 allora non far vedere nulla
         '
-        Dim intsi As Int16 = rplId.Items.Count()
+        Dim intsi As Int16 = rplSino.Items.Count + rplContra.Items.Count
         If intsi < 1 Then
             crnVedi.Visible = False
             SinonimiDataGridView.Visible = False
@@ -143,9 +142,9 @@ Public Class vocapiù
             rplSino.Visible = False
             rplContra.Visible = False
 
-            ' Closing from Load means the form is never shown for a word with no opposites.
+            ' Closing from Load means the form is never shown for a word no headword lists.
             MsgBox("Non ho trovato altre informazioni nel dizionario.", MsgBoxStyle.Information, etiParo.Text)
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
     End Sub
