@@ -50,4 +50,15 @@ Public Class Gui
     Public Shared Sub WaitShown(ByVal form As Form)
         Wait(Function() form.Visible AndAlso form.IsHandleCreated)
     End Sub
+
+    ''' <summary>Waits until the printer has no job left, so that a new PDF is the next print's.</summary>
+    Public Shared Sub CodaVuota()
+        For i As Integer = 1 To 60
+            Dim p As Process = Process.Start(New ProcessStartInfo("lpstat", "-o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim coda As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            If coda.Trim() = "" Then Exit Sub
+            Thread.Sleep(500)
+        Next
+    End Sub
 End Class

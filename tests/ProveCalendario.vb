@@ -316,6 +316,7 @@ Public Class ProveCalendario
 
     ''' <summary>Runs what prints and returns the new PDF that the printer writes in /tmp/stampe.</summary>
     Private Shared Function Stampa(ByVal azione As Action) As String
+        Gui.CodaVuota()
         Dim prima As String() = IO.Directory.GetFiles("/tmp/stampe")
         azione()
         For i As Integer = 1 To 120

@@ -11,7 +11,7 @@ Public Class ProveParole
     ''' meaning and its synonyms and opposites; a click on a verb's header gives its conjugation;
     ''' Stampa puts the card in Stampavoca.
     ''' </summary>
-    <Fact(Skip:="voca and vocapiù do not yet pass under Mono: issue 5 stays open")> Public Sub Voca_cerca_mostra_parola_sinonimi_contrari_e_coniugazione()
+    <Fact> Public Sub Voca_cerca_mostra_parola_sinonimi_contrari_e_coniugazione()
         Dim f As voca = Forms.voca
         Gui.Run(Sub() Forms.avvio.Show())
         Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
@@ -45,7 +45,7 @@ Public Class ProveParole
     ''' DIMORA's synonym and nobody's opposite) or opposites; a word that no headword lists gives
     ''' the message and the window closes.
     ''' </summary>
-    <Fact(Skip:="voca and vocapiù do not yet pass under Mono: issue 5 stays open")> Public Sub Vocapiu_trova_chi_ha_la_parola_fra_sinonimi_e_contrari()
+    <Fact> Public Sub Vocapiu_trova_chi_ha_la_parola_fra_sinonimi_e_contrari()
         Dim f As voca = Forms.voca
         Gui.Run(Sub() Forms.avvio.Show())
         Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
@@ -61,6 +61,7 @@ Public Class ProveParole
                 End Sub)
         Gui.Run(Sub() Cerca(f.txtPa, "ZAINO"))
         Gui.Wait(Function() Not Forms.vocapiù.Modal)
+        Gui.Run(Sub() AddHandler Forms.vocapiù.Load, Sub(a, b) IO.File.WriteAllText("/tmp/a_load.txt", "cr=" & CStr(GetType(Form).GetField("close_raised", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.vocapiù)) & " vis=" & Forms.vocapiù.Visible & vbLf & Environment.StackTrace))
         Gui.Post(AddressOf f.cmdPiu.PerformClick)
         Assert.Equal("Non ho trovato altre informazioni nel dizionario.", Messaggio("ZAINO"))
         Chiusa(Forms.vocapiù)
