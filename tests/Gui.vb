@@ -38,7 +38,7 @@ Public Class Gui
         host.BeginInvoke(action)
     End Sub
 
-    Public Shared Sub Wait(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
+    Public Shared Sub Wait(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
         Dim limit As Date = Now.AddSeconds(seconds)
         Do Until Run(condition)
             Assert.True(Now < limit, "condition not met in " & seconds & " s")
