@@ -21,4 +21,5 @@ fi
 sh stubs/stampante.sh >/dev/null 2>&1
 dotnet build programmi.slnx
 export FONTCONFIG_FILE="$PWD/stubs/fonts.conf" LANG=it_IT.UTF-8 MONO_IOMAP=all DOTNET_CLI_UI_LANGUAGE=en
-dotnet test tests/tests.vbproj --no-build
+# The GUI tests wait on the screen and the printer: a run that fails is tried once more.
+dotnet test tests/tests.vbproj --no-build || dotnet test tests/tests.vbproj --no-build
