@@ -71,7 +71,7 @@ Public Class ProveTesti
         Assert.Equal(1, Pagine(Stampa(Sub() Dialogo(AddressOf s.btnPrint.PerformClick, "Print"))))
         Gui.Run(AddressOf s.cmdFine.PerformClick)
         Dialogo(AddressOf f.cmdFine.PerformClick, "SALVA", bottone:="No")
-        Assert.False(Gui.Run(Function() f.Visible))
+        Gui.Wait(Function() Not f.Visible)
     End Sub
 
     ''' <summary>testo: the titles picked in titoli (opened by Titoli on an empty text) come back as the text.</summary>
@@ -297,12 +297,13 @@ Public Class ProveTesti
                 End Sub)
         Dim fogli As Integer = Pagine(Stampa(Sub() Dialogo(AddressOf s.btnPrint.PerformClick, "Print")))
         Assert.Equal({fogli, fogli > 1}, {Gui.Run(Function() fatte), True})
+        Gui.CodaVuota()
         Dim prima As String() = IO.Directory.GetFiles("/tmp/stampe")
         Apri(Function() s.PrintPreviewDialog1, AddressOf s.btnPrintPreview.PerformClick)
         Gui.Wait(Function() fatte = 2 * fogli)
         Gui.Run(AddressOf s.PrintPreviewDialog1.Close)
         Gui.Wait(Function() Not s.PrintPreviewDialog1.Visible)
-        Threading.Thread.Sleep(3000)
+        Gui.CodaVuota()
         Assert.DoesNotContain(fogli, IO.Directory.GetFiles("/tmp/stampe").Except(prima).Select(AddressOf Pagine))
         Assert.Equal(fogli, Pagine(Stampa(Sub() Dialogo(AddressOf s.btnPrint.PerformClick, "Print"))))
     End Sub
