@@ -27,11 +27,19 @@ Public Class Gui
     End Function
 
     Public Shared Sub Run(ByVal action As Action)
-        host.Invoke(action)
+        Attendi(action)
     End Sub
 
     Public Shared Function Run(Of T)(ByVal func As Func(Of T)) As T
-        Return CType(host.Invoke(func), T)
+        Return CType(Attendi(func), T)
+    End Function
+
+    ''' <summary>A test fails, rather than hangs, when the forms' thread is stuck (in a dialog left open).</summary>
+    Private Shared Function Attendi(ByVal metodo As [Delegate]) As Object
+        If Not host.InvokeRequired Then Return host.Invoke(metodo)
+        Dim r As IAsyncResult = host.BeginInvoke(metodo)
+        Assert.True(r.AsyncWaitHandle.WaitOne(60000), "the forms' thread did not answer in 60 s")
+        Return host.EndInvoke(r)
     End Function
 
     Public Shared Sub Post(ByVal action As Action)
@@ -54,9 +62,9 @@ Public Class Gui
     ''' <summary>Waits until the printer has no job left, so that a new PDF is the next print's.</summary>
     Public Shared Sub CodaVuota()
         For i As Integer = 1 To 60
-            Dim p As Process = Process.Start(New ProcessStartInfo("lpstat", "-o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim p As Process = Process.Start(New ProcessStartInfo("timeout", "10 lpstat -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Dim coda As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
+            p.WaitForExit(10000)
             If coda.Trim() = "" Then Exit Sub
             Thread.Sleep(500)
         Next

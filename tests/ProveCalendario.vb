@@ -343,7 +343,7 @@ Public Class ProveCalendario
     ''' checks on its avvio window (the tests' own avvio, of the same title, closed first), clicks
     ''' its Fine and waits for its end; a program left running is ended with its process group.
     ''' </summary>
-    Private Shared Sub Programma(ByVal prima As String, ByVal prova As Action(Of String), Optional ByVal dopo As String = "")
+    Private Shared Sub Programma(ByVal prima As String, ByVal prova As Action(Of String), Optional ByVal dopo As String = " >/dev/null 2>&1")
         Gui.Run(Sub() Forms.avvio.Dispose())
         Dim p As Process = Process.Start("setsid", "sh -c """ & prima & "sh " & Radice() & "avvia.sh calendario" & dopo & """")
         Try

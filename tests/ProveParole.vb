@@ -3,15 +3,24 @@ Imports testi
 Imports testi.My
 
 Public Class ProveParole
+    Implements IDisposable
     ''' <summary>The default instances of the forms' thread, those the program's code opens.</summary>
     Private Shared ReadOnly Forms As MyProject.MyForms = Gui.Run(Function() MyProject.Forms)
+
+    ''' <summary>Each test ends with no form open but avvio, even when it fails.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each a As Form In Gui.Run(Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot Forms.avvio).Reverse().ToArray())
+            Gui.Run(AddressOf a.Close)
+            Gui.Wait(Function() Not a.Visible)
+        Next
+    End Sub
 
     ''' <summary>
     ''' voca: a search selects the exact word among those sharing its first half and shows its
     ''' meaning and its synonyms and opposites; a click on a verb's header gives its conjugation;
     ''' Stampa puts the card in Stampavoca.
     ''' </summary>
-    <Fact(Skip:="voca does not yet open reliably under Mono in the tests: issue 5 stays open")> Public Sub Voca_cerca_mostra_parola_sinonimi_contrari_e_coniugazione()
+    <Fact> Public Sub Voca_cerca_mostra_parola_sinonimi_contrari_e_coniugazione()
         Dim f As voca = Forms.voca
         Gui.Run(Sub() Forms.avvio.Show())
         Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
@@ -45,7 +54,7 @@ Public Class ProveParole
     ''' DIMORA's synonym and nobody's opposite) or opposites; a word that no headword lists gives
     ''' the message and the window closes.
     ''' </summary>
-    <Fact(Skip:="vocapiù does not yet pass under Mono in the tests: issue 5 stays open")> Public Sub Vocapiu_trova_chi_ha_la_parola_fra_sinonimi_e_contrari()
+    <Fact> Public Sub Vocapiu_trova_chi_ha_la_parola_fra_sinonimi_e_contrari()
         Dim f As voca = Forms.voca
         Gui.Run(Sub() Forms.avvio.Show())
         Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
@@ -67,6 +76,362 @@ Public Class ProveParole
         Gui.Run(AddressOf f.cmdFine.PerformClick)
     End Sub
 
+    ''' <summary>
+    ''' gioca: a word drawn from the dictionary, all asterisks; first and last letter given free; a
+    ''' missing letter costs 250, a hint 150, a present one earns 100 and shows everywhere; the
+    ''' summary counts this word's points and the attempts; Nuova parola draws another word and
+    ''' adds 500 a letter.
+    ''' </summary>
+    <Fact> Public Sub Gioca_scopri_la_parola_con_lettere_e_aiuti()
+        Dim f As gioca = Forms.gioca
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf Forms.avvio.cmdGioca.PerformClick)
+        Assert.Equal(Dizionario().Count - 1, Gui.Run(Function() f.rplParo.Items.Count)) ' also when opened again
+        Dim w As frasiDataSet.PAROLERow = Gui.Run(Function() Dizionario().First(Function(r) r.SIGNI = f.etiSigni.Text))
+        Dim p As String = w.PAROLA, n As Integer = p.Length
+        Dim dentro As String() = p.Substring(1, n - 2).Distinct().Select(Function(c) c.ToString()).ToArray()
+        Dim manca As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ".First(Function(c) Not p.Contains(c)).ToString()
+        Dim inizio As Integer = Gui.Run(Function()
+                                            Assert.Equal(New String("*"c, n), f.etiParo.Text)
+                                            Assert.Equal("Scopri la parola di " & n & " lettere", f.crnParo.ValuesPrimary.Heading)
+                                            Dim t As Integer = Tesoro(f)
+                                            f.cmdIni.PerformClick()
+                                            f.cmdFina.PerformClick()
+                                            Assert.Equal(p(0) & New String("*"c, n - 2) & p(n - 1), f.etiParo.Text)
+                                            Assert.Equal(t, Tesoro(f))
+                                            Lettera(f, manca)
+                                            Assert.Equal(t - 250, Tesoro(f))
+                                            f.cmdHlp.PerformClick()
+                                            Assert.Equal(w.GRA, f.crnParo.ValuesPrimary.Description)
+                                            Lettera(f, dentro(0))
+                                            Assert.Equal(t - 300, Tesoro(f))
+                                            Assert.Equal(String.Concat(p.Select(Function(c, i) If(i = 0 OrElse i = n - 1 OrElse c = dentro(0), c, "*"c))), f.etiParo.Text)
+                                            For Each l As String In dentro.Skip(1).Take(dentro.Length - 2)
+                                                Lettera(f, l)
+                                            Next
+                                            Return t
+                                        End Function)
+        If dentro.Length > 1 Then Gui.Post(Sub() Lettera(f, dentro.Last()))
+        Dim riassunto As String = Messaggio(p & "   " & w.GRA)
+        Assert.EndsWith("Punti: " & Format(100 * dentro.Length - 400, "###,###,###") & vbLf & vbLf & "Tentativi (lettere selezionate): " & (3 + dentro.Length), riassunto.Replace(vbCr, ""))
+        Gui.Run(Sub()
+                    Assert.Equal(p, f.etiParo.Text)
+                    Dim resto As Integer = f.rplParo.Items.Count, t As Integer = Tesoro(f)
+                    f.cmdNuo.PerformClick()
+                    Assert.Equal(resto - 1, f.rplParo.Items.Count)
+                    Assert.Equal(t + 500 * f.etiParo.Text.Length, Tesoro(f))
+                    f.cmdFine.PerformClick()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' gioca's hints come in order, 150 points each: grammar, meaning, the synonyms, the opposites
+    ''' (both from the dictionary); after the fourth the button goes.
+    ''' </summary>
+    <Fact> Public Sub Gioca_quattro_aiuti_in_ordine()
+        Dim f As gioca = Forms.gioca
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf Forms.avvio.cmdGioca.PerformClick)
+        Assert.Equal(Dizionario().Count - 1, Gui.Run(Function() f.rplParo.Items.Count)) ' also when opened again
+        Gui.Run(Sub()
+                    Dim w As frasiDataSet.PAROLERow = Dizionario().First(Function(r) r.SIGNI = f.etiSigni.Text)
+                    Dim t As Integer = Tesoro(f)
+                    Dim mostrati As Func(Of String) = Function() String.Join(",", {f.crnSigni, f.crnSino, f.crnContra}.Select(Function(c) c.Visible))
+                    f.cmdHlp.PerformClick()
+                    Assert.Equal(w.GRA & " False,False,False", f.crnParo.ValuesPrimary.Description & " " & mostrati())
+                    f.cmdHlp.PerformClick()
+                    Assert.Equal("True,False,False", mostrati())
+                    f.cmdHlp.PerformClick()
+                    Assert.Equal("True,True,False", mostrati())
+                    f.cmdHlp.PerformClick()
+                    Assert.Equal("True,True,True False", mostrati() & " " & f.cmdHlp.Visible)
+                    Assert.Equal(t - 600, Tesoro(f))
+                    Assert.Equal(String.Concat(w.GetsinonimiRows().Select(Function(r) r.sino & " • ")), f.etiSino.Text)
+                    Assert.Equal(String.Concat(w.GetcontrariRows().Select(Function(r) r.contra & " • ")), f.etiContra.Text)
+                    f.cmdFine.PerformClick()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' acrosta: the worksheet of a 4-6 letter word of the dictionary, its letters one to a line, the
+    ''' name line first; Nuovo acrostico makes another with the name line last; Stampa prints it.
+    ''' </summary>
+    <Fact> Public Sub Acrosta_scheda_di_una_parola_e_stampa()
+        Dim f As acrosta = Forms.acrosta
+        Dim parole As String() = Dizionario().Where(Function(r) r.NL >= 4 AndAlso r.NL <= 6).Select(Function(r) r.PAROLA).ToArray()
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf Forms.avvio.cmdAcrosta.PerformClick)
+        Gui.Run(Sub()
+                    Dim r As String() = Righe(f.RichTextBoxPrintCtrl1.Text)
+                    Dim w As String = Split(r(1), " - ")(0)
+                    Assert.Contains(w, parole)
+                    Assert.Equal({"Cognome, nome, classe: __________________________________________", w & " - componi un acrostico:"}.Concat(w.Select(Function(c) c.ToString())), r)
+                    f.Button1.PerformClick()
+                    r = Righe(f.RichTextBoxPrintCtrl1.Text)
+                    w = Split(r(0), " - ")(0)
+                    Assert.Contains(w, parole)
+                    Assert.Equal({w & " - componi un acrostico:"}.Concat(w.Select(Function(c) c.ToString())).Concat({"Cognome, nome, classe: ____________________________"}), r)
+                End Sub)
+        ProveTesti.Stampa(Sub()
+                              Gui.Post(AddressOf f.btnPrint.PerformClick)
+                              Messaggio("Print")
+                          End Sub)
+        Gui.Run(AddressOf f.cmdFine.PerformClick)
+    End Sub
+
+    ''' <summary>
+    ''' grafo_esplora: one bar for each initial letter and one for each part of speech, counted from
+    ''' the dictionary, and the number of words; a click on a chart prints it.
+    ''' </summary>
+    <Fact> Public Sub Grafo_esplora_conta_iniziali_e_grammatica_del_dizionario()
+        Dim f As grafo_esplora = Forms.grafo_esplora
+        Dim d As frasiDataSet.PAROLEDataTable = Dizionario()
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf Forms.avvio.cmdGrafo.PerformClick)
+        Gui.Run(Sub()
+                    Assert.Equal("ABCDEFGHIJKLMNOPQRSTUVWXYZ".Select(Function(c) CDbl(d.Where(Function(r) r.PAROLA(0) = c).Count())), f.Chart1.Series("Series1").Points.Select(Function(p) p.YValues(0)))
+                    Assert.Equal({"AGGETTIVO", "AVVERBIO", "NOME", "VERBO"}.Select(Function(g) CDbl(d.Where(Function(r) r.GRA = g).Count())), f.Chart2.Series("Series1").Points.Select(Function(p) p.YValues(0)))
+                    Assert.Equal(CStr(d.Count), f.etiNuparo.Values.ExtraText)
+                End Sub)
+        ProveTesti.Stampa(Sub() Gui.Run(Sub() Alza(f.Chart2, "OnClick", EventArgs.Empty)))
+        Gui.Run(AddressOf f.cmdFine.PerformClick)
+    End Sub
+
+    ''' <summary>
+    ''' schema_titoli: the titles are the example sentences: searched in them, or those of the words
+    ''' with a random initial; a click adds one to the list and shows Stampa, which puts the
+    ''' worksheet in Stamparepo.
+    ''' </summary>
+    <Fact> Public Sub Schema_titoli_cerca_sceglie_e_stampa_i_titoli()
+        Dim f As schema_titoli = Forms.schema_titoli
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf Forms.avvio.cmdTitoli.PerformClick)
+        Dim titolo As String = Gui.Run(Function()
+                                           Dim t As String = Titoli(f.PAROLEDataGridView, f.txtCerca, f.cmdAcaso, f.rplTitoli)
+                                           Assert.True(f.StampaToolStripButton.Visible)
+                                           Return t
+                                       End Function)
+        Apri(Forms.Stamparepo, AddressOf f.StampaToolStripButton.PerformClick)
+        Gui.Run(Sub()
+                    Assert.Equal({"Cognome e nome: _______________________________________", "Scrivi un testo osservando lo schema seguente:", titolo}, Righe(Forms.Stamparepo.RichTextBoxPrintCtrl1.Text))
+                    Forms.Stamparepo.cmdFine.PerformClick()
+                End Sub)
+        Gui.Wait(Function() Not Forms.Stamparepo.Modal)
+        Gui.Run(AddressOf f.cmdFine.PerformClick)
+    End Sub
+
+    ''' <summary>titoli, opened by testo_sor, searches and picks the same way and hands the title to testo_sor.</summary>
+    <Fact> Public Sub Titoli_scelti_tornano_in_testo_sor()
+        Dim s As testo_sor = Forms.testo_sor
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(s, AddressOf Forms.avvio.cmdSor.PerformClick)
+        Apri(Forms.titoli, AddressOf s.cmdTito.PerformClick)
+        Dim titolo As String = Gui.Run(Function() Titoli(Forms.titoli.PAROLEDataGridView, Forms.titoli.txtCerca, Forms.titoli.cmdAcaso, Forms.titoli.rplTitoli))
+        Gui.Run(AddressOf Forms.titoli.cmdFine.PerformClick)
+        Gui.Wait(Function() Not Forms.titoli.Modal)
+        Gui.Run(Sub()
+                    Assert.Equal(titolo & vbLf & vbLf, s.txtText.Text.Replace(vbCr, ""))
+                    s.txtText.Clear()
+                    s.cmdFine.PerformClick()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' testo_sor: Personaggi draws two or three of the dictionary's characters; Enter after two
+    ''' sentence marks adds a surprise phrase, drawn from the dictionary's and not drawn again.
+    ''' </summary>
+    <Fact> Public Sub Testo_sor_personaggi_e_frase_a_sorpresa()
+        Dim s As testo_sor = Forms.testo_sor
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(s, AddressOf Forms.avvio.cmdSor.PerformClick)
+        Gui.Run(Sub()
+                    s.cmdPerso.PerformClick()
+                    Assert.Equal(5, s.rplPerso.Items.Count)
+                    Dim scelti As String() = Righe(s.etiPerso.Text)
+                    Assert.InRange(scelti.Length, 2, 3)
+                    For i As Integer = 0 To scelti.Length - 1
+                        Assert.Contains(Split(scelti(i), ". ", 2)(1), s.rplPerso.Items.Cast(Of String))
+                    Next
+                    Dim frasi As String() = s.rplEspre.Items.Cast(Of String).ToArray()
+                    s.txtText.Text = "Il gatto dorme. Il cane abbaia."
+                    For Each c As Char In ".." & vbCr
+                        Alza(s.txtText, "OnKeyPress", New KeyPressEventArgs(c))
+                    Next
+                    Dim frase As String = frasi.Single(Function(x) s.txtText.Text.EndsWith("abbaia." & x & vbLf))
+                    Assert.DoesNotContain(frase, s.rplEspre.Items.Cast(Of String))
+                    Assert.Equal(frasi.Length - 1, s.rplEspre.Items.Count)
+                    s.txtText.Clear()
+                    s.cmdFine.PerformClick()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' testo_acro: a 4-6 letter word with its grammar, meaning, example, synonyms and opposites, one
+    ''' box for each of its letters; a synonym's details come from the dictionary; Voca opens voca
+    ''' with the word to search.
+    ''' </summary>
+    <Fact> Public Sub Testo_acro_parola_dettagli_caselle_e_voca()
+        Dim a As testo_acro = Forms.testo_acro
+        Dim d As frasiDataSet.PAROLEDataTable = Dizionario()
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(a, AddressOf Forms.avvio.cmdAcro.PerformClick)
+        Dim w As frasiDataSet.PAROLERow = Gui.Run(Function()
+                                                      Dim r As frasiDataSet.PAROLERow = d.First(Function(x) x.PAROLA = a.KryptonHeader1.Text)
+                                                      Assert.InRange(r.NL, 4, 6)
+                                                      Assert.Equal({r.GRA, r.SIGNI, r.ESE}, {a.KryptonHeader1.Values.Description, a.etiSigni.Text, a.etiEse.Text})
+                                                      Assert.Equal(r.GetsinonimiRows().Select(Function(x) x.sino).OrderBy(Function(x) x), a.rplSino.Items.Cast(Of String))
+                                                      Assert.Equal(r.GetcontrariRows().Select(Function(x) x.contra).OrderBy(Function(x) x), a.rplContra.Items.Cast(Of String))
+                                                      Dim caselle As TextBox() = {a.TextBox1, a.TextBox2, a.TextBox3, a.TextBox4, a.TextBox5, a.TextBox6}
+                                                      Assert.Equal(r.PAROLA.Select(Function(c) c & "|" & c & "|True").Concat(Enumerable.Repeat("||False", 6 - r.NL)), caselle.Select(Function(c) c.Text & "|" & CStr(c.Tag) & "|" & c.Visible))
+                                                      Return r
+                                                  End Function)
+        Dim sino As String = w.GetsinonimiRows().Select(Function(x) x.sino).Concat(w.GetcontrariRows().Select(Function(x) x.contra)).FirstOrDefault()
+        If sino IsNot Nothing Then
+            Gui.Post(Sub() If a.rplSino.Items.Count > 0 Then a.rplSino.SelectedIndex = 0 Else a.rplContra.SelectedIndex = 0)
+            Assert.StartsWith(sino & vbLf & vbLf & "Analisi grammaticale" & vbLf & d.First(Function(x) x.PAROLA = sino).GRA, Messaggio("INFORMAZIONI SU " & sino).Replace(vbCr, ""))
+        End If
+        Apri(Forms.voca, AddressOf a.cmdVoca.PerformClick)
+        Gui.Run(Sub()
+                    Assert.Equal(w.PAROLA, Forms.voca.txtPa.Text)
+                    Alza(Forms.voca.txtPa, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                    Assert.Equal(w.SIGNI, Forms.voca.SIGNITextBox.Text)
+                    Forms.voca.cmdFine.PerformClick()
+                End Sub)
+        Gui.Wait(Function() Not Forms.voca.Modal)
+        Gui.Run(AddressOf a.cmdOk.PerformClick)
+        Gui.Post(AddressOf a.cmdFine.PerformClick)
+        Messaggio("SALVA IL TUO TESTO", "No")
+    End Sub
+
+    ''' <summary>
+    ''' The acrostic's rule, checked when a box is left: its text must start with the box's letter, in
+    ''' either case; otherwise the message names the letter.
+    ''' </summary>
+    <Fact> Public Sub Testo_acro_la_prima_lettera_di_ogni_casella()
+        Dim a As testo_acro = Forms.testo_acro
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(a, AddressOf Forms.avvio.cmdAcro.PerformClick)
+        Dim l As String = Gui.Run(Function()
+                                      a.TextBox2.Text = LCase(a.TextBox2.Tag) & "ome"
+                                      Alza(a.TextBox2, "OnLostFocus", EventArgs.Empty)
+                                      a.TextBox2.Text = "9ome"
+                                      Return CStr(a.TextBox2.Tag)
+                                  End Function)
+        Gui.Post(Sub() Alza(a.TextBox2, "OnLostFocus", EventArgs.Empty))
+        Assert.Equal("La prima lettera di questa parte del testo deve essere " & l & " oppure " & LCase(l), Messaggio("REGOLA ACROSTICO"))
+        Gui.Run(Sub()
+                    a.TextBox2.Text = l ' else the focus leaving the box asks again
+                    a.cmdOk.PerformClick()
+                End Sub)
+        Gui.Post(AddressOf a.cmdFine.PerformClick)
+        Messaggio("SALVA IL TUO TESTO", "No")
+    End Sub
+
+    ''' <summary>
+    ''' testo_componi: the words of four example sentences of the dictionary, cut at spaces and at
+    ''' . : , ?; a word clicked goes into the text and the bar shows the share used.
+    ''' </summary>
+    <Fact> Public Sub Testo_componi_parole_di_quattro_frasi_e_avanzamento()
+        Dim c As testo_componi = Forms.testo_componi
+        Dim frasi As String()() = Dizionario().Select(Function(r) Parti(r.ESE)).ToArray()
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(c, AddressOf Forms.avvio.cmdComponi.PerformClick)
+        Gui.Run(Sub()
+                    Dim voci As String() = c.rplPerso.Items.Cast(Of String).ToArray()
+                    Dim n As Integer = voci.Length
+                    Assert.Equal(n & " parole", c.KryptonHeader1.Text)
+                    Dim chiave As Func(Of IEnumerable(Of String), String) = Function(x) String.Join("|", x.OrderBy(Function(y) y, StringComparer.Ordinal))
+                    Dim k As String()() = frasi.Where(Function(x) x.All(Function(y) voci.Contains(y))).ToArray()
+                    Dim quattro = From i In Enumerable.Range(0, k.Length) From j In Enumerable.Range(0, i) From l In Enumerable.Range(0, j) From m In Enumerable.Range(0, l)
+                                  Where chiave(k(i).Concat(k(j)).Concat(k(l)).Concat(k(m))) = chiave(voci)
+                    Assert.NotEmpty(quattro)
+                    Dim w As String = CStr(c.rplPerso.Items(0))
+                    c.rplPerso.SelectedIndex = 0
+                    Assert.Equal(w & " ", c.txtText.Text)
+                    Assert.Equal("parole usate " & Format(1 / n, "##0.00%") & " " & CInt(100 / n), c.etiPerce.Text & " " & c.proPerce.Value)
+                    Assert.Equal(n - 1 & " parole", c.KryptonHeader1.Text)
+                End Sub)
+        Gui.Post(AddressOf c.cmdFine.PerformClick)
+        Messaggio("SALVA IL TUO TESTO", "No")
+    End Sub
+
+    ''' <summary>
+    ''' The word and sentence searches through the table adapters: LIKE folds case, accented letters
+    ''' too; _ stands for one letter; with no wildcard only the word itself; a quote is a value.
+    ''' </summary>
+    <Theory>
+    <InlineData("Parola", "%ca%", "CALDO CANE CASA")>
+    <InlineData("Parola", "CAS_", "CASA")>
+    <InlineData("Parola", "casa", "CASA")>
+    <InlineData("ese", "%CITTÀ%", "CITTÀ ESSERE")>
+    <InlineData("ese", "%d'acqua%", "ACQUA")>
+    Public Sub TableAdapter_like_e_parametri(ByVal ricerca As String, ByVal modello As String, ByVal trovate As String)
+        Dim t As New frasiDataSet.PAROLEDataTable
+        Dim a As New frasiDataSetTableAdapters.PAROLETableAdapter
+        CallByName(a, ricerca, CallType.Method, t, modello)
+        Assert.Equal(trovate, String.Join(" ", t.Select(Function(r) r.PAROLA)))
+    End Sub
+
+    ''' <summary>ClearBeforeFill: a fill replaces the rows, or adds to them when it is off.</summary>
+    <Fact> Public Sub TableAdapter_clear_before_fill()
+        Dim t As New frasiDataSet.PAROLEDataTable
+        Dim a As New frasiDataSetTableAdapters.PAROLETableAdapter
+        a.Parola(t, "CASA")
+        Assert.Equal(1, a.Parola(t, "CANE"))
+        Assert.Equal("CANE", String.Join(" ", t.Select(Function(r) r.PAROLA)))
+        a.ClearBeforeFill = False
+        a.Parola(t, "CASA")
+        Assert.Equal("CANE CASA", String.Join(" ", t.Select(Function(r) r.PAROLA)))
+    End Sub
+
+    ''' <summary>
+    ''' The titles part of titoli and schema_titoli: a search keeps the sentences that hold the
+    ''' words, in any case; Scegli a caso the words of one initial; a click on a row adds its
+    ''' sentence to the list. Returns the title chosen.
+    ''' </summary>
+    Private Shared Function Titoli(ByVal g As DataGridView, ByVal ricerca As ToolStripTextBox, ByVal aCaso As ToolStripButton, ByVal scelti As ListBox) As String
+        Dim d As frasiDataSet.PAROLEDataTable = Dizionario()
+        Cerca(ricerca, "notte")
+        Assert.Equal(d.Where(Function(r) r.ESE.ToUpper().Contains("NOTTE")).Select(Function(r) r.ESE), Colonna(g))
+        aCaso.PerformClick()
+        Dim iniziale As Char = d.First(Function(r) r.ESE = CStr(g.Rows(0).Cells(0).Value)).PAROLA(0)
+        Assert.Equal(d.Where(Function(r) r.PAROLA(0) = iniziale).Select(Function(r) r.ESE), Colonna(g))
+        g.CurrentCell = g.Rows(g.RowCount - 1).Cells(0)
+        Alza(g, "OnCellContentClick", New DataGridViewCellEventArgs(0, g.RowCount - 1))
+        Assert.Equal({CStr(g.CurrentCell.Value)}, scelti.Items.Cast(Of String))
+        Return CStr(g.CurrentCell.Value)
+    End Function
+
+    ''' <summary>A sentence cut into testo_componi's words: at spaces and . : , ? (the last piece if not blank).</summary>
+    Private Shared Function Parti(ByVal frase As String) As String()
+        Dim p As String() = frase.Split(" .:,?".ToCharArray())
+        Return If(p.Last().Trim() = "", p.Take(p.Length - 1).ToArray(), p)
+    End Function
+
+    ''' <summary>The non-empty lines of a text.</summary>
+    Private Shared Function Righe(ByVal testo As String) As String()
+        Return testo.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>The points in gioca's "Il tuo tesoro vale ... punti".</summary>
+    Private Shared Function Tesoro(ByVal f As gioca) As Integer
+        Return CInt(Split(f.crnParo.ValuesSecondary.Heading, " ")(4).Replace(".", ""))
+    End Function
+
+    ''' <summary>Picks a letter in gioca's list, as the user's click does.</summary>
+    Private Shared Sub Lettera(ByVal f As gioca, ByVal l As String)
+        f.rplLette.SelectedIndex = f.rplLette.Items.IndexOf(l)
+    End Sub
+
+    ''' <summary>The whole dictionary, with its synonyms and opposites, as the program's adapters read it.</summary>
+    Private Shared Function Dizionario() As frasiDataSet.PAROLEDataTable
+        Dim d As New frasiDataSet
+        Call New frasiDataSetTableAdapters.sinonimiTableAdapter().Fill(d.sinonimi)
+        Call New frasiDataSetTableAdapters.contrariTableAdapter().Fill(d.contrari)
+        Call New frasiDataSetTableAdapters.PAROLETableAdapter().Fill(d.PAROLE)
+        Return d.PAROLE
+    End Function
+
     ''' <summary>Types the word in the search box and confirms with Enter.</summary>
     Private Shared Sub Cerca(ByVal casella As ToolStripTextBox, ByVal parola As String)
         casella.Text = parola
@@ -87,23 +452,24 @@ Public Class ProveParole
         Return griglia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
-    ''' <summary>Waits for the message box with this title, clicks its OK and returns its text.</summary>
-    Private Shared Function Messaggio(ByVal titolo As String) As String
+    ''' <summary>Waits for the message box (or dialog) with this title, clicks its OK or the button named, and returns its text.</summary>
+    Private Shared Function Messaggio(ByVal titolo As String, Optional ByVal bottone As String = Nothing) As String
         Dim m As Form = Nothing
         Gui.Wait(Function()
                      m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = titolo AndAlso x.Visible)
                      Return m IsNot Nothing AndAlso Form.ActiveForm Is m
                  End Function)
         Return Gui.Run(Function()
-                           Dim testo As String = CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
-                           CType(m.AcceptButton, Button).PerformClick()
+                           Dim campo As FieldInfo = m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                           Dim testo As String = If(campo Is Nothing, m.Text, CStr(campo.GetValue(m)))
+                           CType(If(bottone Is Nothing, m.AcceptButton, m.Controls.OfType(Of Button).First(Function(b) b.Text = bottone)), Button).PerformClick()
                            Return testo
                        End Function)
     End Function
 
     ''' <summary>
     ''' Opens a form with the click that opens it (once its last showing has ended) and waits until
-    ''' its Activated has run (Mono's Form.ActiveForm stays Nothing for a dialog shown again).
+    ''' its Activated has run or it has the focus (Mono's Form.ActiveForm stays Nothing, and Activated may not come, for a dialog shown again).
     ''' </summary>
     Private Shared Sub Apri(ByVal f As Form, ByVal apri As Action)
         Dim attiva As Boolean = False
@@ -111,8 +477,11 @@ Public Class ProveParole
         Gui.Wait(Function() Not f.Modal)
         Gui.Run(Sub() AddHandler f.Activated, h)
         Gui.Post(Sub() apri())
-        Gui.Wait(Function() attiva AndAlso f.Visible)
-        Gui.Run(Sub() RemoveHandler f.Activated, h)
+        Gui.Wait(Function() f.Visible AndAlso (attiva OrElse f.ContainsFocus))
+        Gui.Run(Sub()
+                    Application.DoEvents()
+                    RemoveHandler f.Activated, h
+                End Sub)
     End Sub
 
 End Class

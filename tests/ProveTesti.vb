@@ -402,7 +402,7 @@ Public Class ProveTesti
     End Sub
 
     ''' <summary>Runs what prints and returns the new PDF that the printer writes in /tmp/stampe.</summary>
-    Private Shared Function Stampa(ByVal azione As Action) As String
+    Friend Shared Function Stampa(ByVal azione As Action) As String
         Gui.CodaVuota()
         Dim prima As String() = IO.Directory.GetFiles("/tmp/stampe")
         azione()

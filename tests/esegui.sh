@@ -14,12 +14,13 @@ fi
 if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 &
-  sleep 2
+  for i in $(seq 150); do xdotool getdisplaygeometry >/dev/null 2>&1 && break; sleep 0.2; done
   openbox >/dev/null 2>&1 &
-  sleep 1
+  sleep 2
 fi
 sh stubs/stampante.sh >/dev/null 2>&1
 dotnet build programmi.slnx
 export FONTCONFIG_FILE="$PWD/stubs/fonts.conf" LANG=it_IT.UTF-8 MONO_IOMAP=all DOTNET_CLI_UI_LANGUAGE=en
-# The GUI tests wait on the screen and the printer: a run that fails is tried once more.
-dotnet test tests/tests.vbproj --no-build || dotnet test tests/tests.vbproj --no-build
+# The GUI tests wait on the screen and the printer: a run that fails (or hangs) is tried once more.
+prove="timeout -k 10 1200 dotnet test tests/tests.vbproj --no-build --logger console;verbosity=normal"
+$prove || { pkill -f testhost || true; $prove; }

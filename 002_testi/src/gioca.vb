@@ -21,6 +21,7 @@ Public Class gioca
     Dim contra As String    'contrari
     Private Sub gioca_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'carica tutte le parole
+        rplParo.Items.Clear()
         Dim comando As OleDbCommand
         Dim connessione As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
         connessione.Open()

@@ -144,7 +144,7 @@ Public Class vocapiù
 
             ' Closing from Load means the form is never shown for a word no headword lists.
             MsgBox("Non ho trovato altre informazioni nel dizionario.", MsgBoxStyle.Information, etiParo.Text)
-            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
+            Me.DialogResult = DialogResult.Cancel ' Mono ignores Close here while voca, also modal, is still its active form
         End If
 
     End Sub
