@@ -40,6 +40,7 @@ Public Class ProveCalendario
 
     ''' <summary>The clock ticks and shows the time and the long date.</summary>
     <Fact> Public Sub Avvio_il_clock_segue_l_ora()
+        Gui.Run(Sub() Forms.avvio.Dispose()) ' a new one, as at the program's start
         Dim a As Global.calendario.avvio = Avvio()
         Dim primo As String = Gui.Run(Function() a.etiLink.Values.Text)
         Gui.Wait(Function() a.etiLink.Values.Text <> primo)
