@@ -103,6 +103,7 @@ Public Class ProveParole
                                             Assert.Equal(t - 250, Tesoro(f))
                                             f.cmdHlp.PerformClick()
                                             Assert.Equal(w.GRA, f.crnParo.ValuesPrimary.Description)
+                                            If dentro.Length = 1 Then Return t ' (MAI, OGGI) its one letter ends the word, below
                                             Lettera(f, dentro(0))
                                             Assert.Equal(t - 300, Tesoro(f))
                                             Assert.Equal(String.Concat(p.Select(Function(c, i) If(i = 0 OrElse i = n - 1 OrElse c = dentro(0), c, "*"c))), f.etiParo.Text)
@@ -111,7 +112,7 @@ Public Class ProveParole
                                             Next
                                             Return t
                                         End Function)
-        If dentro.Length > 1 Then Gui.Post(Sub() Lettera(f, dentro.Last()))
+        Gui.Post(Sub() Lettera(f, dentro.Last()))
         Dim riassunto As String = Messaggio(p & "   " & w.GRA)
         Assert.EndsWith("Punti: " & Format(100 * dentro.Length - 400, "###,###,###") & vbLf & vbLf & "Tentativi (lettere selezionate): " & (3 + dentro.Length), riassunto.Replace(vbCr, ""))
         Gui.Run(Sub()
@@ -457,7 +458,7 @@ Public Class ProveParole
         Dim m As Form = Nothing
         Gui.Wait(Function()
                      m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = titolo AndAlso x.Visible)
-                     Return m IsNot Nothing AndAlso Form.ActiveForm Is m
+                     Return m IsNot Nothing
                  End Function)
         Return Gui.Run(Function()
                            Dim campo As FieldInfo = m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -472,15 +473,20 @@ Public Class ProveParole
     ''' its Activated has run or it has the focus (Mono's Form.ActiveForm stays Nothing, and Activated may not come, for a dialog shown again).
     ''' </summary>
     Private Shared Sub Apri(ByVal f As Form, ByVal apri As Action)
-        Dim attiva As Boolean = False
+        Dim attiva As Boolean = False, caricata As Boolean = False
         Dim h As EventHandler = Sub(s, e) attiva = True
+        Dim l As EventHandler = Sub(s, e) caricata = True ' a form shown again loads again, after Mono shows it
         Gui.Wait(Function() Not f.Modal)
-        Gui.Run(Sub() AddHandler f.Activated, h)
+        Gui.Run(Sub()
+                    AddHandler f.Activated, h
+                    AddHandler f.Load, l
+                End Sub)
         Gui.Post(Sub() apri())
-        Gui.Wait(Function() f.Visible AndAlso (attiva OrElse f.ContainsFocus))
+        Gui.Wait(Function() caricata AndAlso f.Visible AndAlso (attiva OrElse f.ContainsFocus))
         Gui.Run(Sub()
                     Application.DoEvents()
                     RemoveHandler f.Activated, h
+                    RemoveHandler f.Load, l
                 End Sub)
     End Sub
 

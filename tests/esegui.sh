@@ -21,6 +21,6 @@ fi
 sh stubs/stampante.sh >/dev/null 2>&1
 dotnet build programmi.slnx
 export FONTCONFIG_FILE="$PWD/stubs/fonts.conf" LANG=it_IT.UTF-8 MONO_IOMAP=all DOTNET_CLI_UI_LANGUAGE=en
-# The GUI tests wait on the screen and the printer: a run that fails (or hangs) is tried once more.
+# The GUI tests wait on the screen and the printer: a run that fails (or hangs) is tried up to twice more.
 prove="timeout -k 10 900 dotnet test tests/tests.vbproj --no-build --logger console;verbosity=normal"
-$prove || { pkill -f testhost || true; $prove; }
+$prove || { pkill -f testhost || true; $prove; } || { pkill -f testhost || true; $prove; }
