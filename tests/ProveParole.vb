@@ -319,11 +319,9 @@ Public Class ProveParole
                                       Return CStr(a.TextBox2.Tag)
                                   End Function)
         Gui.Post(Sub() Alza(a.TextBox2, "OnLostFocus", EventArgs.Empty))
-        Assert.Equal("La prima lettera di questa parte del testo deve essere " & l & " oppure " & LCase(l), Messaggio("REGOLA ACROSTICO"))
-        Gui.Run(Sub()
-                    a.TextBox2.Text = l ' else the focus leaving the box asks again
-                    a.cmdOk.PerformClick()
-                End Sub)
+        ' The box is put right before OK: the focus goes back to it, and leaving it asks again.
+        Assert.Equal("La prima lettera di questa parte del testo deve essere " & l & " oppure " & LCase(l), Messaggio("REGOLA ACROSTICO", prima:=Sub() a.TextBox2.Text = l))
+        Gui.Run(AddressOf a.cmdOk.PerformClick)
         Gui.Post(AddressOf a.cmdFine.PerformClick)
         Messaggio("SALVA IL TUO TESTO", "No")
     End Sub
@@ -453,14 +451,22 @@ Public Class ProveParole
         Return griglia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
-    ''' <summary>Waits for the message box (or dialog) with this title, clicks its OK or the button named, and returns its text.</summary>
-    Private Shared Function Messaggio(ByVal titolo As String, Optional ByVal bottone As String = Nothing) As String
+    ''' <summary>
+    ''' Waits for the message box (or dialog) with this title, does what comes before, clicks its
+    ''' OK or the button named, and returns its text.
+    ''' </summary>
+    Private Shared Function Messaggio(ByVal titolo As String, Optional ByVal bottone As String = Nothing, Optional ByVal prima As Action = Nothing) As String
         Dim m As Form = Nothing
-        Gui.Wait(Function()
-                     m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = titolo AndAlso x.Visible)
-                     Return m IsNot Nothing
-                 End Function)
+        Try
+            Gui.Wait(Function()
+                         m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = titolo AndAlso x.Visible)
+                         Return m IsNot Nothing
+                     End Function)
+        Catch e As Exception
+            Throw New Exception("no " & titolo & "; shown: " & Gui.Run(Function() String.Join(" | ", Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).Select(Function(x) x.Text))), e)
+        End Try
         Return Gui.Run(Function()
+                           If prima IsNot Nothing Then prima()
                            Dim campo As FieldInfo = m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                            Dim testo As String = If(campo Is Nothing, m.Text, CStr(campo.GetValue(m)))
                            CType(If(bottone Is Nothing, m.AcceptButton, m.Controls.OfType(Of Button).First(Function(b) b.Text = bottone)), Button).PerformClick()
