@@ -286,7 +286,7 @@ Public Class ProveParole
                                                       Assert.Equal(r.PAROLA.Select(Function(c) c & "|" & c & "|True").Concat(Enumerable.Repeat("||False", 6 - r.NL)), caselle.Select(Function(c) c.Text & "|" & CStr(c.Tag) & "|" & c.Visible))
                                                       Return r
                                                   End Function)
-        Dim sino As String = w.GetsinonimiRows().Select(Function(x) x.sino).Concat(w.GetcontrariRows().Select(Function(x) x.contra)).FirstOrDefault()
+        Dim sino As String = If(w.GetsinonimiRows().Select(Function(x) x.sino).Min(), w.GetcontrariRows().Select(Function(x) x.contra).Min()) ' the lists' first
         If sino IsNot Nothing Then
             Gui.Post(Sub() If a.rplSino.Items.Count > 0 Then a.rplSino.SelectedIndex = 0 Else a.rplContra.SelectedIndex = 0)
             Assert.StartsWith(sino & vbLf & vbLf & "Analisi grammaticale" & vbLf & d.First(Function(x) x.PAROLA = sino).GRA, Messaggio("INFORMAZIONI SU " & sino).Replace(vbCr, ""))
@@ -481,7 +481,7 @@ Public Class ProveParole
     Private Shared Sub Apri(ByVal f As Form, ByVal apri As Action)
         Dim attiva As Boolean = False, caricata As Boolean = False
         Dim h As EventHandler = Sub(s, e) attiva = True
-        Dim l As EventHandler = Sub(s, e) caricata = True ' a form shown again loads again, after Mono shows it
+        Dim l As EventHandler = Sub(s, e) caricata = True ' this showing's Load has run
         Gui.Wait(Function() Not f.Modal)
         Gui.Run(Sub()
                     AddHandler f.Activated, h
