@@ -215,9 +215,11 @@ Public Class ProveParole
         Apri(Forms.Stamparepo, AddressOf f.StampaToolStripButton.PerformClick)
         Gui.Run(Sub()
                     Assert.Equal({"Cognome e nome: _______________________________________", "Scrivi un testo osservando lo schema seguente:", titolo}, Righe(Forms.Stamparepo.RichTextBoxPrintCtrl1.Text))
-                    Forms.Stamparepo.cmdFine.PerformClick()
                 End Sub)
-        Gui.Wait(Function() Not Forms.Stamparepo.Modal)
+        Gui.Wait(Function()
+                     If Forms.Stamparepo.Modal Then Forms.Stamparepo.cmdFine.PerformClick() ' again if Mono dropped a Close made while it was still showing the dialog
+                     Return Not Forms.Stamparepo.Modal
+                 End Function)
         Gui.Run(AddressOf f.cmdFine.PerformClick)
     End Sub
 
