@@ -10,8 +10,10 @@ Public Class ProveParole
     ''' <summary>Each test ends with no form open but avvio, even when it fails.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each a As Form In Gui.Run(Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot Forms.avvio).Reverse().ToArray())
-            Gui.Run(AddressOf a.Close)
-            Gui.Wait(Function() Not a.Visible)
+            Gui.Wait(Function()
+                         If a.Visible Then a.Close() ' again if Mono dropped a Close made while it was showing the form
+                         Return Not a.Visible
+                     End Function)
         Next
     End Sub
 

@@ -322,8 +322,10 @@ Public Class ProveTesti
     Private Shared Sub Chiudi()
         Dim aperte As Form() = Gui.Run(Function() Windows.Forms.Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot Forms.avvio).Reverse().ToArray())
         For Each a As Form In aperte
-            Gui.Run(AddressOf a.Close)
-            Gui.Wait(Function() Not a.Visible)
+            Gui.Wait(Function()
+                         If a.Visible Then a.Close() ' again if Mono dropped a Close made while it was showing the form
+                         Return Not a.Visible
+                     End Function)
         Next
         Gui.Run(Sub()
                     For Each a As Form In aperte.Where(Function(x) x.GetType().Namespace = "testi")
