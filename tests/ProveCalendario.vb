@@ -307,7 +307,7 @@ Public Class ProveCalendario
     ''' Closes a dialog with its Fine button (or the action given) and waits until it is gone:
     ''' under Mono a close that comes as the dialog's loop starts goes by, so it is repeated.
     ''' </summary>
-    Private Shared Sub Chiudi(ByVal f As Form, Optional ByVal chiudi As Action = Nothing)
+    Friend Shared Sub Chiudi(ByVal f As Form, Optional ByVal chiudi As Action = Nothing)
         If chiudi Is Nothing Then chiudi = AddressOf CType(f.Controls.Find("cmdFine", True)(0), Button).PerformClick
         Gui.Wait(Function()
                      If f.Visible Then chiudi()

@@ -10,10 +10,7 @@ Public Class ProveParole
     ''' <summary>Each test ends with no form open but avvio, even when it fails.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each a As Form In Gui.Run(Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot Forms.avvio).Reverse().ToArray())
-            Gui.Wait(Function()
-                         If a.Visible Then a.Close() ' again if Mono dropped a Close made while it was showing the form
-                         Return Not a.Visible
-                     End Function)
+            ProveCalendario.Chiudi(a, AddressOf a.Close)
         Next
     End Sub
 
@@ -24,8 +21,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Voca_cerca_mostra_parola_sinonimi_contrari_e_coniugazione()
         Dim f As voca = Forms.voca
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdVoca)
         Gui.Run(Sub()
                     Cerca(f.txtPa, "CASA")
                     Assert.Equal({"CALDO", "CANE", "CASA"}, Colonna(f.PAROLEDataGridView))
@@ -58,8 +54,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Vocapiu_trova_chi_ha_la_parola_fra_sinonimi_e_contrari()
         Dim f As voca = Forms.voca
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdVoca.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdVoca)
         Gui.Run(Sub() Cerca(f.txtPa, "CASA"))
         Apri(Forms.vocapiù, AddressOf f.cmdPiu.PerformClick)
         Gui.Run(Sub()
@@ -86,8 +81,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Gioca_scopri_la_parola_con_lettere_e_aiuti()
         Dim f As gioca = Forms.gioca
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdGioca.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdGioca)
         Assert.Equal(Dizionario().Count - 1, Gui.Run(Function() f.rplParo.Items.Count)) ' also when opened again
         Dim w As frasiDataSet.PAROLERow = Gui.Run(Function() Dizionario().First(Function(r) r.SIGNI = f.etiSigni.Text))
         Dim p As String = w.PAROLA, n As Integer = p.Length
@@ -133,8 +127,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Gioca_quattro_aiuti_in_ordine()
         Dim f As gioca = Forms.gioca
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdGioca.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdGioca)
         Assert.Equal(Dizionario().Count - 1, Gui.Run(Function() f.rplParo.Items.Count)) ' also when opened again
         Gui.Run(Sub()
                     Dim w As frasiDataSet.PAROLERow = Dizionario().First(Function(r) r.SIGNI = f.etiSigni.Text)
@@ -162,8 +155,7 @@ Public Class ProveParole
     <Fact> Public Sub Acrosta_scheda_di_una_parola_e_stampa()
         Dim f As acrosta = Forms.acrosta
         Dim parole As String() = Dizionario().Where(Function(r) r.NL >= 4 AndAlso r.NL <= 6).Select(Function(r) r.PAROLA).ToArray()
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdAcrosta.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdAcrosta)
         Gui.Run(Sub()
                     Dim r As String() = Righe(f.RichTextBoxPrintCtrl1.Text)
                     Dim w As String = Split(r(1), " - ")(0)
@@ -189,8 +181,7 @@ Public Class ProveParole
     <Fact> Public Sub Grafo_esplora_conta_iniziali_e_grammatica_del_dizionario()
         Dim f As grafo_esplora = Forms.grafo_esplora
         Dim d As frasiDataSet.PAROLEDataTable = Dizionario()
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdGrafo.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdGrafo)
         Gui.Run(Sub()
                     Assert.Equal("ABCDEFGHIJKLMNOPQRSTUVWXYZ".Select(Function(c) CDbl(d.Where(Function(r) r.PAROLA(0) = c).Count())), f.Chart1.Series("Series1").Points.Select(Function(p) p.YValues(0)))
                     Assert.Equal({"AGGETTIVO", "AVVERBIO", "NOME", "VERBO"}.Select(Function(g) CDbl(d.Where(Function(r) r.GRA = g).Count())), f.Chart2.Series("Series1").Points.Select(Function(p) p.YValues(0)))
@@ -207,8 +198,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Schema_titoli_cerca_sceglie_e_stampa_i_titoli()
         Dim f As schema_titoli = Forms.schema_titoli
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(f, AddressOf Forms.avvio.cmdTitoli.PerformClick)
+        DaAvvio(f, Forms.avvio.cmdTitoli)
         Dim titolo As String = Gui.Run(Function()
                                            Dim t As String = Titoli(f.PAROLEDataGridView, f.txtCerca, f.cmdAcaso, f.rplTitoli)
                                            Assert.True(f.StampaToolStripButton.Visible)
@@ -228,8 +218,7 @@ Public Class ProveParole
     ''' <summary>titoli, opened by testo_sor, searches and picks the same way and hands the title to testo_sor.</summary>
     <Fact> Public Sub Titoli_scelti_tornano_in_testo_sor()
         Dim s As testo_sor = Forms.testo_sor
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(s, AddressOf Forms.avvio.cmdSor.PerformClick)
+        DaAvvio(s, Forms.avvio.cmdSor)
         Apri(Forms.titoli, AddressOf s.cmdTito.PerformClick)
         Dim titolo As String = Gui.Run(Function() Titoli(Forms.titoli.PAROLEDataGridView, Forms.titoli.txtCerca, Forms.titoli.cmdAcaso, Forms.titoli.rplTitoli))
         Gui.Run(AddressOf Forms.titoli.cmdFine.PerformClick)
@@ -247,8 +236,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Testo_sor_personaggi_e_frase_a_sorpresa()
         Dim s As testo_sor = Forms.testo_sor
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(s, AddressOf Forms.avvio.cmdSor.PerformClick)
+        DaAvvio(s, Forms.avvio.cmdSor)
         Gui.Run(Sub()
                     s.cmdPerso.PerformClick()
                     Assert.Equal(5, s.rplPerso.Items.Count)
@@ -278,8 +266,7 @@ Public Class ProveParole
     <Fact> Public Sub Testo_acro_parola_dettagli_caselle_e_voca()
         Dim a As testo_acro = Forms.testo_acro
         Dim d As frasiDataSet.PAROLEDataTable = Dizionario()
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(a, AddressOf Forms.avvio.cmdAcro.PerformClick)
+        DaAvvio(a, Forms.avvio.cmdAcro)
         Dim w As frasiDataSet.PAROLERow = Gui.Run(Function()
                                                       Dim r As frasiDataSet.PAROLERow = d.First(Function(x) x.PAROLA = a.KryptonHeader1.Text)
                                                       Assert.InRange(r.NL, 4, 6)
@@ -314,8 +301,7 @@ Public Class ProveParole
     ''' </summary>
     <Fact> Public Sub Testo_acro_la_prima_lettera_di_ogni_casella()
         Dim a As testo_acro = Forms.testo_acro
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(a, AddressOf Forms.avvio.cmdAcro.PerformClick)
+        DaAvvio(a, Forms.avvio.cmdAcro)
         Dim l As String = Gui.Run(Function()
                                       a.TextBox2.Text = LCase(a.TextBox2.Tag) & "ome"
                                       Alza(a.TextBox2, "OnLostFocus", EventArgs.Empty)
@@ -337,8 +323,7 @@ Public Class ProveParole
     <Fact> Public Sub Testo_componi_parole_di_quattro_frasi_e_avanzamento()
         Dim c As testo_componi = Forms.testo_componi
         Dim frasi As String()() = Dizionario().Select(Function(r) Parti(r.ESE)).ToArray()
-        Gui.Run(Sub() Forms.avvio.Show())
-        Apri(c, AddressOf Forms.avvio.cmdComponi.PerformClick)
+        DaAvvio(c, Forms.avvio.cmdComponi)
         Gui.Run(Sub()
                     Dim voci As String() = c.rplPerso.Items.Cast(Of String).ToArray()
                     Dim n As Integer = voci.Length
@@ -477,6 +462,12 @@ Public Class ProveParole
                            Return testo
                        End Function)
     End Function
+
+    ''' <summary>Opens a form from the launcher with its button, as the user does.</summary>
+    Private Shared Sub DaAvvio(ByVal f As Form, ByVal bottone As Button)
+        Gui.Run(Sub() Forms.avvio.Show())
+        Apri(f, AddressOf bottone.PerformClick)
+    End Sub
 
     ''' <summary>
     ''' Opens a form with the click that opens it (once its last showing has ended) and waits until

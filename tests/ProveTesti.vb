@@ -322,10 +322,7 @@ Public Class ProveTesti
     Private Shared Sub Chiudi()
         Dim aperte As Form() = Gui.Run(Function() Windows.Forms.Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot Forms.avvio).Reverse().ToArray())
         For Each a As Form In aperte
-            Gui.Wait(Function()
-                         If a.Visible Then a.Close() ' again if Mono dropped a Close made while it was showing the form
-                         Return Not a.Visible
-                     End Function)
+            ProveCalendario.Chiudi(a, AddressOf a.Close)
         Next
         Gui.Run(Sub()
                     For Each a As Form In aperte.Where(Function(x) x.GetType().Namespace = "testi")
