@@ -2,7 +2,7 @@
 ' Written from the project's designers and code: the controls are plain Windows Forms controls
 ' that show their Values text, extra text and image and raise the usual events. Palettes, styles
 ' and state trees only styled the real renderer: here they take the designers' values and change
-' nothing.
+' nothing, but for the StateNormal colours of a KryptonPanel, which it paints.
 Imports System.ComponentModel
 Imports System.Dynamic
 
@@ -256,6 +256,18 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+
+        ''' <summary>Paints the StateNormal colours that the designer sets: Color1 at the top to Color2 at the bottom.</summary>
+        Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
+            Dim c1 As Object = StateNormal.Color1, c2 As Object = StateNormal.Color2
+            If TypeOf c1 IsNot Color OrElse TypeOf c2 IsNot Color OrElse Width = 0 OrElse Height = 0 Then
+                MyBase.OnPaintBackground(e)
+                Return
+            End If
+            Using b As New Drawing2D.LinearGradientBrush(ClientRectangle, CType(c1, Color), CType(c2, Color), Drawing2D.LinearGradientMode.Vertical)
+                e.Graphics.FillRectangle(b, ClientRectangle)
+            End Using
+        End Sub
     End Class
 
     ''' <summary>A group: a bordered box whose Panel holds the controls.</summary>
@@ -266,6 +278,15 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Sub New()
             BorderStyle = BorderStyle.FixedSingle
             Controls.Add(Panel)
+        End Sub
+
+        ''' <summary>
+        ''' Mono anchors the Panel's children to the Panel's size when its layout resumes, before the
+        ''' group's own layout docks it: so the Panel takes the group's size (less the headers) at once.
+        ''' </summary>
+        Protected Overrides Sub OnClientSizeChanged(ByVal e As EventArgs)
+            MyBase.OnClientSizeChanged(e)
+            If Panel IsNot Nothing Then Panel.Size = ClientSize - New Size(0, Controls.OfType(Of KryptonHeader).Sum(Function(h) h.Height))
         End Sub
     End Class
 

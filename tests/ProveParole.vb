@@ -48,6 +48,37 @@ Public Class ProveParole
     End Sub
 
     ''' <summary>
+    ''' voca as the user types: the example shows inside the card; after Stampavoca and after vocapiù
+    ''' close, the keys go to the search box again; a click in the box clears what was left there.
+    ''' </summary>
+    <Fact> Public Sub Voca_si_cerca_ancora_dopo_stampa_e_approfondisci()
+        Dim f As voca = Forms.voca
+        DaAvvio(f, Forms.avvio.cmdVoca)
+        Gui.Run(Sub()
+                    Cerca(f.txtPa, "FELICE")
+                    Assert.True(f.crnRisu.Panel.ClientRectangle.Contains(f.ESETextBox.Bounds), "the example is out of the card")
+                End Sub)
+        Dim scrivi As Action(Of String) = Sub(parola)
+                                              ProveCalendario.Xdotool("type --delay 50 " & parola.ToLower())
+                                              ProveCalendario.Xdotool("key Return")
+                                              Gui.Wait(Function() f.KryptonHeader1.Values.Heading = parola)
+                                          End Sub
+        Dim dopo As Action(Of Form, ToolStripItem, String) = Sub(d, bottone, parola)
+                                                                 Dim centro As Point = Gui.Run(Function() bottone.Bounds.Location + New Size(bottone.Width \ 2, bottone.Height \ 2))
+                                                                 Apri(d, Sub() ProveTesti.Clic(f.PAROLEBindingNavigator, centro)) ' with the mouse: the focus leaves txtPa
+                                                                 ProveCalendario.Chiudi(d, AddressOf d.Close)
+                                                                 scrivi(parola)
+                                                             End Sub
+        dopo(Forms.Stampavoca, f.cmdSta, "LENTO")
+        dopo(Forms.vocapiù, f.cmdPiu, "AMICO")
+        ProveCalendario.Xdotool("type xyz")
+        ProveTesti.Clic(f.txtPa.TextBox, New Point(5, 5))
+        scrivi("FELICE")
+        ProveCalendario.Xdotool("mousemove 0 0") ' off the buttons that the next forms show there
+        Gui.Run(AddressOf f.cmdFine.PerformClick)
+    End Sub
+
+    ''' <summary>
     ''' vocapiù lists the headwords that have the searched word among their synonyms (CASA is
     ''' DIMORA's synonym and nobody's opposite) or opposites; a word that no headword lists gives
     ''' the message and the window closes.
@@ -253,6 +284,15 @@ Public Class ProveParole
                     Dim frase As String = frasi.Single(Function(x) s.txtText.Text.EndsWith("abbaia." & x & vbLf))
                     Assert.DoesNotContain(frase, s.rplEspre.Items.Cast(Of String))
                     Assert.Equal(frasi.Length - 1, s.rplEspre.Items.Count)
+                    s.txtText.AppendText("Piove. Tutti a casa.") ' after a line break, the red still covers just the phrase
+                    For Each c As Char In ".." & vbCr
+                        Alza(s.txtText, "OnKeyPress", New KeyPressEventArgs(c))
+                    Next
+                    Dim seconda As String = frasi.Single(Function(x) s.txtText.Text.EndsWith("casa." & x & vbLf))
+                    Assert.Equal((frase & seconda).Replace(" ", ""), String.Concat(Enumerable.Range(0, s.txtText.TextLength).Where(Function(i)
+                                                                                                                                     s.txtText.Select(i, 1) ' the letters: Mono reads a blank where a line wraps as the next line's
+                                                                                                                                     Return s.txtText.SelectionColor = Color.Red AndAlso Not Char.IsWhiteSpace(s.txtText.Text(i))
+                                                                                                                                 End Function).Select(Function(i) s.txtText.Text(i))))
                     s.txtText.Clear()
                     s.cmdFine.PerformClick()
                 End Sub)
@@ -271,6 +311,10 @@ Public Class ProveParole
                                                       Dim r As frasiDataSet.PAROLERow = d.First(Function(x) x.PAROLA = a.KryptonHeader1.Text)
                                                       Assert.InRange(r.NL, 4, 6)
                                                       Assert.Equal({r.GRA, r.SIGNI, r.ESE}, {a.KryptonHeader1.Values.Description, a.etiSigni.Text, a.etiEse.Text})
+                                                      Using b As New Bitmap(a.crnPerso.Width, a.crnPerso.Height)
+                                                          a.crnPerso.DrawToBitmap(b, a.crnPerso.ClientRectangle)
+                                                          Assert.True(b.GetPixel(a.etiSigni.Left, a.etiSigni.Top).GetBrightness() < 0.4, "the white meaning stands on a pale panel")
+                                                      End Using
                                                       Assert.Equal(r.GetsinonimiRows().Select(Function(x) x.sino).OrderBy(Function(x) x), a.rplSino.Items.Cast(Of String))
                                                       Assert.Equal(r.GetcontrariRows().Select(Function(x) x.contra).OrderBy(Function(x) x), a.rplContra.Items.Cast(Of String))
                                                       Dim caselle As TextBox() = {a.TextBox1, a.TextBox2, a.TextBox3, a.TextBox4, a.TextBox5, a.TextBox6}

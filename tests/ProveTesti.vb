@@ -89,8 +89,11 @@ Public Class ProveTesti
         Dim f As testo = Editore("testo", "cmdTesto")
         Dim l As liposce = Apri(Function() Forms.liposce, AddressOf f.cmdProi.PerformClick)
         Clic(l.lstLettere, Gui.Run(Function() l.lstLettere.GetItemRectangle(0).Location + New Size(5, 5)))
-        Gui.Wait(Function() f.ContainsFocus)
-        Gui.Run(Sub() Assert.Equal({"A", "Aa", "True", "False"}, {lettera, f.etiProi.Text, f.etiProi.Visible.ToString(), f.cmdProi.Visible.ToString()}))
+        Gui.Wait(Function() Not l.Visible AndAlso f.ContainsFocus)
+        Gui.Run(Sub()
+                    Assert.Equal({"A", "Aa", "True", "False"}, {lettera, f.etiProi.Text, f.etiProi.Visible.ToString(), f.cmdProi.Visible.ToString()})
+                    Assert.True(f.etiProi.Font.Height <= f.etiProi.ClientSize.Height, "etiProi cuts its text")
+                End Sub)
         Digita("b")
         Gui.Wait(Function() f.txtText.Text = "b")
         Dialogo(Sub() Digita("a"), "LETTERA PROIBITA")
@@ -395,7 +398,7 @@ Public Class ProveTesti
     End Sub
 
     ''' <summary>Clicks with the mouse at a point of a control, as the user does.</summary>
-    Private Shared Sub Clic(ByVal c As Control, ByVal p As Point)
+    Friend Shared Sub Clic(ByVal c As Control, ByVal p As Point)
         Dim s As Point = Gui.Run(Function() c.PointToScreen(p))
         ProveCalendario.Xdotool("mousemove --sync " & s.X & " " & s.Y & " click 1")
     End Sub

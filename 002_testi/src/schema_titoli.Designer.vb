@@ -175,6 +175,8 @@ Partial Class schema_titoli
         'txtCerca
         '
         Me.txtCerca.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.txtCerca.TextBox.MinimumSize = New System.Drawing.Size(160, 0) ' Mono sizes the box to its text: 0 px when empty
+        AddHandler Me.txtCerca.TextBox.Click, AddressOf Me.txtCerca.PerformClick ' Mono does not hand the box's Click to the item
         Me.txtCerca.Name = "txtCerca"
         Me.txtCerca.Size = New System.Drawing.Size(160, 25)
         Me.txtCerca.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center

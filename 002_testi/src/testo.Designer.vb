@@ -104,7 +104,7 @@ Partial Class testo
         Me.etiProi.ForeColor = System.Drawing.Color.Red
         Me.etiProi.Location = New System.Drawing.Point(3, 9)
         Me.etiProi.Name = "etiProi"
-        Me.etiProi.Size = New System.Drawing.Size(59, 30)
+        Me.etiProi.Size = New System.Drawing.Size(59, 35)
         Me.etiProi.TabIndex = 26
         Me.etiProi.Text = "Aa"
         Me.etiProi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -164,16 +164,15 @@ Public Class testo_sor
                 ' phrase. Example: 40 existing characters and a 12-character phrase colour
                 ' characters 40 to 51.
                 levatopony = txtText.TextLength
-                txtText.AppendText(stringa)
+                txtText.AppendText(stringa & Environment.NewLine) ' the break before the colour: Mono shifts a line's colours by one when a break is appended to it
                 caporigo = stringa.Length
 
                 txtText.SelectionStart = levatopony
                 txtText.SelectionLength = caporigo
                 txtText.SelectionColor = Color.Red
-                txtText.AppendText(Environment.NewLine)
 
                 ' si porta al fondo
-                levatopony = txtText.TextLength
+                txtText.SelectionStart = txtText.TextLength
                 txtText.SelectionLength = 1
                 txtText.SelectionColor = FontDialog1.Color
                 txtText.SelectionFont = FontDialog1.Font

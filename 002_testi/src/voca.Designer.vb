@@ -385,6 +385,8 @@ Partial Class voca
         Me.txtPa.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.txtPa.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtPa.ForeColor = System.Drawing.Color.Red
+        Me.txtPa.TextBox.MinimumSize = New System.Drawing.Size(150, 0) ' Mono sizes the box to its text: 0 px when empty
+        AddHandler Me.txtPa.TextBox.Click, AddressOf Me.txtPa.PerformClick ' Mono does not hand the box's Click to the item
         Me.txtPa.Name = "txtPa"
         Me.txtPa.Size = New System.Drawing.Size(150, 31)
         Me.txtPa.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center

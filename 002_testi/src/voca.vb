@@ -217,6 +217,7 @@ Public Class voca
         ' The cursor is not restored here. voca_Activated sets it back to Default when this window
         ' regains focus.
         vocapiù.ShowDialog()
+        voca_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdPiu_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPiu.MouseEnter
@@ -575,6 +576,7 @@ Public Class voca
 
         ' On return, voca_Activated runs again and puts the caret back in txtPa.
         Stampavoca.ShowDialog()
+        voca_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
     Private Sub cmdSta_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSta.MouseEnter
