@@ -100,6 +100,10 @@ Partial Public Class avvio
         ' They still appear on repaints where the flags are already False.
         g.DrawLine(hourHand, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) / 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) / 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) / 2), String)) + CInt(myxMinLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) / 2), String)) - CInt(myyMinLength))
         g.DrawLine(hourHand, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) / 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) / 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) / 2), String)) + CInt(myxHourLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) / 2), String)) - CInt(myyHourLength))
+        pnRed.Dispose()
+        pnBrw.Dispose()
+        hourHand.Dispose()
+        clockNotchPen.Dispose()
     End Sub
 
     ''' <summary>
