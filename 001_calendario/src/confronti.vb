@@ -5,10 +5,10 @@ Public Class confronti
 
     ''' <summary>
     ''' Activated also fires when the modal Stamparepo dialog closes, so this turns the clock timer
-    ''' back on after btnPrint stopped it, and hides cmdOk again.
+    ''' back on after btnPrint stopped it, and hides cmdOk again once a result is shown.
     ''' </summary>
     Private Sub confronti_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        cmdOk.Visible = False
+        If cmdNuo.Visible Then cmdOk.Visible = False
         conta = 0
         ' Timer1 keeps the default 100 ms interval, so with conta counting to 10 the clock label
         ' refreshes about once a second.
@@ -89,8 +89,8 @@ Public Class confronti
                 etiDura.Text = "giorni: " & days & Environment.NewLine & Environment.NewLine
             ' Months are counted on the calendar of year 1 (31, 28, 31...), not on the months of
             ' the chosen dates. Example: 40 gives 0001-02-10, then 02-09, then 01-09: months 1,
-            ' days 9. 366 gives months 12, days 1.
-            Case 32 To 366
+            ' days 9. 365 and 366 are left to the next branch.
+            Case 32 To 364
                 ' One month or more, but less than a year ' reference = 1 year and 1 month
 
                 ' First shift to the first day of january of the next year
@@ -108,12 +108,12 @@ Public Class confronti
                 years = 0
                 Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & "Durata del periodo di tempo:" & Environment.NewLine & "giorni: " & days & Environment.NewLine & Environment.NewLine & "mesi: " & months & Environment.NewLine & Environment.NewLine
                 etiDura.Text = "mesi: " & months & Environment.NewLine & Environment.NewLine & "giorni: " & days
-            ' Example: 400 gives 0002-02-05, then 0002-02-04, 0002-01-04, 0001-01-04: years 1,
+            ' Example: 400 gives 0002-02-05: years 1,
             ' months 1, days 4.
             Case Else
-                'days difference > 366
+                'days difference > 364
                 ' reference = 1 year and 1 month days
-                feval = feb1.AddDays(-feb1reference.Day).AddMonths(-feb1reference.Month).AddYears(-feb1reference.Year)
+                feval = feb1
 
                 ' we know the difference in days years --> 
                 ' even the month name and the day name of every year are the same, ' we know all up to a possible coincidence of february.
@@ -123,9 +123,9 @@ Public Class confronti
 
                 ' and the difference in days.
 
-                days = feval.Day
-                months = feval.Month
-                years = feval.Year
+                days = feval.Day - feb1reference.Day
+                months = feval.Month - feb1reference.Month
+                years = feval.Year - feb1reference.Year
                 Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & "Durata del periodo di tempo" & Environment.NewLine & "giorni: " & days & Environment.NewLine & "mesi: " & months & Environment.NewLine & "anni: " & years & Environment.NewLine & Environment.NewLine
                 etiDura.Text = "anni: " & years & Environment.NewLine & Environment.NewLine & "mesi: " & months & Environment.NewLine & Environment.NewLine & "giorni: " & days
         End Select
@@ -137,9 +137,11 @@ Public Class confronti
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Timer1.Enabled = False
-        ' Each click appends another timestamp; the print text is rebuilt only by cmdOk.
-        Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text & Environment.NewLine & Environment.NewLine & etiTempo.Text
+        ' The timestamp is removed after the dialog closes; the print text is rebuilt only by cmdOk.
+        Dim testo As String = Stamparepo.RichTextBoxPrintCtrl1.Text
+        Stamparepo.RichTextBoxPrintCtrl1.Text = testo & Environment.NewLine & Environment.NewLine & etiTempo.Text
         Stamparepo.ShowDialog()
+        Stamparepo.RichTextBoxPrintCtrl1.Text = testo
         confronti_Activated(Me, EventArgs.Empty) ' Mono raises no Activated on return from a dialog
     End Sub
 
