@@ -125,6 +125,9 @@ Public Class leggi
         g.DrawLine(bluePen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxMinLength), Integer.Parse(plClock.Height / 2) - CInt(myyMinLength))
 
         g.DrawLine(bluePen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxHourLength), Integer.Parse(plClock.Height / 2) - CInt(myyHourLength))
+        grayPen.Dispose()
+        bluePen.Dispose()
+        myLines.Dispose()
 
 
     End Sub
@@ -145,10 +148,10 @@ Public Class leggi
         Dim [myClass] As New Random
 
 
-        ' The upper bound of Next is exclusive, so seconds and minutes fall in 0 to 58 and the
+        ' The upper bound of Next is exclusive, so seconds and minutes fall in 0 to 59 and the
         ' hour in 0 to 11.
-        mySec = [myClass].Next(0, 59)
-        myMin = [myClass].Next(0, 59)
+        mySec = [myClass].Next(0, 60)
+        myMin = [myClass].Next(0, 60)
         myHour = [myClass].Next(0, 12)
 
         sec = 0
@@ -191,8 +194,8 @@ Public Class leggi
         Dim [myClass] As New Random
 
 
-        mySec = [myClass].Next(0, 59)
-        myMin = [myClass].Next(0, 59)
+        mySec = [myClass].Next(0, 60)
+        myMin = [myClass].Next(0, 60)
         myHour = [myClass].Next(0, 12)
 
         sec = 0
@@ -258,11 +261,11 @@ Public Class leggi
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
 
-        Dim perce As Short
+        Dim perce As Double
         Dim rigaRi As String
         etiOra.Text = Format(ora, "00") & "." & Format(min, "00") & "." & Format(sec, "00")
 
-        If (sec = mySec) And (min = myMin) And (ora = myHour) Then
+        If (sec = mySec) And (min = myMin) And (ora Mod 12 = myHour) Then
             etiOra.ForeColor = Color.Green
             corretto = True
             etiAvvi.Values.Heading = "Hai letto bene!"
@@ -294,8 +297,8 @@ Public Class leggi
 
         etiInfo.Values.Heading = "Letture: " & Format(contaese, "")
 
-        ' The result is stored in a Short, so the fraction is rounded before formatting. One error
-        ' in 3 readings gives 33.33, shown as "33.00%". Two errors give 66.67, shown as "67.00%".
+        ' The result is stored in a Double, so the fraction keeps its decimals. One error
+        ' in 3 readings gives 33.33, shown as "33.33%". Two errors give 66.67, shown as "66.67%".
         perce = contaerro / contaese * 100
         etiInfo.Values.Description = "Errori: " & Format(contaerro, "") & " (" & Format(perce, "##0.00") & "%)"
         cmdLeggi.Focus()
@@ -308,12 +311,15 @@ Public Class leggi
             ' Alpha 0x78 makes the green semi-transparent. The red is opaque.
             Dim transGreen As New SolidBrush(Color.FromArgb(&H78, 0, &HFF, 0))
             g.FillRectangle(transGreen, 0, 0, 55, 55)
+            transGreen.Dispose()
         Else
             Dim transRed As New SolidBrush(Color.FromArgb(&HFF, &HFF, 0, 0))
             g.FillRectangle(transRed, 0, 0, 55, 55)
+            transRed.Dispose()
         End If
 
         g.DrawRectangle(yellowPen, 0, 0, 55, 55)
+        yellowPen.Dispose()
     End Sub
 
     Private Sub rplRisu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplRisu.SelectedIndexChanged
