@@ -106,6 +106,9 @@ Public Class orologio_aggioqua
 
         'Disegno la lancetta delle ore
         g.DrawLine(PenBlue, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxHourLength), Integer.Parse(plClock.Height / 2) - CInt(myyHourLength))
+        PenRed.Dispose()
+        PenBlue.Dispose()
+        penwhite.Dispose()
     End Sub
 
 
@@ -339,11 +342,14 @@ Public Class orologio_aggioqua
             ' Half-transparent green for a right answer, opaque red for a wrong one.
             Dim bru As New SolidBrush(Color.FromArgb(120, 0, 255, 0))
             g.FillRectangle(bru, 0, 0, 55, 55)
+            bru.Dispose()
         Else
             Dim bru As New SolidBrush(Color.FromArgb(255, 255, 0, 0))
             g.FillRectangle(bru, 0, 0, 55, 55)
+            bru.Dispose()
         End If
         g.DrawRectangle(PenYellow, 0, 0, 55, 55)
+        PenYellow.Dispose()
     End Sub
 
     Private Sub rplRisu_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rplRisu.SelectedIndexChanged
