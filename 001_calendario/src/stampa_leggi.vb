@@ -110,6 +110,7 @@ Public Class stampa_leggi
 
         g.DrawLine(penBlu, Int32.Parse((plClock.Width / 2)), Int32.Parse((plClock.Height / 2)), _
                    Int32.Parse((plClock.Width / 2)) + CInt(myxHourLength), Int32.Parse((plClock.Height / 2)) - CInt(myyHourLength))
+        p.Dispose() : penMarrone.Dispose() : penBlu.Dispose() : myPen.Dispose()
     End Sub
 
     Private Sub avvio_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -138,10 +139,12 @@ Public Class stampa_leggi
 
         Me.PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
 
-        Me.PrintForm1.Print()
-
-        Me.cmdFine.Visible = True
-        Me.cmdSta.Visible = True
+        Try
+            Me.PrintForm1.Print()
+        Finally
+            Me.cmdFine.Visible = True
+            Me.cmdSta.Visible = True
+        End Try
 
     End Sub
 
