@@ -35,9 +35,12 @@ Public Class stampa_modello
             yy = router * Sin(ang) + center
             e.Graphics.DrawLine(blackPen, x, y, xx, yy)
         Next i
+        blackPen.Dispose()
+        myPen2.Dispose()
         ' The face is drawn with fixed pixel offsets tuned for the 416-pixel panel (centre 208),
         ' so the hour numbers do not follow a resized panel.
         gr.DrawArc(eraser, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), 10, 10, 0, 360)
+        eraser.Dispose()
         gr.DrawString("3", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width / 2) + 170, Integer.Parse(plClock.Height / 2) - 20)
         gr.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) + 147, Integer.Parse(plClock.Height / 2) - 30 - 80)
         gr.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) + 80, Integer.Parse(plClock.Height / 2) - 35 - 138)
