@@ -87,12 +87,11 @@ Public Class gioca
         ' Counts seconds since the start of the current minute. At 60 a minute is added, costing
         ' 100 points, and the reference time restarts.
         diftempo = DateDiff(DateInterval.Second, tempo, Now())
-        If diftempo = 60 Then
-            If minuti < 60 Then
-                minuti = minuti + 1
-                tesoro = tesoro - 100
-                crnParo.ValuesSecondary.Heading = "Il tuo tesoro vale " & Format(tesoro, "###,###") & " punti"
-            Else
+        If diftempo >= 60 Then
+            minuti = minuti + 1
+            tesoro = tesoro - 100
+            crnParo.ValuesSecondary.Heading = "Il tuo tesoro vale " & Format(tesoro, "###,###") & " punti"
+            If minuti >= 60 Then
                 ore = ore + 1
                 minuti = 0
             End If
@@ -215,6 +214,7 @@ Public Class gioca
         End If
     End Sub
     Public Sub scegli_parola()
+        If rplParo.Items.Count = 0 Then Exit Sub
         Me.Cursor = Cursors.AppStarting
         Randomize()
         aiuto = 0
