@@ -48,6 +48,7 @@ Public Class numeri_componi
         miotesto = Replace(miotesto, "?!", "? ")
         miotesto = Replace(miotesto, "!!", "! ")
         miotesto = Replace(miotesto, "??", "? ")
+        miotesto = Replace(miotesto, "...", ". ")
         miotesto = Replace(miotesto, "!", "! ")
         miotesto = Replace(miotesto, "?", "? ")
         ' Spaces around an apostrophe are removed, so "l' albero" becomes "l'albero"; the
@@ -147,9 +148,9 @@ Public Class numeri_componi
         rplPunteg.Items.Add("punto esclamativo (!)  " & Format(esclama, ""))
         rplPunteg.Items.Add("apostrofo (')  " & Format(apo, ""))
         rplPunteg.Items.Add("altro  " & Format(altro, ""))
-        ' Short holds at most 32767; larger counts raise an overflow.
-        Dim miefrasi, miolettere, miodaddo As Short
-        Dim mioparole As Short
+        ' Integer holds counts well beyond any composed text.
+        Dim miefrasi, miolettere, miodaddo As Integer
+        Dim mioparole As Integer
         miefrasi = rplFrasi.Items.Count
         mioparole = rplParole.Items.Count
 
@@ -207,10 +208,10 @@ Public Class numeri_componi
         HelpProvider1.HelpNamespace = mypath & "\componi_testi.chm"
         etiNome.Text = testo_componi.etiNome.Text
         miotesto = Trim(testo_componi.txtText.Text)
-        ' Forces a closing period so the last sentence and word are flushed into the lists at the
-        ' sentence end. Right on an empty string returns "", so empty text becomes "." and yields
-        ' one sentence.
-        If Microsoft.VisualBasic.Right(miotesto, 1) <> "." Then
+        ' Forces a closing period, unless the text already ends with ".", "?" or "!", so the last
+        ' sentence and word are flushed into the lists at the sentence end. Right on an empty
+        ' string returns "", so empty text becomes "." and yields one sentence.
+        If Microsoft.VisualBasic.Right(miotesto, 1) <> "." And Microsoft.VisualBasic.Right(miotesto, 1) <> "?" And Microsoft.VisualBasic.Right(miotesto, 1) <> "!" Then
             miotesto = miotesto & "."
         End If
 
