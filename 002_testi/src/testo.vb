@@ -5,12 +5,12 @@ Public Class testo
     ''' <summary>
     ''' This runs every time the form regains focus, including after each ShowDialog started from a
     ''' handler below returns. That is why the AppStarting cursor those handlers set is reset here.
-    ''' mypath is re-read from the current directory each time, so the help file path follows it.
+    ''' mypath is re-read from the program folder each time, so the help file path stays there.
     ''' </summary>
     Private Sub testo_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Cursor = Cursors.Default
         proibita = True
-        mypath = CurDir()
+        mypath = Application.StartupPath
         HelpProvider1.HelpNamespace = mypath + "\i_testi.chm"
         txtText.Focus()
     End Sub
