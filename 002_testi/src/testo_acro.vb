@@ -30,12 +30,12 @@ Public Class testo_acro
         End If
     End Sub
     ''' <summary>
-    ''' mypath is taken once, from the directory current at load time. Both the help file and the
-    ''' starting folder of the file dialogs depend on it. The selection font and colour are set
+    ''' mypath is the program folder, whatever folder a file dialog has made current. Both the help
+    ''' file and the starting folder of the file dialogs depend on it. The selection font and colour are set
     ''' before avvia, so the first text written into txtText uses them.
     ''' </summary>
     Private Sub testo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        mypath = CurDir()
+        mypath = Application.StartupPath
         HelpProvider1.HelpNamespace = mypath & "\tuoiacrostici.chm"
         Me.txtText.SelectionFont = FontDialog1.Font
         Me.txtText.SelectionColor = FontDialog1.Color
@@ -49,6 +49,7 @@ Public Class testo_acro
         txtText.SelectionAlignment = HorizontalAlignment.Left
         etiNome.Text = nome
         avvia()
+        salva = False
     End Sub
     Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
         Dim RispSalva As Integer
@@ -63,6 +64,7 @@ Public Class testo_acro
             End If
             If RispSalva = 6 Then 'si
                 salvami()
+                If salva = True Then Exit Sub
             End If
         End If
         Me.Close()
@@ -80,6 +82,7 @@ Public Class testo_acro
     Private Sub txtText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtText.KeyPress
         If crnAcro.Visible = True Then
             MsgBox("Prima di modificare l'aspetto del testo devi completare la composizione dell'acrostico.", MsgBoxStyle.Information, "FORMATO DEL TESTO")
+            e.Handled = True
             Exit Sub
         End If
         If Asc(e.KeyChar) = 13 Then
@@ -135,6 +138,7 @@ Public Class testo_acro
             RispSal = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di iniziare a comporne uno nuovo?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "SALVA")
             If RispSal = 6 Then
                 salvami()
+                If salva = True Then Exit Sub
             End If
         End If
 
@@ -170,6 +174,7 @@ Public Class testo_acro
             RispSal = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di caricarne uno già salvato?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "SALVA")
             If RispSal = 6 Then
                 salvami()
+                If salva = True Then Exit Sub
             End If
         End If
 
@@ -201,13 +206,12 @@ Public Class testo_acro
             Next
             conta1 = n - (conta - 1)
             nome = Strings.Right(ApFile.FileName, conta1)
+            letti = ApFile.FileName
             ApFile = Nothing
             etiNome.Text = nome
 
-            ' nome has no folder, so the .cro file is looked for relative to the process's current
-            ' directory. It is found when the .acr sits in that directory.
-            letti = nome
-            letti = Replace(letti, ".acr", ".cro")
+            ' The .cro file is looked for beside the .acr, under the same base name.
+            letti = System.IO.Path.ChangeExtension(letti, ".cro")
             If System.IO.File.Exists(letti) Then
                 Dim file1 As System.IO.StreamReader
                 file1 = System.IO.File.OpenText(letti)
@@ -250,9 +254,7 @@ Public Class testo_acro
         Savefi.InitialDirectory = mypath
 
         Savefi.FileName = nome
-        Savefi.ShowDialog()
-
-        If Savefi.FileName <> "" Then
+        If Savefi.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim lunglet As Short
             Dim tipofil, letFi, trova As String
             Dim lung, conta As Short
@@ -275,10 +277,9 @@ Public Class testo_acro
             Next
             lunglet = lung - conta
             nome = Strings.Right(letFi, lunglet)
-            letFi = nome
-            letFi = Replace(letFi, ".acr", ".cro")
-            ' The .cro file is written under the bare name, so it lands in the current directory
-            ' and not necessarily beside the .acr.
+            letFi = Savefi.FileName
+            letFi = System.IO.Path.ChangeExtension(letFi, ".cro")
+            ' The .cro file is written under the full path, so it lands beside the .acr.
             file1 = System.IO.File.CreateText(letFi)
             file1.WriteLine(KryptonHeader1.Text)
             file1.Close()
@@ -654,8 +655,8 @@ Public Class testo_acro
 
     ''' <summary>
     ''' This is called from cmdFine, cmdNuo and cmdApri when the user answers Yes. It writes the
-    ''' .cro file next to the full .acr path. It changes neither nome nor salva; each caller sets
-    ''' those itself.
+    ''' .cro file next to the full .acr path. It does not change nome. After a completed save it
+    ''' sets salva to False, so salva still True tells the caller the dialog was cancelled.
     ''' </summary>
     Private Sub salvami()
         Dim Savefi As New SaveFileDialog
@@ -665,18 +666,17 @@ Public Class testo_acro
         Savefi.InitialDirectory = mypath
 
         Savefi.FileName = nome
-        Savefi.ShowDialog()
-
-        If Savefi.FileName <> "" Then
+        If Savefi.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtText.SaveFile(Savefi.FileName, RichTextBoxStreamType.RichText)
             Dim letFi As String
             Dim file1 As System.IO.StreamWriter
             letFi = Savefi.FileName
             Savefi = Nothing
-            letFi = Replace(letFi, ".acr", ".cro")
+            letFi = System.IO.Path.ChangeExtension(letFi, ".cro")
             file1 = System.IO.File.CreateText(letFi)
             file1.WriteLine(KryptonHeader1.Text)
             file1.Close()
+            salva = False
         End If
         Savefi = Nothing
     End Sub
