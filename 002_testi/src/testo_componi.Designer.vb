@@ -363,7 +363,7 @@ Partial Class testo_componi
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.CheckFileExists = True
+        Me.SaveFileDialog1.CheckFileExists = False
         Me.SaveFileDialog1.DefaultExt = "rtf"
         Me.SaveFileDialog1.FileName = "Nuovo testo"
         Me.SaveFileDialog1.Filter = "Testo|*rtf"
