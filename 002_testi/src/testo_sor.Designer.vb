@@ -351,7 +351,7 @@ Partial Class testo_sor
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.CheckFileExists = True
+        Me.SaveFileDialog1.CheckFileExists = False
         Me.SaveFileDialog1.DefaultExt = "rtf"
         Me.SaveFileDialog1.FileName = "Nuovo testo"
         Me.SaveFileDialog1.Filter = "Testo|*rtf"
