@@ -20,9 +20,9 @@ Public Class testo_sor
         Dim file_nome As String
 
 
-        ' This runs on every activation, including the return from child dialogs. mypath therefore
-        ' follows the current directory at that moment.
-        file_nome = CurDir()
+        ' This runs on every activation, including the return from child dialogs. mypath stays
+        ' the program folder, whatever folder a file dialog has made current.
+        file_nome = Application.StartupPath
         '*** memorizza la cartella corrente ***
         mypath = file_nome
 
@@ -110,8 +110,12 @@ Public Class testo_sor
                 Exit Sub
             End If
             If An = 6 Then 'e chiama Salva
-                ' If the save dialog is cancelled inside salvami, the form still closes.
+                ' If the save dialog is cancelled inside salvami, the form stays open.
                 salvami()
+                If salva Then
+                    txtText.Focus()
+                    Exit Sub
+                End If
             End If
 
         End If
@@ -144,13 +148,13 @@ Public Class testo_sor
             ' AppendText below.
             e.KeyChar = "" 'cancella quello che ha battuto
             If rplEspre.Items.Count = 0 Then Exit Sub
-            ' A surprise phrase is added only when Enter follows exactly two sentence marks since
+            ' A surprise phrase is added only when Enter follows at least two sentence marks since
             ' the last phrase. Both counters reset only here, on New, and on Load.
-            If punto = 1 And contapunto = 2 Then
+            If punto = 1 And contapunto >= 2 Then
                 punto = 0
                 contapunto = 0
                 Randomize()
-                Dim caporigo As Int16, levatopony As Int16
+                Dim caporigo As Int16, levatopony As Integer
                 Dim rndsort As New Random()
                 ' The upper bound is exclusive, so the index is 0..Count-1.
                 Dim indice As Integer = rndsort.Next(0, rplEspre.Items.Count)
@@ -233,6 +237,7 @@ Public Class testo_sor
             An = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di iniziare a comporne uno nuovo?", vbYesNo + vbQuestion, "SALVA") 'manda il messaggio con il pulsante Salva
             If An = 6 Then 'e chiama Salva
                 salvami()
+                If salva Then Exit Sub
             End If
         End If
         cmdApri.Visible = True
@@ -243,6 +248,10 @@ Public Class testo_sor
         cmdPerso.Visible = True
         crnPerso.Visible = False
         etiPerso.Text = ""
+        contaperso = 0
+        For i As Integer = 0 To 4
+            persog(i) = ""
+        Next i
         txtTito.Text = ""
         txtText.Clear()
         txtText.SelectionAlignment = HorizontalAlignment.Left
@@ -264,17 +273,18 @@ Public Class testo_sor
             An = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di caricarne uno già salvato?", vbYesNo + vbQuestion, "SALVA") 'manda il messaggio con il pulsante Salva
             If An = 6 Then 'e chiama Salva
                 salvami()
+                If salva Then Exit Sub
             End If
 
         End If
-        ' The editor is cleared before the dialog opens, so cancelling leaves it empty.
-        txtText.Clear()
-        etiNome.Text = ""
         Dim Apri As New OpenFileDialog()
         Apri.Filter = "Testi con sorpresa|*.sor"
         Apri.Title = "Scegli un testo"
         Apri.InitialDirectory = mypath
         If Apri.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The editor is cleared only once a file has been chosen.
+            txtText.Clear()
+            etiNome.Text = ""
 
             txtText.LoadFile(Apri.FileName, RichTextBoxStreamType.RichText)
 
@@ -298,16 +308,14 @@ Public Class testo_sor
             ult = lunga - (barra - 1)
 
             nome = Microsoft.VisualBasic.Right(Apri.FileName, ult)
+            'ricava il nome del file personaggi
+            Dim nomepre As String = IO.Path.ChangeExtension(Apri.FileName, ".pre")
             Apri = Nothing
 
             'mostra il nome nella label
             etiNome.Text = nome
 
             'trova i personaggi del testo
-            Dim nomepre As String
-            'ricava il nome del file personaggi
-            nomepre = nome
-            nomepre = Replace(nomepre, ".sor", ".pre")
             etiPerso.Text = ""
             'apre il file di testo
             If System.IO.File.Exists(nomepre) = True Then
@@ -321,8 +329,10 @@ Public Class testo_sor
                 Do
                     prestringa = objReader.ReadLine()
                     If prestringa = "" Then
+                        persog(conta) = ""
                     Else
                         etiPerso.Text = etiPerso.Text & Microsoft.VisualBasic.Format(conta + 1) & ". " & prestringa & Environment.NewLine
+                        persog(conta) = prestringa
                     End If
                     conta = conta + 1
                 Loop Until conta = 5
@@ -390,12 +400,9 @@ Public Class testo_sor
 
             Dim nomepre As String
             'ricava il nome del file personaggi
-            nomepre = nome
-            nomepre = Replace(nomepre, ".sor", ".pre")
+            nomepre = IO.Path.ChangeExtension(salvalo.FileName, ".pre")
             'crea il file di testo e lo riempie coi personaggi
             Dim objWrite As System.IO.StreamWriter
-            ' nomepre holds only the file name, so the .pre file is created relative to the
-            ' current directory, not beside the .sor.
             objWrite = System.IO.File.CreateText(nomepre)
             ' All five slots are always written, blank ones as empty lines, so the reader can
             ' count on five lines.
@@ -588,9 +595,12 @@ Public Class testo_sor
         etiPerso.Cursor = Cursors.Default
         If cmdPerso.Visible = 0 Then Exit Sub
         etiPerso.Text = ""
-        ' Only the label and the counter reset. persog keeps its entries until new picks overwrite
-        ' them from slot 0.
+        ' The label, the counter and persog all reset.
         contaperso = 0
+        Dim i As Integer
+        For i = 0 To 4
+            persog(i) = ""
+        Next i
         txtTito.Text = "Fai clic qui e scrivi un personaggio alla volta confermando con Invio"
 
         txtText.Focus()
@@ -651,9 +661,8 @@ Public Class testo_sor
         txtText.SaveFile(salvalo.FileName, RichTextBoxStreamType.RichText)
         salvalo = Nothing
 
-        ' This keeps the full path, so the .pre file is written beside the .sor. Replace changes
-        ' every ".sor" in the path, folders included.
-        nomepre = Replace(nomepre, ".sor", ".pre")
+        ' This keeps the full path, so the .pre file is written beside the .sor.
+        nomepre = IO.Path.ChangeExtension(nomepre, ".pre")
         'crea il file di testo e lo riempie coi personaggi
         Dim objWrite As System.IO.StreamWriter
         objWrite = System.IO.File.CreateText(nomepre)
@@ -663,6 +672,7 @@ Public Class testo_sor
         Next app
         objWrite.Close()
         objWrite = Nothing
+        salva = False
     End Sub
 
     Private Sub TableLayoutPanel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TableLayoutPanel1.Paint
