@@ -83,8 +83,8 @@ Public Class voca
 
 
     Private Sub txtPa_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPa.KeyPress
-        Dim rcontr As Short
-        Dim rsini As Short
+        Dim rcontr As Short = ContrariBindingSource.Count
+        Dim rsini As Short = SinonimiBindingSource.Count
         If Asc(e.KeyChar) > 90 Then
             e.KeyChar = UCase(e.KeyChar)
         End If
@@ -183,8 +183,8 @@ Public Class voca
                 '
                 ' Show cmdpiu button
                 cmdPiu.Visible = True
-                Me.Cursor = Cursors.Default
             End If
+            Me.Cursor = Cursors.Default
             '
             ' Set Tab Labels texts
             '
