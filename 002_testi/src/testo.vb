@@ -35,8 +35,8 @@ Public Class testo
     End Sub
 
     ''' <summary>
-    ''' A Cancel answer keeps the form open and the text untouched. Any other answer ends in
-    ''' Me.Close().
+    ''' A Cancel answer, or a save dialog cancelled after Yes, keeps the form open and the text
+    ''' untouched. Any other answer ends in Me.Close().
     ''' </summary>
     Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
         If salva = True Then
@@ -57,6 +57,8 @@ Public Class testo
                 End If
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName <> "" Then
                     txtText.SaveFile(SaveFileDialog1.FileName)
+                Else
+                    Exit Sub
                 End If
                 SaveFileDialog1 = Nothing
             End If
@@ -148,6 +150,8 @@ Public Class testo
                 End If
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName <> "" Then
                     txtText.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichNoOleObjs)
+                Else
+                    Exit Sub
                 End If
                 SaveFileDialog1 = Nothing
             End If
@@ -190,18 +194,20 @@ Public Class testo
                 End If
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName <> "" Then
                     txtText.SaveFile(SaveFileDialog1.FileName)
+                Else
+                    Exit Sub
                 End If
                 SaveFileDialog1 = Nothing
             End If
         End If
-        ' This also raises TextChanged with length 0, so salva is False before the file is opened.
-        txtText.Clear()
-        etiNome.Text = ""
         Dim OpenFileDialog1 As New OpenFileDialog
         OpenFileDialog1.Filter = "Testi |*.rtf|Testi (txt)|*.txt"
         OpenFileDialog1.Title = "Scegli un testo"
         OpenFileDialog1.InitialDirectory = mypath
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            ' This also raises TextChanged with length 0, so salva is False before the file is opened.
+            txtText.Clear()
+            etiNome.Text = ""
             Dim estensione As String
             Dim Slash As String
             Dim LenFn As Short
