@@ -15,8 +15,8 @@ Public Class testo_componi
     ''' </summary>
     Private Sub testo_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Cursor = Cursors.Default
-        mypath = CurDir()
-        ' The help file is expected in the current directory.
+        mypath = Application.StartupPath
+        ' The help file is expected in the program folder.
         HelpProvider1.HelpNamespace = mypath + "\componi_testi.chm"
         txtText.SelectionFont = FontDialog1.Font
         txtText.SelectionColor = FontDialog1.Color
@@ -173,6 +173,7 @@ Public Class testo_componi
             End If
             If Risposta = MsgBoxResult.Yes Then
                 salvami()
+                If salva Then Exit Sub
             End If
         End If
         Close()
@@ -256,6 +257,7 @@ Public Class testo_componi
             Risposta = CInt(MsgBox(myMsg, Style, myTitle))
             If Risposta = MsgBoxResult.Yes Then
                 salvami()
+                If salva Then Exit Sub
             End If
         End If
         Cursor = Cursors.AppStarting
@@ -375,6 +377,7 @@ Public Class testo_componi
             Risposta = CInt(MsgBox(myMsg, Style, myTitle))
             If Risposta = MsgBoxResult.Yes Then
                 salvami()
+                If salva Then Exit Sub
             End If
         End If
 
@@ -386,8 +389,6 @@ Public Class testo_componi
         Dim istart As Short
         Dim y As Integer
         Dim lengt As Short
-        txtText.Clear()
-        etiNome.Text = ""
         file_dialogo = New OpenFileDialog
         filters = "Composizioni|*.cpn"
         title = "Scegli un testo"
@@ -395,6 +396,8 @@ Public Class testo_componi
         file_dialogo.Title = title
         file_dialogo.InitialDirectory = mypath
         If file_dialogo.ShowDialog() = DialogResult.OK Then
+            txtText.Clear()
+            etiNome.Text = ""
             txtText.LoadFile(file_dialogo.FileName, RichTextBoxStreamType.RichText)
             lengt = CShort(file_dialogo.FileName.Length())
             istart = 0
@@ -409,16 +412,14 @@ Public Class testo_componi
                 End If
             Next y
             nome = Microsoft.VisualBasic.Right(file_dialogo.FileName, istart + 1)
+            uscita = System.IO.Path.ChangeExtension(file_dialogo.FileName, ".cpo")
             file_dialogo = Nothing
             etiNome.Text = nome
             contariga = 0
             rplPerso.Items.Clear()
             rplTesto.Items.Clear()
-            ' Companion files come from the name alone: "storia.cpn" gives "storia.cpo" (words
-            ' still to use) and "storia1.cpo" (lines of the text), one item per line. Without a
-            ' directory, they are resolved against the current directory.
-            uscita = nome
-            uscita = Replace(uscita, ".cpn", ".cpo")
+            ' Companion files sit beside the text: "storia.cpn" gives "storia.cpo" (words still to
+            ' use) and "storia1.cpo" (lines of the text), one item per line.
             If System.IO.File.Exists(uscita) Then
                 Dim objReader As System.IO.StreamReader
                 objReader = System.IO.File.OpenText(uscita)
@@ -471,7 +472,7 @@ Public Class testo_componi
 
     ''' <summary>
     ''' This writes the same three files that cmdApri_Click reads. The RTF goes to the chosen name,
-    ''' and the two word lists go to the .cpo names derived from nome.
+    ''' and the two word lists go to the .cpo names derived from it.
     ''' </summary>
     Private Sub cmdSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalva.Click
         Dim uscita, percorso As String
@@ -481,8 +482,8 @@ Public Class testo_componi
         sfile_dialogo.Title = "Salva il testo"
         sfile_dialogo.InitialDirectory = mypath
         sfile_dialogo.FileName = nome
-        sfile_dialogo.ShowDialog()
-        If sfile_dialogo.FileName <> "" Then
+        If sfile_dialogo.ShowDialog() = DialogResult.OK Then
+            percorso = sfile_dialogo.FileName
             txtText.SaveFile(sfile_dialogo.FileName, RichTextBoxStreamType.RichText)
             Dim istart As Short
             Dim y As Integer
@@ -505,9 +506,8 @@ Public Class testo_componi
         End If
         sfile_dialogo = Nothing
         etiNome.Text = nome
-        If nome <> "" Then
-            uscita = nome
-            uscita = Replace(uscita, ".cpn", ".cpo")
+        If percorso <> "" Then
+            uscita = System.IO.Path.ChangeExtension(percorso, ".cpo")
             ' One line per item. cmdApri_Click reads the lines back in the same order, which
             ' rebuilds both lists.
             Dim objWriter As New System.IO.StreamWriter(uscita)
@@ -786,7 +786,8 @@ Public Class testo_componi
 
     ''' <summary>
     ''' This saves the same three files as cmdSalva_Click, but derives the .cpo names from the full
-    ''' path chosen in the dialog. nome and salva are left unchanged.
+    ''' path chosen in the dialog. nome is left unchanged. A completed save sets salva to False, so
+    ''' salva still True tells the caller the dialog was cancelled.
     ''' </summary>
     Private Sub salvami()
         Dim nuovoNOME As String
@@ -796,13 +797,12 @@ Public Class testo_componi
         salva_dialogo.Title = ("Salva il tuo testo")
         salva_dialogo.InitialDirectory = mypath
         salva_dialogo.FileName = nome
-        salva_dialogo.ShowDialog()
-        If salva_dialogo.FileName <> "" Then
+        If salva_dialogo.ShowDialog() = DialogResult.OK Then
             txtText.SaveFile(salva_dialogo.FileName, RichTextBoxStreamType.RichText)
             Dim percorso As String
             nuovoNOME = salva_dialogo.FileName
             salva_dialogo = Nothing
-            nuovoNOME = Replace(nuovoNOME, ".cpn", ".cpo")
+            nuovoNOME = System.IO.Path.ChangeExtension(nuovoNOME, ".cpo")
             Dim objWriter As New System.IO.StreamWriter(nuovoNOME)
             Dim B As Integer
             For B = 0 To rplPerso.Items.Count - 1
@@ -818,6 +818,7 @@ Public Class testo_componi
             Next B
             objWriter1.Close()
             objWriter1 = Nothing
+            salva = False
         End If
 
     End Sub
