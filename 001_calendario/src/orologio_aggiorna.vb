@@ -44,20 +44,20 @@ Public Class orologio_aggiorna
         Next
 
         ' draw the numbers of the dial
-        g.DrawString("3", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width / 2) + 170, Integer.Parse(plClock.Height / 2) - 20)
+        g.DrawString("3", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
         ' The numeral offsets are tuned by hand for a 416 px panel and the Label1 font. They do
         ' not scale with the panel.
-        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) + 147, Integer.Parse(plClock.Height / 2) - 30 - 80)
-        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) + 80, Integer.Parse(plClock.Height / 2) - 35 - 138)
-        g.DrawString("12", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width / 2) - 20, Integer.Parse(plClock.Height / 2) - 20 - 180)
-        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) - 114, Integer.Parse(plClock.Height / 2) - 30 - 138)
-        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) - 177, Integer.Parse(plClock.Height / 2) - 20 - 80)
-        g.DrawString("9", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width / 2) - 190, Integer.Parse(plClock.Height / 2) - 20)
-        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) - 177, Integer.Parse(plClock.Height / 2) - 20 + 80)
-        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) - 114, Integer.Parse(plClock.Height / 2) - 20 + 150)
-        g.DrawString("6", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width / 2) - 20, Integer.Parse(plClock.Height / 2) - 20 + 180)
-        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) - 20 + 94, Integer.Parse(plClock.Height / 2) - 20 + 158)
-        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width / 2) + 147, Integer.Parse(plClock.Height / 2) - 30 + 105)
+        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
+        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
+        g.DrawString("12", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
+        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
+        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
+        g.DrawString("9", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
+        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
+        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
+        g.DrawString("6", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
+        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
+        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
 
 
         'Rappresentazione dei secondi
@@ -70,8 +70,8 @@ Public Class orologio_aggiorna
         myyLength = Math.Sin(myyAngel) * 160
 
         ' Rappresentazione dei secondi 
-        g.DrawLine(redPen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxLength), _
-         Integer.Parse(plClock.Height / 2) - CInt(myyLength))
+        g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxLength), _
+         Integer.Parse(plClock.Height \ 2) - CInt(myyLength))
 
         ' Rappresentazione delle ore
         If FirstDamnedTick = True Then
@@ -83,8 +83,8 @@ Public Class orologio_aggiorna
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
             ' Rappresentazione delle ore
-            g.DrawLine(redPen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxHourLength), _
-             Integer.Parse(plClock.Height / 2) - CInt(myyHourLength))
+            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
+             Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
             ' The flag is cleared after one computation. Later repaints reuse the stored lengths
             ' until a click sets the flag again.
             FirstDamnedTick = False
@@ -97,8 +97,8 @@ Public Class orologio_aggiorna
             myyMinLength = Math.Sin(myyMinAngel) * 140
 
             ' Rappresentazione dei minuti
-            g.DrawLine(redPen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxMinLength), _
-             Integer.Parse(plClock.Height / 2) - CInt(myyMinLength))
+            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), _
+             Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
             MinTick = False
         End If
 
@@ -110,17 +110,20 @@ Public Class orologio_aggiorna
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
             ' Rappresentazione delle ore
-            g.DrawLine(redPen, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxHourLength), _
-             Integer.Parse(plClock.Height / 2) - CInt(myyHourLength))
+            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
+             Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
             HourTick = False
         End If
         ' The blue hands are drawn on every paint from the last stored lengths. A plain repaint
         ' keeps the hands where they were, and they move only after a flag has forced new lengths
         ' to be computed.
-        g.DrawLine(redPen2, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxMinLength), _
-        Integer.Parse(plClock.Height / 2) - CInt(myyMinLength))
-        g.DrawLine(redPen2, Integer.Parse(plClock.Width / 2), Integer.Parse(plClock.Height / 2), Integer.Parse(plClock.Width / 2) + CInt(myxHourLength), _
-        Integer.Parse(plClock.Height / 2) - CInt(myyHourLength))
+        g.DrawLine(redPen2, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), _
+        Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
+        g.DrawLine(redPen2, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
+        Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+        redPen.Dispose()
+        redPen2.Dispose()
+        myPen.Dispose()
     End Sub
 
     Private Sub leggi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -136,10 +139,10 @@ Public Class orologio_aggiorna
         rplRisu.Items.Clear()
         Randomize()
         Dim Ran As New System.Random
-        ' Random.Next excludes its upper bound, so seconds and minutes fall in 0 to 58 and the
+        ' Random.Next excludes its upper bound, so seconds and minutes fall in 0 to 59 and the
         ' hour in 0 to 11. The hour range matches the 0 to 11 wrap of the hour buttons.
-        sec = Ran.Next(0, 59)
-        min = Ran.Next(0, 59)
+        sec = Ran.Next(0, 60)
+        min = Ran.Next(0, 60)
         ora = Ran.Next(0, 12)
         ' The hands always start at 10:10:30, whatever the target time is.
         mySec = 30
@@ -169,8 +172,8 @@ Public Class orologio_aggiorna
         Randomize()
         etiOra.ForeColor = Color.White
         Dim Ran As New System.Random
-        sec = Ran.Next(0, 59)
-        min = Ran.Next(0, 59)
+        sec = Ran.Next(0, 60)
+        min = Ran.Next(0, 60)
         ora = Ran.Next(0, 12)
         mySec = 30
         myMin = 10
@@ -233,9 +236,9 @@ Public Class orologio_aggiorna
         Me.Panel1.Visible = True
         Me.Panel1.Refresh()
         Me.etiInfo.Values.Heading = "Letture: " & Format(contaese, "")
-        ' contaese starts at 1 and only grows, so the division never divides by zero. CShort
-        ' rounds the result: 1 error in 3 readings gives 33, shown as "33.00%".
-        Dim vali As Short = CShort((contaerro / contaese) * 100)
+        ' contaese starts at 1 and only grows, so the division never divides by zero. 1 error in
+        ' 3 readings is shown as "33.33%".
+        Dim vali As Double = (contaerro / contaese) * 100
         Me.etiInfo.Values.Description = "Errori: " & Format(contaerro, "") & " (" & Format(vali, "##0.00") & "%)"
         cmdLeggi.Focus()
     End Sub
@@ -248,11 +251,14 @@ Public Class orologio_aggiorna
         If corretto = True Then
             Dim semiverde As New SolidBrush(Color.FromArgb(120, 0, 255, 0))
             g.FillRectangle(semiverde, 0, 0, 55, 55)
+            semiverde.Dispose()
         Else
             Dim semirosso As New SolidBrush(Color.FromArgb(255, 255, 0, 0))
             g.FillRectangle(semirosso, 0, 0, 55, 55)
+            semirosso.Dispose()
         End If
         g.DrawRectangle(myPen, 0, 0, 55, 55)
+        myPen.Dispose()
     End Sub
 
     Private Sub rplRisu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplRisu.SelectedIndexChanged

@@ -121,13 +121,16 @@ Public Class stampa_aggio
     End Sub
 
     Private Sub cmdSta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSta.Click
-        ' Buttons are hidden so the printed image omits them; if Print throws they stay hidden.
+        ' Buttons are hidden so the printed image omits them, and shown again even if Print throws.
         cmdFine.Visible = False
         cmdSta.Visible = False
         PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
-        PrintForm1.Print()
-        cmdFine.Visible = True
-        cmdSta.Visible = True
+        Try
+            PrintForm1.Print()
+        Finally
+            cmdFine.Visible = True
+            cmdSta.Visible = True
+        End Try
 
     End Sub
 End Class
