@@ -92,6 +92,11 @@ Public Class ProveCalendario
                     f.cmdOk.PerformClick()
                     Assert.Equal(Color.Red, f.etiOra.ForeColor)
                     Assert.Equal("Letture: 2  Errori: 1 (50,00%)", f.etiInfo.Text & "  " & f.etiInfo.Values.Description)
+                    f.cmdLeggi.PerformClick()
+                    myHour = 0 : myMin = 5 : mySec = 9 ' twelve o'clock, read as 12
+                    f.ore.Value = 12 : f.minu.Value = 5 : f.seco.Value = 9
+                    f.cmdOk.PerformClick()
+                    Assert.Equal("Letture: 3  Errori: 1 (33,33%)", f.etiInfo.Text & "  " & f.etiInfo.Values.Description)
                     f.rplRisu.SelectedIndex = 0
                     Assert.Equal("03.20.07", f.etiOra.Text)
                     Assert.Equal(Lancetta(20), myxMinLength, 6)
@@ -206,6 +211,7 @@ Public Class ProveCalendario
     <InlineData("1900-02-20", "1900-03-02", "giorni: 10", "L'anno 1900 NON era bisestile.|L'anno 1900 NON era bisestile.")>
     <InlineData("2100-01-01", "2100-02-10", "mesi: 1|giorni: 9", "L'anno 2100 NON sarà bisestile.|L'anno 2100 NON sarà bisestile.")>
     <InlineData("2023-06-01", "2024-07-05", "anni: 1|mesi: 1|giorni: 4", "L'anno 2023 NON era bisestile.|L'anno 2024 era bisestile.")>
+    <InlineData("2021-01-01", "2022-01-15", "anni: 1|mesi: 0|giorni: 14", "L'anno 2021 NON era bisestile.|L'anno 2022 NON era bisestile.")>
     Public Sub Confronti_intervalli_e_anni_bisestili(ByVal da As String, ByVal a As String, ByVal durata As String, ByVal bisestili As String)
         Dim f As confronti = Confronti()
         Gui.Run(Sub()

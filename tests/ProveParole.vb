@@ -285,7 +285,7 @@ Public Class ProveParole
                     Assert.DoesNotContain(frase, s.rplEspre.Items.Cast(Of String))
                     Assert.Equal(frasi.Length - 1, s.rplEspre.Items.Count)
                     s.txtText.AppendText("Piove. Tutti a casa.") ' after a line break, the red still covers just the phrase
-                    For Each c As Char In ".." & vbCr
+                    For Each c As Char In "..." & vbCr ' three marks before Enter: a phrase all the same
                         Alza(s.txtText, "OnKeyPress", New KeyPressEventArgs(c))
                     Next
                     Dim seconda As String = frasi.Single(Function(x) s.txtText.Text.EndsWith("casa." & x & vbLf))
@@ -336,7 +336,7 @@ Public Class ProveParole
         Gui.Wait(Function() Not Forms.voca.Modal)
         Gui.Run(AddressOf a.cmdOk.PerformClick)
         Gui.Post(AddressOf a.cmdFine.PerformClick)
-        Messaggio("SALVA IL TUO TESTO", "No")
+        Gui.Wait(Function() Not a.Visible) ' nothing typed: Fine does not ask to save
     End Sub
 
     ''' <summary>

@@ -193,6 +193,10 @@ Public Class ProveTesti
                 End Sub)
         Dialogo(AddressOf f.cmdApri.PerformClick, "Scegli un testo", Sub(d) NomeFile(d, sor))
         Gui.Run(Sub() Assert.Equal({titolo, personaggi, "storia.sor"}, {f.txtText.Text.Trim(), f.etiPerso.Text, f.etiNome.Text}))
+        Gui.Run(Sub() f.salva = True) ' as after an edit
+        Dialogo(AddressOf f.cmdFine.PerformClick, "SALVA IL TUO TESTO", bottone:="Yes")
+        Dialogo(AddressOf Windows.Forms.Application.DoEvents, "Salva il tuo testo", bottone:="Cancel")
+        Gui.Run(Sub() Assert.True(f.Visible AndAlso f.salva, "the save was cancelled, yet the form closed"))
         Dim s As Stampa_co = Apri(Function() Forms.Stampa_co, AddressOf f.cmdSta.PerformClick)
         Assert.Equal(titolo, Gui.Run(Function() s.RichTextBoxPrintCtrl1.Text.Trim()))
         Gui.Run(AddressOf s.Close)
