@@ -20,7 +20,7 @@ Public Class numeri
     Private Sub numeri_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Dim pagina As String = ""
         Dim carat As String
-        Dim nf, np, ic As Short
+        Dim nf, np, ic As Integer
         Dim pacara As String = ""
         carat = ""
         Dim punt As String = "!()?'-.,:;'"
@@ -52,6 +52,7 @@ Public Class numeri
         mitest = Replace(mitest, "?!", "? ")
         mitest = Replace(mitest, "!!", "! ")
         mitest = Replace(mitest, "??", "? ")
+        mitest = Replace(mitest, "...", ". ")
         mitest = Replace(mitest, "!", "! ")
         mitest = Replace(mitest, "?", "? ")
         ' The apostrophe is glued to its neighbours, so "l' acqua" and "l 'acqua" both become
