@@ -43,18 +43,18 @@ Partial Public Class avvio
 
         ' Numeral positions are fixed pixel offsets from the centre, fitted to the 416-pixel panel
         ' and to Label1's font. Label1 stays hidden and only lends its font.
-        g.DrawString("3", Me.Label1.Font, System.Drawing.Brushes.Ivory, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + 170, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20, Single))
-        g.DrawString("2", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + 147, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 30 - (60 + 20), Single))
-        g.DrawString("1", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + 80, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 35 - (80 + 60 - 2), Single))
-        g.DrawString("12", Me.Label1.Font, System.Drawing.Brushes.Ivory, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 20, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 - (80 + 100), Single))
-        g.DrawString("11", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 114, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 30 - (80 + 60 - 2), Single))
-        g.DrawString("10", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 177, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 - (60 + 20), Single))
-        g.DrawString("9", Me.Label1.Font, System.Drawing.Brushes.Ivory, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 190, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20, Single))
-        g.DrawString("8", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 177, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 + (60 + 20), Single))
-        g.DrawString("7", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 114, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 + 150, Single))
-        g.DrawString("6", Me.Label1.Font, System.Drawing.Brushes.Ivory, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 20, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 + (80 + 100), Single))
-        g.DrawString("5", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) - 20 + 94, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 20 + 158, Single))
-        g.DrawString("4", Me.Label1.Font, System.Drawing.Brushes.Tomato, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + 147, Single), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - 30 + 105, Single))
+        g.DrawString("3", Me.Label1.Font, System.Drawing.Brushes.Ivory, Me.plClock.Width \ 2 + 170, Me.plClock.Height \ 2 - 20)
+        g.DrawString("2", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 + 147, Me.plClock.Height \ 2 - 30 - (60 + 20))
+        g.DrawString("1", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 + 80, Me.plClock.Height \ 2 - 35 - (80 + 60 - 2))
+        g.DrawString("12", Me.Label1.Font, System.Drawing.Brushes.Ivory, Me.plClock.Width \ 2 - 20, Me.plClock.Height \ 2 - 20 - (80 + 100))
+        g.DrawString("11", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 - 114, Me.plClock.Height \ 2 - 30 - (80 + 60 - 2))
+        g.DrawString("10", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 - 177, Me.plClock.Height \ 2 - 20 - (60 + 20))
+        g.DrawString("9", Me.Label1.Font, System.Drawing.Brushes.Ivory, Me.plClock.Width \ 2 - 190, Me.plClock.Height \ 2 - 20)
+        g.DrawString("8", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 - 177, Me.plClock.Height \ 2 - 20 + (60 + 20))
+        g.DrawString("7", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 - 114, Me.plClock.Height \ 2 - 20 + 150)
+        g.DrawString("6", Me.Label1.Font, System.Drawing.Brushes.Ivory, Me.plClock.Width \ 2 - 20, Me.plClock.Height \ 2 - 20 + (80 + 100))
+        g.DrawString("5", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 - 20 + 94, Me.plClock.Height \ 2 - 20 + 158)
+        g.DrawString("4", Me.Label1.Font, System.Drawing.Brushes.Tomato, Me.plClock.Width \ 2 + 147, Me.plClock.Height \ 2 - 30 + 105)
 
         ' Angles are measured anticlockwise from 3 o'clock, so 90 - 6 per second turns clockwise
         ' from 12. Screen Y grows downwards, so the Y length is subtracted below. At 15 seconds
@@ -63,7 +63,7 @@ Partial Public Class avvio
         myxLength = Math.Cos(myxAngel) * 160
         myyAngel = (90 - (6 * mySec)) * System.Math.PI / 180
         myyLength = Math.Sin(myyAngel) * 160
-        g.DrawLine(pnRed, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyLength))
+        g.DrawLine(pnRed, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxLength), Me.plClock.Height \ 2 - CInt(myyLength))
 
         If FirstDamnedTick = True Then
             ' The hour hand turns 30 degrees per hour plus 6 degrees for every whole 12 minutes.
@@ -74,7 +74,7 @@ Partial Public Class avvio
             myxHourLength = Math.Cos(myxHourAngel) * 90
             myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * System.Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
-            g.DrawLine(pnRed, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxHourLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyHourLength))
+            g.DrawLine(pnRed, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxHourLength), Me.plClock.Height \ 2 - CInt(myyHourLength))
             FirstDamnedTick = False
         End If
         If MinTick = True Then
@@ -82,7 +82,7 @@ Partial Public Class avvio
             myxMinLength = Math.Cos(myxMinAngel) * 140
             myyMinAngel = (90 - (6 * myMin)) * System.Math.PI / 180
             myyMinLength = Math.Sin(myyMinAngel) * 140
-            g.DrawLine(pnRed, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxMinLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyMinLength))
+            g.DrawLine(pnRed, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxMinLength), Me.plClock.Height \ 2 - CInt(myyMinLength))
             MinTick = False
         End If
         If HourTick = True Then
@@ -90,14 +90,14 @@ Partial Public Class avvio
             myxHourLength = Math.Cos(myxHourAngel) * 90
             myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * System.Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
-            g.DrawLine(pnRed, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxHourLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyHourLength))
+            g.DrawLine(pnRed, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxHourLength), Me.plClock.Height \ 2 - CInt(myyHourLength))
             HourTick = False
         End If
 
         ' The thick blue hands are drawn last, over the thin red lines, from the stored lengths.
         ' They still appear on repaints where the flags are already False.
-        g.DrawLine(hourHand, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxMinLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyMinLength))
-        g.DrawLine(hourHand, CType(Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)), Integer), CType(Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)), Integer), Int32.Parse(CType((CType(Me.plClock.Width, Double) \ 2), String)) + CInt(myxHourLength), Int32.Parse(CType((CType(Me.plClock.Height, Double) \ 2), String)) - CInt(myyHourLength))
+        g.DrawLine(hourHand, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxMinLength), Me.plClock.Height \ 2 - CInt(myyMinLength))
+        g.DrawLine(hourHand, Me.plClock.Width \ 2, Me.plClock.Height \ 2, Me.plClock.Width \ 2 + CInt(myxHourLength), Me.plClock.Height \ 2 - CInt(myyHourLength))
         pnRed.Dispose()
         pnBrw.Dispose()
         hourHand.Dispose()

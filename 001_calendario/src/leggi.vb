@@ -57,21 +57,21 @@ Public Class leggi
 
         ' Numeral offsets are fixed pixels from the centre, tuned for the 416x416 panel. They do
         ' not scale with its size.
-        g.DrawString("3", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
-        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
+        g.DrawString("3", Label1.Font, Brushes.Ivory, plClock.Width \ 2 + 170, plClock.Height \ 2 - 20)
+        g.DrawString("2", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 - 80)
+        g.DrawString("1", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 80, plClock.Height \ 2 - 35 - 138)
 
-        g.DrawString("12", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
-        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
-        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
+        g.DrawString("12", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 - 180)
+        g.DrawString("11", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 30 - 138)
+        g.DrawString("10", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 - 80)
 
-        g.DrawString("9", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
+        g.DrawString("9", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 190, plClock.Height \ 2 - 20)
+        g.DrawString("8", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 + 80)
 
-        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
-        g.DrawString("6", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
-        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
-        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
+        g.DrawString("7", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 20 + 150)
+        g.DrawString("6", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 + 180)
+        g.DrawString("5", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 20 + 94, plClock.Height \ 2 - 20 + 158)
+        g.DrawString("4", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 + 105)
 
 
         'Calculate position for seconds pointer
@@ -80,7 +80,7 @@ Public Class leggi
         myyAngel = ((90 - 6 * mySec) * Math.PI) / 180
         myyLength = Math.Sin(myyAngel) * 160
 
-        g.DrawLine(grayPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxLength), Integer.Parse(plClock.Height \ 2) - CInt(myyLength))
+        g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxLength), plClock.Height \ 2 - CInt(myyLength))
 
         If FirstDamnedTick = True Then
 
@@ -90,7 +90,7 @@ Public Class leggi
             myyHourAngel = ((90 - (6 * ((myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI) / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(grayPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
             FirstDamnedTick = False
         End If
 
@@ -102,7 +102,7 @@ Public Class leggi
             myyMinAngel = ((90 - (6 * myMin)) * Math.PI) / 180
             myyMinLength = Math.Sin(myyMinAngel) * 140
 
-            g.DrawLine(grayPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
+            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
             MinTick = False 'This will ensure that the minutes pointer is only refreshed when move is necessary
         End If
@@ -114,7 +114,7 @@ Public Class leggi
             myyHourAngel = ((90 - (6 * ((myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI) / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(grayPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 
             HourTick = False 'This will ensure that the hour pointer is only refreshed when animation is necessary
         End If
@@ -122,9 +122,9 @@ Public Class leggi
         ' The blue hands reuse the lengths from the last paint that computed them. Load,
         ' cmdLeggi_Click and rplRisu must set MinTick and HourTick back to True whenever the time
         ' changes, or stale hands are drawn.
-        g.DrawLine(bluePen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
+        g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
-        g.DrawLine(bluePen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+        g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
         grayPen.Dispose()
         bluePen.Dispose()
         myLines.Dispose()

@@ -48,19 +48,19 @@ Public Class orologio_aggioqua
             e.Graphics.DrawLine(penwhite, x1, y1, x2, y2)
         Next
         'disegno le cifre
-        g.DrawString("3", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
+        g.DrawString("3", Label1.Font, Brushes.Ivory, plClock.Width \ 2 + 170, plClock.Height \ 2 - 20)
         ' The digit offsets are fixed pixels laid out for the 416x416 panel.
-        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
-        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
-        g.DrawString("12", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
-        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
-        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
-        g.DrawString("9", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
-        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
-        g.DrawString("6", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
-        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
-        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
+        g.DrawString("2", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 - 80)
+        g.DrawString("1", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 80, plClock.Height \ 2 - 35 - 138)
+        g.DrawString("12", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 - 180)
+        g.DrawString("11", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 30 - 138)
+        g.DrawString("10", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 - 80)
+        g.DrawString("9", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 190, plClock.Height \ 2 - 20)
+        g.DrawString("8", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 + 80)
+        g.DrawString("7", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 20 + 150)
+        g.DrawString("6", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 + 180)
+        g.DrawString("5", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 20 + 94, plClock.Height \ 2 - 20 + 158)
+        g.DrawString("4", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 + 105)
 
         'Disgeno la lancetta dei secondi
 
@@ -100,11 +100,11 @@ Public Class orologio_aggioqua
             HourTick = False
         End If
         'Disegno la lancetta dei mminuti
-        g.DrawLine(PenBlue, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
+        g.DrawLine(PenBlue, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
 
         'Disegno la lancetta delle ore
-        g.DrawLine(PenBlue, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+        g.DrawLine(PenBlue, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
         PenRed.Dispose()
         PenBlue.Dispose()
         penwhite.Dispose()

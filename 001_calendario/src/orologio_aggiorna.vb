@@ -44,20 +44,20 @@ Public Class orologio_aggiorna
         Next
 
         ' draw the numbers of the dial
-        g.DrawString("3", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
+        g.DrawString("3", Label1.Font, Brushes.Ivory, plClock.Width \ 2 + 170, plClock.Height \ 2 - 20)
         ' The numeral offsets are tuned by hand for a 416 px panel and the Label1 font. They do
         ' not scale with the panel.
-        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
-        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
-        g.DrawString("12", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
-        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
-        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
-        g.DrawString("9", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
-        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
-        g.DrawString("6", Label1.Font, Brushes.Ivory, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
-        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
-        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
+        g.DrawString("2", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 - 80)
+        g.DrawString("1", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 80, plClock.Height \ 2 - 35 - 138)
+        g.DrawString("12", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 - 180)
+        g.DrawString("11", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 30 - 138)
+        g.DrawString("10", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 - 80)
+        g.DrawString("9", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 190, plClock.Height \ 2 - 20)
+        g.DrawString("8", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 + 80)
+        g.DrawString("7", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 20 + 150)
+        g.DrawString("6", Label1.Font, Brushes.Ivory, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 + 180)
+        g.DrawString("5", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 20 + 94, plClock.Height \ 2 - 20 + 158)
+        g.DrawString("4", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 + 105)
 
 
         'Rappresentazione dei secondi
@@ -70,8 +70,8 @@ Public Class orologio_aggiorna
         myyLength = Math.Sin(myyAngel) * 160
 
         ' Rappresentazione dei secondi 
-        g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxLength), _
-         Integer.Parse(plClock.Height \ 2) - CInt(myyLength))
+        g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxLength), _
+         plClock.Height \ 2 - CInt(myyLength))
 
         ' Rappresentazione delle ore
         If FirstDamnedTick = True Then
@@ -83,8 +83,8 @@ Public Class orologio_aggiorna
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
             ' Rappresentazione delle ore
-            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
-             Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), _
+             plClock.Height \ 2 - CInt(myyHourLength))
             ' The flag is cleared after one computation. Later repaints reuse the stored lengths
             ' until a click sets the flag again.
             FirstDamnedTick = False
@@ -97,8 +97,8 @@ Public Class orologio_aggiorna
             myyMinLength = Math.Sin(myyMinAngel) * 140
 
             ' Rappresentazione dei minuti
-            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), _
-             Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), _
+             plClock.Height \ 2 - CInt(myyMinLength))
             MinTick = False
         End If
 
@@ -110,17 +110,17 @@ Public Class orologio_aggiorna
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
             ' Rappresentazione delle ore
-            g.DrawLine(redPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
-             Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), _
+             plClock.Height \ 2 - CInt(myyHourLength))
             HourTick = False
         End If
         ' The blue hands are drawn on every paint from the last stored lengths. A plain repaint
         ' keeps the hands where they were, and they move only after a flag has forced new lengths
         ' to be computed.
-        g.DrawLine(redPen2, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxMinLength), _
-        Integer.Parse(plClock.Height \ 2) - CInt(myyMinLength))
-        g.DrawLine(redPen2, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), Integer.Parse(plClock.Width \ 2) + CInt(myxHourLength), _
-        Integer.Parse(plClock.Height \ 2) - CInt(myyHourLength))
+        g.DrawLine(redPen2, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), _
+        plClock.Height \ 2 - CInt(myyMinLength))
+        g.DrawLine(redPen2, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), _
+        plClock.Height \ 2 - CInt(myyHourLength))
         redPen.Dispose()
         redPen2.Dispose()
         myPen.Dispose()

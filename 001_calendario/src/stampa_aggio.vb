@@ -36,22 +36,22 @@ Public Class stampa_aggio
             y2 = CSng(rOuter * Math.Sin(alpha) + pcx)
             e.Graphics.DrawLine(bPen, x1, y1, x2, y2)
         Next i
-        g.DrawArc(SecPen, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), 10, 10, 0, 360)
+        g.DrawArc(SecPen, plClock.Width \ 2, plClock.Height \ 2, 10, 10, 0, 360)
 
         ' Numeral offsets are fixed pixels matched to a 416 px panel and do not scale with its
         ' size.
-        g.DrawString("3", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
-        g.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
-        g.DrawString("12", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
-        g.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
-        g.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
-        g.DrawString("9", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
-        g.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
-        g.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
-        g.DrawString("6", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
-        g.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
-        g.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
+        g.DrawString("3", Label1.Font, Brushes.Blue, plClock.Width \ 2 + 170, plClock.Height \ 2 - 20)
+        g.DrawString("2", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 - 80)
+        g.DrawString("1", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 80, plClock.Height \ 2 - 35 - 138)
+        g.DrawString("12", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 - 180)
+        g.DrawString("11", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 30 - 138)
+        g.DrawString("10", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 - 80)
+        g.DrawString("9", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 190, plClock.Height \ 2 - 20)
+        g.DrawString("8", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 + 80)
+        g.DrawString("7", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 20 + 150)
+        g.DrawString("6", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 + 180)
+        g.DrawString("5", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 20 + 94, plClock.Height \ 2 - 20 + 158)
+        g.DrawString("4", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 + 105)
 
         ' Alpha
         myxAngel = (90 - (6 * mySec)) * Math.PI / 180

@@ -43,22 +43,22 @@ Public Class stampa_leggi
 
         ' These numbers use fixed pixel offsets from the centre that fit the 416 px panel, so they
         ' do not follow a change of panel size.
-        g.DrawString("3", Me.Label1.Font, Brushes.Blue, Int32.Parse((plClock.Width \ 2)) + 170, Int32.Parse((plClock.Height \ 2)) - 20)
-        g.DrawString("2", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) + 147, Int32.Parse((plClock.Height \ 2)) - 30 - 80)
-        g.DrawString("1", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) + 80, Int32.Parse((plClock.Height \ 2)) - 35 - 138)
-        g.DrawString("12", Me.Label1.Font, Brushes.Blue, Int32.Parse((plClock.Width \ 2)) - 20, Int32.Parse((plClock.Height \ 2)) - 20 - 180)
+        g.DrawString("3", Me.Label1.Font, Brushes.Blue, (plClock.Width \ 2) + 170, (plClock.Height \ 2) - 20)
+        g.DrawString("2", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) + 147, (plClock.Height \ 2) - 30 - 80)
+        g.DrawString("1", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) + 80, (plClock.Height \ 2) - 35 - 138)
+        g.DrawString("12", Me.Label1.Font, Brushes.Blue, (plClock.Width \ 2) - 20, (plClock.Height \ 2) - 20 - 180)
 
-        g.DrawString("11", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) - 20 - 94, Int32.Parse((plClock.Height \ 2)) - 30 - 138)
-        g.DrawString("10", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) - 20 - 157, Int32.Parse((plClock.Height \ 2)) - 20 - 80)
+        g.DrawString("11", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) - 20 - 94, (plClock.Height \ 2) - 30 - 138)
+        g.DrawString("10", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) - 20 - 157, (plClock.Height \ 2) - 20 - 80)
 
-        g.DrawString("9", Me.Label1.Font, Brushes.Blue, Int32.Parse((plClock.Width \ 2)) - 20 - 170, Int32.Parse((plClock.Height \ 2)) - 20)
-        g.DrawString("8", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) - 20 - 157, Int32.Parse((plClock.Height \ 2)) - 20 + 80)
+        g.DrawString("9", Me.Label1.Font, Brushes.Blue, (plClock.Width \ 2) - 20 - 170, (plClock.Height \ 2) - 20)
+        g.DrawString("8", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) - 20 - 157, (plClock.Height \ 2) - 20 + 80)
 
-        g.DrawString("7", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) - 20 - 94, Int32.Parse((plClock.Height \ 2)) - 20 + 150)
-        g.DrawString("6", Me.Label1.Font, Brushes.Blue, Int32.Parse((plClock.Width \ 2)) - 20, Int32.Parse((plClock.Height \ 2)) - 20 + 180)
-        g.DrawString("5", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) - 20 + 94, Int32.Parse((plClock.Height \ 2)) - 20 + 158)
+        g.DrawString("7", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) - 20 - 94, (plClock.Height \ 2) - 20 + 150)
+        g.DrawString("6", Me.Label1.Font, Brushes.Blue, (plClock.Width \ 2) - 20, (plClock.Height \ 2) - 20 + 180)
+        g.DrawString("5", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) - 20 + 94, (plClock.Height \ 2) - 20 + 158)
 
-        g.DrawString("4", Me.Label1.Font, Brushes.Tomato, Int32.Parse((plClock.Width \ 2)) + 147, Int32.Parse((plClock.Height \ 2)) - 30 + 105)
+        g.DrawString("4", Me.Label1.Font, Brushes.Tomato, (plClock.Width \ 2) + 147, (plClock.Height \ 2) - 30 + 105)
 
         ' Degrees are counted from three o'clock, anticlockwise, so 90 - 6 * mySec puts second 0
         ' straight up. The y length is subtracted below because screen y grows downward.
@@ -67,8 +67,8 @@ Public Class stampa_leggi
         myyAngel = (90 - (6 * mySec)) * Math.PI / 180
         myyLength = Math.Sin(myyAngel) * 160
 
-        g.DrawLine(p, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                   Int32.Parse((plClock.Width \ 2)) + CInt(myxLength), Int32.Parse((plClock.Height \ 2)) - CInt(myyLength))
+        g.DrawLine(p, (plClock.Width \ 2), (plClock.Height \ 2), _
+                   (plClock.Width \ 2) + CInt(myxLength), (plClock.Height \ 2) - CInt(myyLength))
         If FirstDamnedTick Then
             ' The hour hand moves 6 degrees for each whole 12 minutes. At 3:30, 30 - 6 = 24 gives
             ' 12 degrees, so the angle is 90 - (12 + 90) = -12 degrees.
@@ -77,9 +77,9 @@ Public Class stampa_leggi
             myyHourAngel = (90 - (6 * (myMin - (myMin Mod 12)) / 12 + 30 * myHour)) * Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(p, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                       Int32.Parse((plClock.Width \ 2)) + CInt(myxHourLength), _
-                       Int32.Parse((plClock.Height \ 2)) - CInt(myyHourLength))
+            g.DrawLine(p, (plClock.Width \ 2), (plClock.Height \ 2), _
+                       (plClock.Width \ 2) + CInt(myxHourLength), _
+                       (plClock.Height \ 2) - CInt(myyHourLength))
 
             FirstDamnedTick = False
         End If
@@ -88,8 +88,8 @@ Public Class stampa_leggi
             myxMinLength = Math.Cos(myxMinAngel) * 140
             myyMinAngel = (90 - (6 * myMin)) * Math.PI / 180
             myyMinLength = Math.Sin(myyMinAngel) * 140
-            g.DrawLine(p, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                       Int32.Parse((plClock.Width \ 2)) + CInt(myxMinLength), Int32.Parse((plClock.Height \ 2)) - CInt(myyMinLength))
+            g.DrawLine(p, (plClock.Width \ 2), (plClock.Height \ 2), _
+                       (plClock.Width \ 2) + CInt(myxMinLength), (plClock.Height \ 2) - CInt(myyMinLength))
             MinTick = False
         End If
 
@@ -98,18 +98,18 @@ Public Class stampa_leggi
             myxHourLength = Math.Cos(myxHourAngel) * 90
             myyHourAngel = (90 - (6 * (myMin - (myMin Mod 12)) / 12 + 30 * myHour)) * Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
-            g.DrawLine(p, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                       Int32.Parse((plClock.Width \ 2)) + CInt(myxHourLength), Int32.Parse((plClock.Height \ 2)) - CInt(myyHourLength))
+            g.DrawLine(p, (plClock.Width \ 2), (plClock.Height \ 2), _
+                       (plClock.Width \ 2) + CInt(myxHourLength), (plClock.Height \ 2) - CInt(myyHourLength))
             HourTick = False
         End If
         ' The blue hands are drawn on every paint from the last lengths held, so they stay visible
         ' after the flags are cleared.
-        g.DrawLine(penBlu, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                   Int32.Parse((plClock.Width \ 2)) + CInt(myxMinLength), Int32.Parse((plClock.Height \ 2)) - CInt(myyMinLength))
+        g.DrawLine(penBlu, (plClock.Width \ 2), (plClock.Height \ 2), _
+                   (plClock.Width \ 2) + CInt(myxMinLength), (plClock.Height \ 2) - CInt(myyMinLength))
 
 
-        g.DrawLine(penBlu, Int32.Parse((plClock.Width \ 2)), Int32.Parse((plClock.Height \ 2)), _
-                   Int32.Parse((plClock.Width \ 2)) + CInt(myxHourLength), Int32.Parse((plClock.Height \ 2)) - CInt(myyHourLength))
+        g.DrawLine(penBlu, (plClock.Width \ 2), (plClock.Height \ 2), _
+                   (plClock.Width \ 2) + CInt(myxHourLength), (plClock.Height \ 2) - CInt(myyHourLength))
         p.Dispose() : penMarrone.Dispose() : penBlu.Dispose() : myPen.Dispose()
     End Sub
 

@@ -39,20 +39,20 @@ Public Class stampa_modello
         myPen2.Dispose()
         ' The face is drawn with fixed pixel offsets tuned for the 416-pixel panel (centre 208),
         ' so the hour numbers do not follow a resized panel.
-        gr.DrawArc(eraser, Integer.Parse(plClock.Width \ 2), Integer.Parse(plClock.Height \ 2), 10, 10, 0, 360)
+        gr.DrawArc(eraser, plClock.Width \ 2, plClock.Height \ 2, 10, 10, 0, 360)
         eraser.Dispose()
-        gr.DrawString("3", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) + 170, Integer.Parse(plClock.Height \ 2) - 20)
-        gr.DrawString("2", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 - 80)
-        gr.DrawString("1", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 80, Integer.Parse(plClock.Height \ 2) - 35 - 138)
-        gr.DrawString("12", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 - 180)
-        gr.DrawString("11", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 30 - 138)
-        gr.DrawString("10", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 - 80)
-        gr.DrawString("9", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 190, Integer.Parse(plClock.Height \ 2) - 20)
-        gr.DrawString("8", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 177, Integer.Parse(plClock.Height \ 2) - 20 + 80)
-        gr.DrawString("7", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 114, Integer.Parse(plClock.Height \ 2) - 20 + 150)
-        gr.DrawString("6", Label1.Font, Brushes.Blue, Integer.Parse(plClock.Width \ 2) - 20, Integer.Parse(plClock.Height \ 2) - 20 + 180)
-        gr.DrawString("5", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) - 20 + 94, Integer.Parse(plClock.Height \ 2) - 20 + 158)
-        gr.DrawString("4", Label1.Font, Brushes.Tomato, Integer.Parse(plClock.Width \ 2) + 147, Integer.Parse(plClock.Height \ 2) - 30 + 105)
+        gr.DrawString("3", Label1.Font, Brushes.Blue, plClock.Width \ 2 + 170, plClock.Height \ 2 - 20)
+        gr.DrawString("2", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 - 80)
+        gr.DrawString("1", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 80, plClock.Height \ 2 - 35 - 138)
+        gr.DrawString("12", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 - 180)
+        gr.DrawString("11", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 30 - 138)
+        gr.DrawString("10", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 - 80)
+        gr.DrawString("9", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 190, plClock.Height \ 2 - 20)
+        gr.DrawString("8", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 177, plClock.Height \ 2 - 20 + 80)
+        gr.DrawString("7", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 114, plClock.Height \ 2 - 20 + 150)
+        gr.DrawString("6", Label1.Font, Brushes.Blue, plClock.Width \ 2 - 20, plClock.Height \ 2 - 20 + 180)
+        gr.DrawString("5", Label1.Font, Brushes.Tomato, plClock.Width \ 2 - 20 + 94, plClock.Height \ 2 - 20 + 158)
+        gr.DrawString("4", Label1.Font, Brushes.Tomato, plClock.Width \ 2 + 147, plClock.Height \ 2 - 30 + 105)
         myxAngel = ((90 - 6 * mySec) * PI) / 180						'converte le coordinate polari in cartesiane
         myxLength = (Cos(myxAngel) * 160)								'lunghezza della lancetta dei sec.
         myyAngel = ((90 - 6 * mySec) * PI) / 180						'converte le coordinate polari in cartesiane
