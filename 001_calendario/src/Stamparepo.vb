@@ -38,10 +38,10 @@ Public Class Stamparepo
    Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
       Me.Close()
    End Sub
-   Private Sub Form1_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+   Private Sub Stamparepo_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
       Cursor = Cursors.Default
    End Sub
-   Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+   Private Sub Stamparepo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
    End Sub
 End Class

@@ -167,7 +167,7 @@ Partial Public Class avvio
         plClock.Refresh()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub avvio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' intScreenHeigth holds the working-area width and intScreenWidth the height. The test
         ' below is therefore width under 800 or height under 600, matching the borderless 800 x
         ' 600 form.

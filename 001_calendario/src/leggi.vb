@@ -136,7 +136,7 @@ Public Class leggi
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub leggi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         etiOra.Text = "00.00.00"
         ' contaese counts the reading on screen, so it starts at 1 and feeds the error percentage

@@ -112,13 +112,13 @@ Public Class orologio_aggioqua
 
 
 
-    Private Sub leggi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub orologio_aggioqua_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         cmin = True
 
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub orologio_aggioqua_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         aggiorna = False
 
         contaese = 1

@@ -126,12 +126,12 @@ Public Class orologio_aggiorna
         myPen.Dispose()
     End Sub
 
-    Private Sub leggi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub orologio_aggiorna_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         csec = True
         cmin = True
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub orologio_aggiorna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         aggiorna = True
         ' The reading shown at load already counts as the first reading.
         contaese = 1
@@ -263,7 +263,7 @@ Public Class orologio_aggiorna
 
     Private Sub rplRisu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplRisu.SelectedIndexChanged
         Dim testo As String = rplRisu.SelectedItem
-        ' This parsing depends on the "00.00.00" format built in Form1_Load. "07.05.42" gives hour
+        ' This parsing depends on the "00.00.00" format built in orologio_aggiorna_Load. "07.05.42" gives hour
         ' 7, minute 5 and second 42.
         mySec = CInt(Microsoft.VisualBasic.Right(testo, 2))
         myHour = CInt(Microsoft.VisualBasic.Left(testo, 2))

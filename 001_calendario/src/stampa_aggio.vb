@@ -99,12 +99,12 @@ Public Class stampa_aggio
 
     End Sub
 
-    Private Sub avvio_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub stampa_aggio_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         plClock.Refresh()
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub stampa_aggio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         etiData.Text = Format(Now, "long date")
         ' -1 is what CInt yields for True.
         If CInt(aggiorna) = -1 Then

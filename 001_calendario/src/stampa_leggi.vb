@@ -113,7 +113,7 @@ Public Class stampa_leggi
         p.Dispose() : penMarrone.Dispose() : penBlu.Dispose() : myPen.Dispose()
     End Sub
 
-    Private Sub avvio_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub stampa_leggi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' disegna immediatamente le lancette
         MinTick = -1
         HourTick = -1
@@ -122,7 +122,7 @@ Public Class stampa_leggi
         plClock.Refresh()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub stampa_leggi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         etiData.Text = Format(Now, "long date")
     End Sub
 

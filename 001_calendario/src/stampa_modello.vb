@@ -84,12 +84,12 @@ Public Class stampa_modello
         End If
     End Sub
 
-    Private Sub avvio_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub stampa_modello_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Refresh repaints the clock face at once each time the window is reactivated.
         plClock.Refresh()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub stampa_modello_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         etiTempo.Text = "___ . ___ . ___"
     End Sub
 

@@ -63,13 +63,13 @@ Public Class Stampa_compo
     End Sub
 
 
-    Private Sub Form1_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
+    Private Sub Stampa_compo_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         ' Set on every activation, so F1 opens the help file under lingua_ita.mypath.
         HelpProvider1.HelpNamespace = lingua_ita.mypath & "\componi_testi.chm"
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub Stampa_compo_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Dim cnt As Integer
         Dim indice As Integer
         Dim txt1 As String

@@ -46,10 +46,10 @@ Public Class acrosta
     Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
         Me.Close()
     End Sub
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub acrosta_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub acrosta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles MyBase.Load
         Dim rs As OleDbDataReader
         Dim comm As OleDbCommand

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class grafo_esplora
 
-    Private Sub grafo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub grafo_esplora_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim colonne As Integer
         Dim sinapsi As OleDbCommand
         Dim db As OleDbConnection

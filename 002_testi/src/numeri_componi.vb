@@ -23,7 +23,7 @@ Public Class numeri_componi
     ''' Activated can fire many times. Counters and lists are reset on every pass so the counts
     ''' never accumulate.
     ''' </summary>
-    Private Sub numeri_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub numeri_componi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         Dim misegno As String
         misegno = ""
@@ -203,7 +203,7 @@ Public Class numeri_componi
     ''' Runs once, before the first Activated. It copies the composed text and title from
     ''' testo_componi, so the window reflects the text as it was when opened.
     ''' </summary>
-    Private Sub numeri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub numeri_componi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Cursor = Cursors.AppStarting
         HelpProvider1.HelpNamespace = mypath & "\componi_testi.chm"
         etiNome.Text = testo_componi.etiNome.Text

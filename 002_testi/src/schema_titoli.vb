@@ -5,12 +5,12 @@ Public Class schema_titoli
     ''' Runs on every activation, also when the print dialog closes, so typing goes straight back to
     ''' the search box.
     ''' </summary>
-    Private Sub titoli_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub schema_titoli_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Cursor = Cursors.Default
         txtCerca.Focus()
     End Sub
 
-    Private Sub titoli_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub schema_titoli_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.AppStarting
         ' At start the grid is filled with the whole stored table of titles.
         Me.PAROLETableAdapter.Fill(Me.FrasiDataSet.PAROLE)

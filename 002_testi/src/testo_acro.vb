@@ -17,7 +17,7 @@ Public Class testo_acro
     ''' dialog closes. The caret returns to the end of the first box while composing, or to the end
     ''' of the main text otherwise.
     ''' </summary>
-    Private Sub testo_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub testo_acro_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Cursor = Cursors.Default
         If crnAcro.Visible = True Then
             TextBox1.Focus()
@@ -34,7 +34,7 @@ Public Class testo_acro
     ''' file and the starting folder of the file dialogs depend on it. The selection font and colour are set
     ''' before avvia, so the first text written into txtText uses them.
     ''' </summary>
-    Private Sub testo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub testo_acro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         mypath = Application.StartupPath
         HelpProvider1.HelpNamespace = mypath & "\tuoiacrostici.chm"
         Me.txtText.SelectionFont = FontDialog1.Font

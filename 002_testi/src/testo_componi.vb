@@ -13,7 +13,7 @@ Public Class testo_componi
     ''' dialogs close. The selection font and colour are reset from FontDialog1 and accendi is
     ''' cleared, then PGDN moves the caret down in the text.
     ''' </summary>
-    Private Sub testo_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub testo_componi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Cursor = Cursors.Default
         mypath = Application.StartupPath
         ' The help file is expected in the program folder.
@@ -30,7 +30,7 @@ Public Class testo_componi
     ''' The layout is designed for an 800 x 600 client area, so smaller working areas are refused
     ''' before any data is read.
     ''' </summary>
-    Private Sub testo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub testo_componi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim altezza, larg As Integer
         Dim myHeight, myWidth As Integer
         myWidth = My.Computer.Screen.WorkingArea.Size.Width

@@ -16,7 +16,7 @@ Public Class testo_sor
     Public contapunto As Int16
     Public contaperso As Int16
 
-    Private Sub testo_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub testo_sor_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim file_nome As String
 
 
@@ -43,7 +43,7 @@ Public Class testo_sor
     ''' <summary>
     ''' This loads every phrase into the hidden rplEspre, which is the pool for the surprises.
     ''' </summary>
-    Private Sub testo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub testo_sor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '''carica le frasi
         Dim comando As System.Data.OleDb.OleDbCommand
         Dim connessione As System.Data.OleDb.OleDbConnection

@@ -152,11 +152,11 @@ Public Class vocapiù
     ''' <summary>
     ''' The button shows its text only while the pointer is over it.
     ''' </summary>
-    Private Sub cmdFine_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFinebis.MouseEnter
+    Private Sub cmdFinebis_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFinebis.MouseEnter
         cmdFinebis.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
     End Sub
 
-    Private Sub cmdFine_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFinebis.MouseLeave
+    Private Sub cmdFinebis_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFinebis.MouseLeave
         cmdFinebis.DisplayStyle = ToolStripItemDisplayStyle.Image
     End Sub
 
