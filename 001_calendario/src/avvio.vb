@@ -168,18 +168,16 @@ Partial Public Class avvio
     End Sub
 
     Private Sub avvio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' intScreenHeigth holds the working-area width and intScreenWidth the height. The test
-        ' below is therefore width under 800 or height under 600, matching the borderless 800 x
-        ' 600 form.
-        Dim intScreenHeigth As Integer = My.Computer.Screen.WorkingArea.Size.Width
-        Dim intScreenWidth As Integer = My.Computer.Screen.WorkingArea.Size.Height
+        ' The working area must hold the borderless 800 x 600 form.
+        Dim intScreenWidth As Integer = My.Computer.Screen.WorkingArea.Size.Width
+        Dim intScreenHeight As Integer = My.Computer.Screen.WorkingArea.Size.Height
         etiLink.Values.ExtraText = Format(Now, "long date")
         FirstDamnedTick = True
         MinTick = True
         HourTick = True
-        If intScreenHeigth < 800 Or intScreenWidth < 600 Then
+        If intScreenWidth < 800 Or intScreenHeight < 600 Then
             MsgBox("Le dimensioni dello schermo non permettono di avviare correttamente il programma." & vbNewLine & _
-                   "La risoluzione minima richiesta corrisponde a: 800 x 600 punti", vbCritical, Format(intScreenHeigth, "") & " x " & Format(intScreenWidth, ""))
+                   "La risoluzione minima richiesta corrisponde a: 800 x 600 punti", vbCritical, Format(intScreenWidth, "") & " x " & Format(intScreenHeight, ""))
             ' End stops the program at once, so nothing after Close runs.
             Me.Close()
             End

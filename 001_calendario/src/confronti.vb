@@ -152,10 +152,8 @@ Public Class confronti
         Dim months As Long
         Dim years As Long
 
-        ' primadate holds the end date and secondDate the start; every message below relies on
-        ' this order.
-        primadate = dtpFine.Value
-        secondDate = dtpDa.Value
+        dataFine = dtpFine.Value
+        dataInizio = dtpDa.Value
 
         'Controllo sulla coerenza delle date 
         'nel senso che la prima indica l'inizio del periodo, la seconda la fine
@@ -169,44 +167,44 @@ Public Class confronti
         End If
 
         'Elementi grafici
-        etiDaA.Text = "Da " + FormatDateTime(secondDate, DateFormat.LongDate) + " a " + FormatDateTime(primadate, DateFormat.LongDate)
+        etiDaA.Text = "Da " + FormatDateTime(dataInizio, DateFormat.LongDate) + " a " + FormatDateTime(dataFine, DateFormat.LongDate)
         'Stampare
-        Stamparepo.RichTextBoxPrintCtrl1.Text = "Intervallo di tempo:" + Environment.NewLine + "Da " + FormatDateTime(secondDate, DateFormat.LongDate) + " a " + FormatDateTime(primadate, DateFormat.LongDate) + Environment.NewLine + Environment.NewLine
+        Stamparepo.RichTextBoxPrintCtrl1.Text = "Intervallo di tempo:" + Environment.NewLine + "Da " + FormatDateTime(dataInizio, DateFormat.LongDate) + " a " + FormatDateTime(dataFine, DateFormat.LongDate) + Environment.NewLine + Environment.NewLine
 
         'Coinvolge un anno bisestile ?
         Dim GC As System.Globalization.Calendar = New System.Globalization.GregorianCalendar()
 
         ' tempo is shared by both dates and chosen by comparing the year with the current one, so
         ' it is recomputed before the end date is described.
-        If secondDate.Year < Now.Year Then
+        If dataInizio.Year < Now.Year Then
             tempo = " era "
-        ElseIf secondDate.Year = Now.Year Then
+        ElseIf dataInizio.Year = Now.Year Then
             tempo = " è "
-        ElseIf secondDate.Year > Now.Year Then
+        ElseIf dataInizio.Year > Now.Year Then
             tempo = " sarà "
         End If
-        If GC.IsLeapYear(secondDate.Year) Then
-            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & secondDate.Year & tempo & "bisestile."
-            etiBise.Text = "L'anno " & secondDate.Year & tempo & "bisestile."
+        If GC.IsLeapYear(dataInizio.Year) Then
+            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & dataInizio.Year & tempo & "bisestile."
+            etiBise.Text = "L'anno " & dataInizio.Year & tempo & "bisestile."
         Else
-            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & secondDate.Year & " NON" & tempo & "bisestile."
-            etiBise.Text = "L'anno " & secondDate.Year & " NON" & tempo & "bisestile."
+            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & dataInizio.Year & " NON" & tempo & "bisestile."
+            etiBise.Text = "L'anno " & dataInizio.Year & " NON" & tempo & "bisestile."
         End If
         Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + Environment.NewLine
 
-        If primadate.Year < Now.Year Then
+        If dataFine.Year < Now.Year Then
             tempo = " era "
-        ElseIf primadate.Year = Now.Year Then
+        ElseIf dataFine.Year = Now.Year Then
             tempo = " è "
-        ElseIf primadate.Year > Now.Year Then
+        ElseIf dataFine.Year > Now.Year Then
             tempo = " sarà "
         End If
-        If GC.IsLeapYear(primadate.Year) Then
-            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & primadate.Year & tempo & "bisestile."
-            etiBise.Text = etiBise.Text + Environment.NewLine + "L'anno " & primadate.Year & tempo & "bisestile."
+        If GC.IsLeapYear(dataFine.Year) Then
+            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & dataFine.Year & tempo & "bisestile."
+            etiBise.Text = etiBise.Text + Environment.NewLine + "L'anno " & dataFine.Year & tempo & "bisestile."
         Else
-            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & primadate.Year & " NON" & tempo & "bisestile."
-            etiBise.Text = etiBise.Text + Environment.NewLine + "L'anno " & primadate.Year & " NON" & tempo & "bisestile."
+            Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "L'anno " & dataFine.Year & " NON" & tempo & "bisestile."
+            etiBise.Text = etiBise.Text + Environment.NewLine + "L'anno " & dataFine.Year & " NON" & tempo & "bisestile."
         End If
         GC = Nothing
 
@@ -218,11 +216,11 @@ Public Class confronti
         Dim dtAfter As Date
         ' define which is the earliest date
         If dtpDa.Value < dtpFine.Value Then
-            dtBefore = secondDate
-            dtAfter = primadate
+            dtBefore = dataInizio
+            dtAfter = dataFine
         Else
-            dtBefore = primadate
-            dtAfter = secondDate
+            dtBefore = dataFine
+            dtAfter = dataInizio
         End If
 
         ' Appends the duration after the leap-year lines, so this call fixes its place in the
@@ -233,20 +231,20 @@ Public Class confronti
         ' count calendar boundaries crossed: 31 December to 1 January gives 1 year here but 0
         ' years in DateDiffInYMD.
         msg = msg & "anni: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Year, primadate, secondDate)), "###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Year, dataFine, dataInizio)), "###,###,##0") & Environment.NewLine
         msg = msg & "mesi: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Month, primadate, secondDate)), "###,###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Month, dataFine, dataInizio)), "###,###,###,##0") & Environment.NewLine
         ' DateInterval.Weekday counts whole 7-day periods.
         msg = msg & "settimane: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Weekday, primadate, secondDate)), "###,###,###,###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Weekday, dataFine, dataInizio)), "###,###,###,###,###,##0") & Environment.NewLine
         msg = msg & "giorni: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Day, primadate, secondDate)), "###,###,###,###,###,##0") & Environment.NewLine & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Day, dataFine, dataInizio)), "###,###,###,###,###,##0") & Environment.NewLine & Environment.NewLine
         msg = msg & "ore: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Hour, primadate, secondDate)), "###,###,###,###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Hour, dataFine, dataInizio)), "###,###,###,###,###,##0") & Environment.NewLine
         msg = msg & "minuti: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Minute, primadate, secondDate)), "###,###,###,###,###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Minute, dataFine, dataInizio)), "###,###,###,###,###,###,##0") & Environment.NewLine
         msg = msg & "secondi: " & _
-        Format(Math.Abs(DateDiff(DateInterval.Second, primadate, secondDate)), "###,###,###,###,###,###,##0") & Environment.NewLine
+        Format(Math.Abs(DateDiff(DateInterval.Second, dataFine, dataInizio)), "###,###,###,###,###,###,##0") & Environment.NewLine
         etiMisura.Text = msg
         Stamparepo.RichTextBoxPrintCtrl1.Text = Stamparepo.RichTextBoxPrintCtrl1.Text + "Tempo misurato in:" & Environment.NewLine & msg
 

@@ -20,7 +20,7 @@ Public Class leggi
         Dim MyJ As Integer
         'Redraw Clock when Sub is called
 
-        Dim grayPen As New Pen(Brushes.Red, 1)
+        Dim redPen As New Pen(Brushes.Red, 1)
         Dim bluePen As New Pen(Brushes.Blue, 4)
 
         Dim g As Graphics = e.Graphics
@@ -80,7 +80,7 @@ Public Class leggi
         myyAngel = ((90 - 6 * mySec) * Math.PI) / 180
         myyLength = Math.Sin(myyAngel) * 160
 
-        g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxLength), plClock.Height \ 2 - CInt(myyLength))
+        g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxLength), plClock.Height \ 2 - CInt(myyLength))
 
         If FirstDamnedTick = True Then
 
@@ -90,7 +90,7 @@ Public Class leggi
             myyHourAngel = ((90 - (6 * ((myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI) / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
             FirstDamnedTick = False
         End If
 
@@ -102,7 +102,7 @@ Public Class leggi
             myyMinAngel = ((90 - (6 * myMin)) * Math.PI) / 180
             myyMinLength = Math.Sin(myyMinAngel) * 140
 
-            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
             MinTick = False 'This will ensure that the minutes pointer is only refreshed when move is necessary
         End If
@@ -114,7 +114,7 @@ Public Class leggi
             myyHourAngel = ((90 - (6 * ((myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI) / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(grayPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
+            g.DrawLine(redPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 
             HourTick = False 'This will ensure that the hour pointer is only refreshed when animation is necessary
         End If
@@ -125,7 +125,7 @@ Public Class leggi
         g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
         g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
-        grayPen.Dispose()
+        redPen.Dispose()
         bluePen.Dispose()
         myLines.Dispose()
 
@@ -145,14 +145,14 @@ Public Class leggi
         rplRisu.Visible = False
         rplRisu.Items.Clear()
         Randomize()
-        Dim [myClass] As New Random
+        Dim myRnd As New Random
 
 
         ' The upper bound of Next is exclusive, so seconds and minutes fall in 0 to 59 and the
         ' hour in 0 to 11.
-        mySec = [myClass].Next(0, 60)
-        myMin = [myClass].Next(0, 60)
-        myHour = [myClass].Next(0, 12)
+        mySec = myRnd.Next(0, 60)
+        myMin = myRnd.Next(0, 60)
+        myHour = myRnd.Next(0, 12)
 
         sec = 0
         min = 0
@@ -162,7 +162,7 @@ Public Class leggi
         minu.Value = 0
         seco.Value = 0
 
-        [myClass] = Nothing
+        myRnd = Nothing
 
         FirstDamnedTick = True 'Must be set for initial call to Clock sub
         MinTick = -1
@@ -191,12 +191,12 @@ Public Class leggi
         Randomize()
         etiOra.ForeColor = Color.White
 
-        Dim [myClass] As New Random
+        Dim myRnd As New Random
 
 
-        mySec = [myClass].Next(0, 60)
-        myMin = [myClass].Next(0, 60)
-        myHour = [myClass].Next(0, 12)
+        mySec = myRnd.Next(0, 60)
+        myMin = myRnd.Next(0, 60)
+        myHour = myRnd.Next(0, 12)
 
         sec = 0
         min = 0
@@ -206,7 +206,7 @@ Public Class leggi
         minu.Value = 0
         seco.Value = 0
 
-        [myClass] = Nothing
+        myRnd = Nothing
 
         FirstDamnedTick = True 'Must be set for initial call to Clock sub
         MinTick = -1

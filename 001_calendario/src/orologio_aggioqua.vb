@@ -24,7 +24,7 @@ Public Class orologio_aggioqua
         Dim radius1 As Single = 0.35 * plClock.Width
         Dim radius2 As Single = 0.225 * plClock.Width
         Dim cx As Single = plClock.Width / 2
-        Dim cy As Single = 0.45 * plClock.Width
+        Dim rOuter As Single = 0.45 * plClock.Width
         Dim penwhite As New Pen(Color.GreenYellow)
         For i As Integer = 0 To 59
             ' i = 0 points straight up. Because screen y grows downward, rising i runs clockwise.
@@ -33,8 +33,7 @@ Public Class orologio_aggioqua
             Dim y1 As Single
             ' Every fifth tick starts at the shorter radius2, so hour marks come out longer. On
             ' the 416 panel minute ticks run from 145.6 to 187.2 pixels from the centre, hour
-            ' ticks from 93.6. Here cy serves as the outer radius, and cx is the centre on both
-            ' axes.
+            ' ticks from 93.6. cx is the centre on both axes.
             If i = 0 Or i = 5 Or i = 10 Or i = 15 Or i = 20 Or i = 25 Or i = 30 Or i = 35 _
             Or i = 40 Or i = 45 Or i = 50 Or i = 55 Then
                 x1 = radius2 * Math.Cos(theta) + cx
@@ -43,8 +42,8 @@ Public Class orologio_aggioqua
                 x1 = radius1 * Math.Cos(theta) + cx
                 y1 = radius1 * Math.Sin(theta) + cx
             End If
-            Dim x2 As Single = cy * Math.Cos(theta) + cx
-            Dim y2 As Single = cy * Math.Sin(theta) + cx
+            Dim x2 As Single = rOuter * Math.Cos(theta) + cx
+            Dim y2 As Single = rOuter * Math.Sin(theta) + cx
             e.Graphics.DrawLine(penwhite, x1, y1, x2, y2)
         Next
         'disegno le cifre

@@ -8,7 +8,7 @@ Public Class orologio_aggiorna
         'disegna l'orologio
 
         Dim redPen As Pen = New Pen(Brushes.Red, 1) 'penna di colore rosso dello spessore 1
-        Dim redPen2 As Pen = New Pen(Brushes.Blue, 4) 'penna di colore blu dello spessore 4
+        Dim bluePen As Pen = New Pen(Brushes.Blue, 4) 'penna di colore blu dello spessore 4
 
         Dim g As Graphics = e.Graphics
         'Facciamo il disegno del quadrante
@@ -117,12 +117,12 @@ Public Class orologio_aggiorna
         ' The blue hands are drawn on every paint from the last stored lengths. A plain repaint
         ' keeps the hands where they were, and they move only after a flag has forced new lengths
         ' to be computed.
-        g.DrawLine(redPen2, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), _
+        g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), _
         plClock.Height \ 2 - CInt(myyMinLength))
-        g.DrawLine(redPen2, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), _
+        g.DrawLine(bluePen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), _
         plClock.Height \ 2 - CInt(myyHourLength))
         redPen.Dispose()
-        redPen2.Dispose()
+        bluePen.Dispose()
         myPen.Dispose()
     End Sub
 

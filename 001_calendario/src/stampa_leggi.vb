@@ -8,9 +8,9 @@ Public Class stampa_leggi
 
         ' Radii are fractions of the panel width; at 416 px they are 145.6, 93.6 and 187.2, with
         ' the centre at 208.
-        Dim sides As Single = CSng(0.35 * plClock.Width)
-        Dim penne As Single = CSng(0.225 * plClock.Width)
-        Dim orizzdue As Single = CSng(0.45 * plClock.Width)
+        Dim rInnerSec As Single = CSng(0.35 * plClock.Width)
+        Dim rInnerHour As Single = CSng(0.225 * plClock.Width)
+        Dim rOuter As Single = CSng(0.45 * plClock.Width)
         Dim centro As Single = CSng(plClock.Width / 2)
 
         Dim myPen As New Pen(Color.Black)
@@ -26,16 +26,16 @@ Public Class stampa_leggi
             ' about 94 px against about 42 px for the others.
             If i = 0 Or i = 5 Or i = 10 Or i = 15 Or i = 20 Or i = 25 Or i = 30 Or i = 35 Or i = 40 Or i = 45 Or i = 50 _
                   Or i = 55 Then
-                x1 = CSng(penne * Math.Cos(angle) + centro)
-                y1 = CSng(penne * Math.Sin(angle) + centro)
+                x1 = CSng(rInnerHour * Math.Cos(angle) + centro)
+                y1 = CSng(rInnerHour * Math.Sin(angle) + centro)
             Else
-                x1 = CSng(sides * Math.Cos(angle) + centro)
-                y1 = CSng(sides * Math.Sin(angle) + centro)
+                x1 = CSng(rInnerSec * Math.Cos(angle) + centro)
+                y1 = CSng(rInnerSec * Math.Sin(angle) + centro)
 
             End If
 
-            Dim x2 As Single = CSng(orizzdue * Math.Cos(angle) + centro)
-            Dim y2 As Single = CSng(orizzdue * Math.Sin(angle) + centro)
+            Dim x2 As Single = CSng(rOuter * Math.Cos(angle) + centro)
+            Dim y2 As Single = CSng(rOuter * Math.Sin(angle) + centro)
 
             e.Graphics.DrawLine(myPen, x1, y1, x2, y2)
 

@@ -10,5 +10,5 @@ Module variabili
     Public myxMinAngel, myyMinAngel, myxMinLength, myyMinLength As Double
     Public myxHourAngel, myyHourAngel, myxHourLength, myyHourLength As Double
     Public cmin, csec, aggiorna As Boolean
-    Public primadate, secondDate As Date
+    Public dataFine, dataInizio As Date
 End Module
