@@ -54,7 +54,7 @@ Public Class acrosta
         Dim rs As OleDbDataReader
         Dim comm As OleDbCommand
         Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=<password>")
-        Dim spre, lett, acr, ora As String
+        Dim spre, lett, acr, rigaNome As String
         Dim p, i, r, randomV, lung, x As Integer
 
         Me.Cursor = Windows.Forms.Cursors.AppStarting
@@ -92,8 +92,8 @@ Public Class acrosta
         RichTextBoxPrintCtrl1.SelectionLength = 1
         RichTextBoxPrintCtrl1.SelectionFont = Label1.Font
         RichTextBoxPrintCtrl1.SelectionColor = Color.Black
-        ora = "Cognome, nome, classe: __________________________________________" & Environment.NewLine & Environment.NewLine & Environment.NewLine
-        RichTextBoxPrintCtrl1.AppendText(ora)
+        rigaNome = "Cognome, nome, classe: __________________________________________" & Environment.NewLine & Environment.NewLine & Environment.NewLine
+        RichTextBoxPrintCtrl1.AppendText(rigaNome)
         x = RichTextBoxPrintCtrl1.TextLength
         RichTextBoxPrintCtrl1.SelectionStart = x
         RichTextBoxPrintCtrl1.SelectionLength = 1
@@ -117,7 +117,7 @@ Public Class acrosta
         Dim rs As OleDbDataReader
         Dim comm As OleDbCommand
         Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=<password>")
-        Dim spre, lett, ora As String
+        Dim spre, lett, rigaNome As String
         Dim p, i, r, randomV, lung As Integer
 
         rplPerso.Items.Clear()
@@ -153,8 +153,8 @@ Public Class acrosta
         Next
         rplEspre.Items.RemoveAt(randomV)
         RichTextBoxPrintCtrl1.Text = RichTextBoxPrintCtrl1.Text & Environment.NewLine
-        ora = "Cognome, nome, classe: ____________________________"
-        RichTextBoxPrintCtrl1.Text = RichTextBoxPrintCtrl1.Text & ora
+        rigaNome = "Cognome, nome, classe: ____________________________"
+        RichTextBoxPrintCtrl1.Text = RichTextBoxPrintCtrl1.Text & rigaNome
         '
         Me.Cursor = Windows.Forms.Cursors.Default
 

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class gioca
     Dim nupa As Integer
     Dim tesoro As Integer   'la tua fortuna
-    Dim difftesoro As Integer   'la fortuna della partita
+    Dim tesoroIniziale As Integer   'la fortuna della partita
     Dim minuti As Integer   'tempo impiegato
     Dim ore As Integer      'tempo impiegato
     Dim secondi As Integer      'tempo impiegato
@@ -299,7 +299,7 @@ Public Class gioca
         ' The summary shows tesoro minus this value, so it counts only what the current word
         ' gained or lost. For example, two hits (+200), one miss (−250) and one hint (−150) show
         ' −200.
-        difftesoro = tesoro
+        tesoroIniziale = tesoro
 
         Me.TextExtra = Format(rplParo.Items.Count, "") & " parole"
         crnParo.ValuesPrimary.Heading = "Scopri la parola di " & Format(parola.Length, "") & " lettere"
@@ -332,7 +332,7 @@ Public Class gioca
         messa = messa + "Frase di esempio:" + Environment.NewLine
         messa = messa + ese + Environment.NewLine + Environment.NewLine
         messa = messa + "Tempo impiegato: " + crnParo.ValuesSecondary.Description + Environment.NewLine + Environment.NewLine
-        messa = messa + "Punti: " + Format(tesoro - difftesoro, "###,###,###") + Environment.NewLine + Environment.NewLine
+        messa = messa + "Punti: " + Format(tesoro - tesoroIniziale, "###,###,###") + Environment.NewLine + Environment.NewLine
         messa = messa + "Tentativi (lettere selezionate): " + Format(contale, "")
         MsgBox(messa, MsgBoxStyle.Information, parola + "   " + gra)
 

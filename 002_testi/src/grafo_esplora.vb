@@ -3,7 +3,7 @@ Public Class grafo_esplora
 
     Private Sub grafo_esplora_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim colonne As Integer
-        Dim sinapsi As OleDbCommand
+        Dim comando As OleDbCommand
         Dim db As OleDbConnection
         Dim tabella As OleDbDataReader
 
@@ -12,19 +12,19 @@ Public Class grafo_esplora
         Dim tipo As String
         Dim inizio As String
 
-        ' The order must match gram: frasi(cz) labels the bar of gram(cz).
-        Dim frasi(3) As String
+        ' The order must match gram: categorie(cz) labels the bar of gram(cz).
+        Dim categorie(3) As String
         Dim pt As Dundas.Charting.WinControl.DataPoint
 
-        frasi(0) = "AGGETTIVO"
-        frasi(1) = "AVVERBIO"
-        frasi(2) = "NOME"
-        frasi(3) = "VERBO"
+        categorie(0) = "AGGETTIVO"
+        categorie(1) = "AVVERBIO"
+        categorie(2) = "NOME"
+        categorie(3) = "VERBO"
 
         f = 1.5
         f1 = 0.5
         colonne = 0
-        Dim ricorTomb As Integer
+        Dim totaleParole As Integer
 
 
         Cursor = Cursors.AppStarting
@@ -40,9 +40,9 @@ Public Class grafo_esplora
 
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=<password>") 'imposto connessione al DB
         db.Open() ' apro 
-        sinapsi = New OleDbCommand("select * from parole", db)
+        comando = New OleDbCommand("select * from parole", db)
 
-        tabella = sinapsi.ExecuteReader 'costruisco insieme di record
+        tabella = comando.ExecuteReader 'costruisco insieme di record
         Do While tabella.Read
             'carico array lettere iniziali
             tipo = CStr(tabella.Item("gra"))
@@ -62,7 +62,7 @@ Public Class grafo_esplora
 
         tabella.Close()
         tabella = Nothing
-        sinapsi = Nothing
+        comando = Nothing
 
         'ora faccio i grafici
         Chart1.Titles.Item(0).Text = "LETTERE INIZIALI"
@@ -95,7 +95,7 @@ Public Class grafo_esplora
 
         'aggiunge label (analisi grammaticale)
         For cz = 0 To 3
-            colonne = Chart2.ChartAreas("Default").AxisX.CustomLabels.Add(f1 + cz, f + cz, frasi(cz))
+            colonne = Chart2.ChartAreas("Default").AxisX.CustomLabels.Add(f1 + cz, f + cz, categorie(cz))
             Chart2.ChartAreas("Default").AxisX.CustomLabels(colonne).GridTick = Dundas.Charting.WinControl.GridTick.All
         Next
 
@@ -112,12 +112,12 @@ Public Class grafo_esplora
         db = Nothing
 
         'inserisce il numero parole 
-        ricorTomb = 0
+        totaleParole = 0
         ' The total is taken from the initial-letter counts, whatever each word's part of speech.
         For cz = 0 To 25
-            ricorTomb = ricorTomb + car(cz)
+            totaleParole = totaleParole + car(cz)
         Next
-        etiNuparo.Values.ExtraText = Format$(ricorTomb, "##,###")
+        etiNuparo.Values.ExtraText = Format$(totaleParole, "##,###")
 
 
         Cursor = Cursors.Default

@@ -18,10 +18,10 @@ Public Class numeri
     End Sub
 
     Private Sub numeri_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Dim pagina As String = ""
+        Dim frase As String = ""
         Dim carat As String
         Dim nf, np, ic As Integer
-        Dim pacara As String = ""
+        Dim parola As String = ""
         carat = ""
         Dim punt As String = "!()?'-.,:;'"
         Dim valid As String = "ABCDEFGHILAMNOPQRSTUVZWYXKJ"
@@ -75,15 +75,15 @@ Public Class numeri
                 ' A full stop, "?" or "!" closes both the sentence and the current word; "Ciao."
                 ' adds the sentence "Ciao." and the word "Ciao".
                 If carat = "." Or carat = "?" Or carat = "!" Then
-                    pagina += carat
-                    rplFrasi.Items.Add(pagina)
-                    pagina = ""
-                    rplParole.Items.Add(pacara)
-                    pacara = ""
+                    frase += carat
+                    rplFrasi.Items.Add(frase)
+                    frase = ""
+                    rplParole.Items.Add(parola)
+                    parola = ""
                 ElseIf carat = "'" Then
-                    pagina += carat
-                    rplParole.Items.Add(pacara)
-                    pacara = ""
+                    frase += carat
+                    rplParole.Items.Add(parola)
+                    parola = ""
                 End If
 
 
@@ -107,8 +107,8 @@ Public Class numeri
 
                 End Select
             ElseIf InStr(valid, UCase(carat)) > 0 Then
-                pagina += carat
-                pacara += carat
+                frase += carat
+                parola += carat
                 ' The index is the letter's place from A: "m" becomes 77 - 65 = 12.
                 car(Asc(UCase(carat)) - 65) += 1
             ElseIf InStr(acca, carat) > 0 Then
@@ -127,16 +127,16 @@ Public Class numeri
                     Case Is = "ù"
                         car(Asc(UCase("u")) - 65) += 1
                 End Select
-                pagina += carat
-                pacara += carat
+                frase += carat
+                parola += carat
             ElseIf carat = " " Then
-                pagina += carat
+                frase += carat
                 ' Only non-empty words are added, so spaces left after a punctuation mark add no
                 ' empty word.
-                If Trim(pacara).Length > 0 Then
-                    rplParole.Items.Add(pacara)
+                If Trim(parola).Length > 0 Then
+                    rplParole.Items.Add(parola)
                 End If
-                pacara = ""
+                parola = ""
             End If
         Next
         rplPunteg.Items.Add("virgola (,)  " & Format(virgola))

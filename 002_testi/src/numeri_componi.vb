@@ -25,13 +25,13 @@ Public Class numeri_componi
     ''' </summary>
     Private Sub numeri_componi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
-        Dim misegno As String
-        misegno = ""
-        Dim miachar, miototale, miostringa As String
+        Dim frase As String
+        frase = ""
+        Dim miachar, lettereValide, punteggiatura As String
         Dim miaparola As String
         miaparola = "" : miachar = ""
-        miostringa = "!()?'-.,:;'"
-        miototale = "ABCDEFGHILAMNOPQRSTUVZWYXKJ"
+        punteggiatura = "!()?'-.,:;'"
+        lettereValide = "ABCDEFGHILAMNOPQRSTUVZWYXKJ"
         Dim miostrAcc As String
         miostrAcc = "éèòàùì"
         Dim ii As Integer
@@ -74,20 +74,20 @@ Public Class numeri_componi
         rplPunteg.Items.Clear()
         ' Mid is 1-based. Digits, line breaks and other characters match no branch: they are not
         ' counted and join neither sentence nor word.
-        For miolunghez As Integer = 1 To miotesto.Length
-            miachar = Mid(miotesto, miolunghez, 1)
-            If InStr(miostringa, miachar) > 0 Then
+        For pos As Integer = 1 To miotesto.Length
+            miachar = Mid(miotesto, pos, 1)
+            If InStr(punteggiatura, miachar) > 0 Then
                 If miachar = "." Or miachar = "?" Or miachar = "!" Then
-                    misegno = misegno + miachar
-                    rplFrasi.Items.Add(misegno)
-                    misegno = ""
+                    frase = frase + miachar
+                    rplFrasi.Items.Add(frase)
+                    frase = ""
                     ' The word is added even when empty. Together with the forced final period,
                     ' this keeps words and sentences at one or more, so the averages never divide
                     ' by zero.
                     rplParole.Items.Add(miaparola)
                     miaparola = ""
                 ElseIf miachar = "'" Then
-                    misegno = misegno + miachar
+                    frase = frase + miachar
                     rplParole.Items.Add(miaparola)
                     miaparola = ""
                 End If
@@ -110,8 +110,8 @@ Public Class numeri_componi
                     Case Else
                         altro = altro + 1
                 End Select
-            ElseIf InStr(miototale, UCase(miachar)) > 0 Then 'Lettera dell'alfabeto inglese
-                misegno = misegno + miachar
+            ElseIf InStr(lettereValide, UCase(miachar)) > 0 Then 'Lettera dell'alfabeto inglese
+                frase = frase + miachar
                 miaparola = miaparola + miachar
                 ' Only A–Z pass the test, so the index stays within 0..25. Lowercase letters share
                 ' their capital's slot.
@@ -129,17 +129,17 @@ Public Class numeri_componi
                     Case "ù"
                         car(Asc(UCase("u")) - Asc("A")) = car(Asc(UCase("u")) - Asc("A")) + 1
                 End Select
-                misegno = misegno + miachar
+                frase = frase + miachar
                 miaparola = miaparola + miachar
             ElseIf miachar = " " Then
-                misegno = misegno + miachar
+                frase = frase + miachar
                 If Trim(miaparola).Length > 0 Then
                     rplParole.Items.Add(miaparola)
                 End If
                 miaparola = ""
 
             End If
-        Next miolunghez
+        Next pos
         rplPunteg.Items.Add("virgola (,)  " & Format(virgola, ""))
         rplPunteg.Items.Add("punto e virgola (;)  " & Format(puntovirgola, ""))
         rplPunteg.Items.Add("due punti (:)  " & Format(duepunti, ""))
@@ -149,7 +149,7 @@ Public Class numeri_componi
         rplPunteg.Items.Add("apostrofo (')  " & Format(apo, ""))
         rplPunteg.Items.Add("altro  " & Format(altro, ""))
         ' Integer holds counts well beyond any composed text.
-        Dim miefrasi, miolettere, miodaddo As Integer
+        Dim miefrasi, miolettere, paroleUsate As Integer
         Dim mioparole As Integer
         miefrasi = rplFrasi.Items.Count
         mioparole = rplParole.Items.Count
@@ -160,13 +160,13 @@ Public Class numeri_componi
             miolettere = miolettere + car(mioi)
         Next mioi
         ' If totale is 200 and rimaste is 150, then 50 are used, shown as 25.00%.
-        miodaddo = lingua_ita.totale - lingua_ita.rimaste
+        paroleUsate = lingua_ita.totale - lingua_ita.rimaste
 
         'write the report text
         'titolo
         txtNume.Text = etiNome.Text & Environment.NewLine & Environment.NewLine
         'le parole
-        txtNume.Text = txtNume.Text & "N. parole usate: " & Format(miodaddo, "") & " su " & Format(lingua_ita.totale, "") & " (" & Format((miodaddo / lingua_ita.totale) * 100, "##0.00") & "%)" & Environment.NewLine & Environment.NewLine
+        txtNume.Text = txtNume.Text & "N. parole usate: " & Format(paroleUsate, "") & " su " & Format(lingua_ita.totale, "") & " (" & Format((paroleUsate / lingua_ita.totale) * 100, "##0.00") & "%)" & Environment.NewLine & Environment.NewLine
         'le frasi
         txtNume.Text = txtNume.Text & "N. frasi: " & Format(rplFrasi.Items.Count, "") & Environment.NewLine & Environment.NewLine
 

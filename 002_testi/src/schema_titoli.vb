@@ -79,19 +79,19 @@ Public Class schema_titoli
     Private Sub cmdAcaso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAcaso.Click
         Randomize()
         Dim RandomClass As New Random
-        Dim estraeNumeri As Integer
-        Dim nomi As String
-        Dim nome As String
+        Dim Pos As Integer
+        Dim alfabeto As String
+        Dim lettera As String
         Dim str1 As String
 
-        nomi = "ABCDEFGILMNOPRSTUVZ"
+        alfabeto = "ABCDEFGILMNOPRSTUVZ"
         'scelta del titolo
-        estraeNumeri = RandomClass.Next(1, nomi.Length + 1)
-        nome = Mid(nomi, estraeNumeri, 1)
+        Pos = RandomClass.Next(1, alfabeto.Length + 1)
+        lettera = Mid(alfabeto, Pos, 1)
         RandomClass = Nothing
 
         'si costruisce l'argomento per il riempimento della matrice
-        str1 = nome & "%"
+        str1 = lettera & "%"
 
         'caricamento delle parole che iniziano con la lettera estratta
         Try

@@ -187,7 +187,7 @@ Public Class testo_acro
             ' LoadFile raises txtText_TextChanged, which sets salva to True. That is why salva is
             ' cleared again after loading.
             txtText.LoadFile(ApFile.FileName, RichTextBoxStreamType.RichText)
-            Dim Tipo, trova As String
+            Dim separatore, trova As String
             Dim n, conta, conta1 As Short
             Dim letti As String
             ' This keeps what follows the last path separator. For example, "C:\x\poesia.acr" (15
@@ -195,10 +195,10 @@ Public Class testo_acro
             ' "poesia.acr".
             n = ApFile.FileName.Length
             conta1 = 0 : conta = 0
-            Tipo = IO.Path.DirectorySeparatorChar
+            separatore = IO.Path.DirectorySeparatorChar
             For i As Integer = n To 0 Step -1
                 trova = Mid(ApFile.FileName, i, 1)
-                If trova = Tipo Then
+                If trova = separatore Then
                     conta1 = n - i
                     Exit For
                 End If
@@ -256,7 +256,7 @@ Public Class testo_acro
         Savefi.FileName = nome
         If Savefi.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim lunglet As Short
-            Dim tipofil, letFi, trova As String
+            Dim separatore, letFi, trova As String
             Dim lung, conta As Short
             Dim file1 As System.IO.StreamWriter
 
@@ -264,12 +264,12 @@ Public Class testo_acro
             letFi = Savefi.FileName
             txtText.SaveFile(Savefi.FileName, RichTextBoxStreamType.RichText)
             lunglet = 0 : conta = 0
-            tipofil = IO.Path.DirectorySeparatorChar
+            separatore = IO.Path.DirectorySeparatorChar
             ' This has the same result as the loop in cmdApri: for "C:\x\poesia.acr", conta stops
             ' at 5 and lunglet is 15 - 5 = 10.
             For i As Integer = lung To 1 Step -1
                 trova = Mid(letFi, i, 1)
-                If trova = tipofil Then
+                If trova = separatore Then
                     conta = i
                     Exit For
                 End If

@@ -44,7 +44,7 @@ Public Class testo_componi
         Dim objRandom As New System.Random()
         Dim stringa As String
         Dim lettera As String
-        Dim esammp As Integer
+        Dim nFrase As Integer
         Dim uscita As String
         Dim riga As Integer
         Dim lunel As Integer
@@ -58,18 +58,18 @@ Public Class testo_componi
         rplTesto.Items.Clear()
 
         'connessione al database che contiene le parole del testo
-        Dim Frasi As OleDb.OleDbCommand
+        Dim comando As OleDb.OleDbCommand
         Dim myConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
 
         'apre la connessione al database
         myConnection.Open()
 
         'istruzione inviata al database per estrarre le parole
-        Frasi = New OleDb.OleDbCommand("select * from parole", myConnection)
+        comando = New OleDb.OleDbCommand("select * from parole", myConnection)
 
         'cattura i dati in uscita del Database e li legge uno per uno
         Dim myReader As OleDb.OleDbDataReader
-        myReader = Frasi.ExecuteReader()
+        myReader = comando.ExecuteReader()
         ' Every sentence from the "ese" column is held in the hidden rplEspre so it can be drawn
         ' from by index.
         Do While myReader.Read()
@@ -82,7 +82,7 @@ Public Class testo_componi
         'chiude tutto
         myReader.Close()
         myReader = Nothing
-        Frasi = Nothing
+        comando = Nothing
         myConnection.Close()
         myConnection = Nothing
         rplPerso.Visible = True
@@ -100,7 +100,7 @@ Public Class testo_componi
         nulet = 0
         ' Four sentences are drawn. Each one is removed from rplEspre after use, so the same
         ' sentence is not drawn twice in one round.
-        For esammp = 0 To 3
+        For nFrase = 0 To 3
             Randomize()
             lunel = rplEspre.Items.Count - 1
             riga = objRandom.Next(0, lunel)
@@ -128,7 +128,7 @@ Public Class testo_componi
                 nulet = nulet + uscita.Length + 1
             End If
             rplEspre.Items.RemoveAt(riga)
-        Next esammp
+        Next nFrase
         KryptonHeader1.Text = Format(rplPerso.Items.Count, "") + " parole"
         ' totale is the denominator of the "parole usate" share until a composition is opened.
         totale = rplPerso.Items.Count
@@ -185,15 +185,15 @@ Public Class testo_componi
     End Sub
 
     ''' <summary>
-    ''' Only the characters in esa reach the text box. Any other key character, control characters
+    ''' Only the characters in ammessi reach the text box. Any other key character, control characters
     ''' included, becomes a null char and is dropped, so words can only come from the word lists.
     ''' </summary>
     Private Sub txtText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtText.KeyPress
-        Dim esa As String
-        Dim cexa As String
-        esa = "?!.,:;-()"
-        cexa = CStr(e.KeyChar)
-        If InStr(esa, cexa) = 0 Then
+        Dim ammessi As String
+        Dim tasto As String
+        ammessi = "?!.,:;-()"
+        tasto = CStr(e.KeyChar)
+        If InStr(ammessi, tasto) = 0 Then
             e.KeyChar = vbNullChar
         End If
     End Sub
@@ -264,7 +264,7 @@ Public Class testo_componi
         Dim objRandom As New System.Random()
         Dim stringa As String
         Dim lettera As String
-        Dim esammp As Integer
+        Dim nFrase As Integer
         Dim uscita As String
         Dim riga As Integer
         Dim lunel As Integer
@@ -278,18 +278,18 @@ Public Class testo_componi
         rplTesto.Items.Clear()
 
         'connessione al database che contiene le parole del testo
-        Dim Frasi As OleDb.OleDbCommand
+        Dim comando As OleDb.OleDbCommand
         Dim myConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\frasi.mdb;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
 
         'apre la connessione al database
         myConnection.Open()
 
         'istruzione inviata al database per estrarre le parole
-        Frasi = New OleDb.OleDbCommand("select * from parole", myConnection)
+        comando = New OleDb.OleDbCommand("select * from parole", myConnection)
 
         'cattura i dati in uscita del Database e li legge uno per uno
         Dim myReader As OleDb.OleDbDataReader
-        myReader = Frasi.ExecuteReader()
+        myReader = comando.ExecuteReader()
         Do While myReader.Read()
             'ricava il campo che ci interessa
             stringa = CStr(myReader.Item("ese"))
@@ -300,11 +300,11 @@ Public Class testo_componi
         'chiude tutto
         myReader.Close()
         myReader = Nothing
-        Frasi = Nothing
+        comando = Nothing
         myConnection.Close()
         myConnection = Nothing
         nulet = 0
-        For esammp = 0 To 3
+        For nFrase = 0 To 3
             Randomize()
             lunel = rplEspre.Items.Count - 1
             riga = objRandom.Next(0, lunel)
@@ -326,7 +326,7 @@ Public Class testo_componi
                 nulet = nulet + uscita.Length + 1
             End If
             rplEspre.Items.RemoveAt(riga)
-        Next esammp
+        Next nFrase
         etiPerce.Text = "parole usate " + "0%"
 
         KryptonHeader1.Text = Format(rplPerso.Items.Count, "") + " parole"
@@ -381,7 +381,7 @@ Public Class testo_componi
             End If
         End If
 
-        Dim esammp As Integer
+        Dim nFrase As Integer
         Dim lettera, stringa, uscita As String
         Dim lettera_n As Char
         Dim file_dialogo As OpenFileDialog
@@ -597,8 +597,8 @@ Public Class testo_componi
 
     Private Sub rplPerso_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplPerso.SelectedIndexChanged
         Dim A, B, C, D As Integer
-        Dim totasso As Short
-        Dim tnst As Short
+        Dim paroleRimaste As Short
+        Dim paroleUsate As Short
         ' Set to True while the lists are being edited, so a selection change raised by those
         ' edits is not handled a second time. It is cleared at the end of the handler and on every
         ' activation.
@@ -656,13 +656,13 @@ Public Class testo_componi
                 rplTesto.Visible = False
                 cmdRifai.Visible = False
             End If
-            totasso = CShort(rplPerso.Items.Count)
-            tnst = CShort(rplTesto.Items.Count)
+            paroleRimaste = CShort(rplPerso.Items.Count)
+            paroleUsate = CShort(rplTesto.Items.Count)
             ' The share uses totale, which is fixed when the words are drawn. With totale 40 and
             ' 12 lines in the text, this gives "30.00%" and a bar value of 30.
-            etiPerce.Text = "parole usate " + Format(tnst / totale, "##0.00%")
-            proPerce.Value = CInt(((tnst / totale) * 100))
-            KryptonHeader1.Text = Format(totasso, "") + " parole"
+            etiPerce.Text = "parole usate " + Format(paroleUsate / totale, "##0.00%")
+            proPerce.Value = CInt(((paroleUsate / totale) * 100))
+            KryptonHeader1.Text = Format(paroleRimaste, "") + " parole"
             proPerce.Visible = True
             accendi = False
             If rplTesto.Visible = False Then
@@ -679,8 +679,8 @@ Public Class testo_componi
     ''' the share to 0%.
     ''' </summary>
     Private Sub cmdRifai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRifai.Click
-        Dim totasso As Short
-        Dim tnst As Short
+        Dim paroleRimaste As Short
+        Dim paroleUsate As Short
         Dim C As Integer
         For C = 0 To rplTesto.Items.Count - 1
             rplPerso.Items.Add(rplTesto.Items(C))
@@ -688,10 +688,10 @@ Public Class testo_componi
         rplTesto.Items.Clear()
         txtText.Clear()
         KryptonHeader1.Text = Format(rplPerso.Items.Count, "") + " parole"
-        totasso = CShort(rplPerso.Items.Count)
-        tnst = CShort(rplTesto.Items.Count)
-        etiPerce.Text = "parole usate " + Format(tnst / totale, "##0.00%")
-        proPerce.Value = CInt(((tnst / totale) * 100))
+        paroleRimaste = CShort(rplPerso.Items.Count)
+        paroleUsate = CShort(rplTesto.Items.Count)
+        etiPerce.Text = "parole usate " + Format(paroleUsate / totale, "##0.00%")
+        proPerce.Value = CInt(((paroleUsate / totale) * 100))
         proPerce.Visible = False
         rplTesto.Visible = False
         cmdRifai.Visible = False
@@ -699,8 +699,8 @@ Public Class testo_componi
 
     Private Sub rplTesto_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplTesto.SelectedIndexChanged
         Dim A, B, C, D, x As Integer
-        Dim totasso As Short
-        Dim tnst As Short
+        Dim paroleRimaste As Short
+        Dim paroleUsate As Short
         If accendi = True Then
             Exit Sub
         End If
@@ -761,11 +761,11 @@ Public Class testo_componi
             rplTesto.Visible = False
             cmdRifai.Visible = False
         End If
-        totasso = CShort(rplPerso.Items.Count)
-        tnst = CShort(rplTesto.Items.Count)
+        paroleRimaste = CShort(rplPerso.Items.Count)
+        paroleUsate = CShort(rplTesto.Items.Count)
 
-        etiPerce.Text = "parole usate " + Format(tnst / totale, "##0.00%")
-        proPerce.Value = CInt(((tnst / totale) * 100))
+        etiPerce.Text = "parole usate " + Format(paroleUsate / totale, "##0.00%")
+        proPerce.Value = CInt(((paroleUsate / totale) * 100))
         proPerce.Visible = True
         accendi = False
         KryptonHeader1.Text = Format(rplPerso.Items.Count, "") + " parole"

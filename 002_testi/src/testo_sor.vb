@@ -17,14 +17,14 @@ Public Class testo_sor
     Public contaperso As Int16
 
     Private Sub testo_sor_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Dim file_nome As String
+        Dim cartella As String
 
 
         ' This runs on every activation, including the return from child dialogs. mypath stays
         ' the program folder, whatever folder a file dialog has made current.
-        file_nome = Application.StartupPath
+        cartella = Application.StartupPath
         '*** memorizza la cartella corrente ***
-        mypath = file_nome
+        mypath = cartella
 
         Me.Cursor = Cursors.Default
         'FILE DI HELP
@@ -154,7 +154,7 @@ Public Class testo_sor
                 punto = 0
                 contapunto = 0
                 Randomize()
-                Dim caporigo As Int16, levatopony As Integer
+                Dim lungFrase As Int16, inizioFrase As Integer
                 Dim rndsort As New Random()
                 ' The upper bound is exclusive, so the index is 0..Count-1.
                 Dim indice As Integer = rndsort.Next(0, rplEspre.Items.Count)
@@ -167,12 +167,12 @@ Public Class testo_sor
                 ' The offset is taken before appending, so the red selection covers only the
                 ' phrase. Example: 40 existing characters and a 12-character phrase colour
                 ' characters 40 to 51.
-                levatopony = txtText.TextLength
+                inizioFrase = txtText.TextLength
                 txtText.AppendText(stringa & Environment.NewLine) ' the break before the colour: Mono shifts a line's colours by one when a break is appended to it
-                caporigo = stringa.Length
+                lungFrase = stringa.Length
 
-                txtText.SelectionStart = levatopony
-                txtText.SelectionLength = caporigo
+                txtText.SelectionStart = inizioFrase
+                txtText.SelectionLength = lungFrase
                 txtText.SelectionColor = Color.Red
 
                 ' si porta al fondo

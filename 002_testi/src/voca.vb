@@ -239,29 +239,29 @@ Public Class voca
         connection.Open()
         '
         'codice inserito 
-        Dim codicehtml As String = String.Format(Me.SinoLabel1.Text)
+        Dim parolaScelta As String = String.Format(Me.SinoLabel1.Text)
         ' OleDb parameters are positional. The name "@parola" is ignored and only the order of Add
         ' calls matters.
         Dim selezione As String = "select * from parole where parola = ?"
         Dim command As System.Data.OleDb.OleDbCommand
         command = New System.Data.OleDb.OleDbCommand(selezione, connection)
-        command.Parameters.AddWithValue("@parola", codicehtml)
+        command.Parameters.AddWithValue("@parola", parolaScelta)
         Dim reader As System.Data.OleDb.OleDbDataReader
         reader = command.ExecuteReader()
         Dim counter As Short
         counter = 0
         Dim informazioni As String = ""
-        Dim helpid As Integer
-        ' With several matching rows the texts are concatenated, while grammav and helpid keep the
+        Dim idParola As Integer
+        ' With several matching rows the texts are concatenated, while grammav and idParola keep the
         ' last row's values.
         While reader.Read()
             informazioni = informazioni + reader("parola") + Environment.NewLine + Environment.NewLine
             informazioni = informazioni + "Analisi grammaticale" & Environment.NewLine
             informazioni = informazioni + reader("gra") + Environment.NewLine + Environment.NewLine
             ' grammav is not reset in this handler. With no matching row it keeps its earlier
-            ' value, and helpid stays 0.
+            ' value, and idParola stays 0.
             grammav = reader("gra")
-            helpid = reader("id")
+            idParola = reader("id")
             informazioni = informazioni + "Significato" & Environment.NewLine
             informazioni = informazioni + reader("signi") + Environment.NewLine + Environment.NewLine
             informazioni = informazioni + "Esempio" & Environment.NewLine
@@ -277,7 +277,7 @@ Public Class voca
 
             ' The verbi row shares the id of the parole row. Str leaves a leading space for
             ' non-negative numbers, e.g. Str(12) = " 12".
-            Dim selezioneverbo As String = "select * from verbi where id = " & Str(helpid)
+            Dim selezioneverbo As String = "select * from verbi where id = " & Str(idParola)
             Dim commandverbo As System.Data.OleDb.OleDbCommand
             commandverbo = New System.Data.OleDb.OleDbCommand(selezioneverbo, connection)
             Dim readerverbo As System.Data.OleDb.OleDbDataReader
@@ -323,9 +323,9 @@ Public Class voca
         ' counter counts the rows read. Zero means the clicked word has no entry of its own in
         ' parole.
         If counter > 0 Then
-            MsgBox(informazioni, MsgBoxStyle.Information, "INFORMAZIONI SU " + codicehtml)
+            MsgBox(informazioni, MsgBoxStyle.Information, "INFORMAZIONI SU " + parolaScelta)
         Else
-            MsgBox("Non ci sono altre informazioni.", MsgBoxStyle.Information, "INFORMAZIONI SU " + codicehtml)
+            MsgBox("Non ci sono altre informazioni.", MsgBoxStyle.Information, "INFORMAZIONI SU " + parolaScelta)
         End If
         txtPa.Focus()
 
@@ -337,23 +337,23 @@ Public Class voca
         connection.Open()
         '
         'codice inserito 
-        Dim codicehtml As String = String.Format(ContraLabel1.Text)
+        Dim parolaScelta As String = String.Format(ContraLabel1.Text)
         Dim selezione As String = "select * from parole where parola = ?"
         Dim command As System.Data.OleDb.OleDbCommand
         command = New System.Data.OleDb.OleDbCommand(selezione, connection)
-        command.Parameters.AddWithValue("@parola", codicehtml)
+        command.Parameters.AddWithValue("@parola", parolaScelta)
         Dim reader As System.Data.OleDb.OleDbDataReader
         reader = command.ExecuteReader()
         Dim counter As Short
         counter = 0
         Dim informazioni As String = ""
-        Dim helpid As Integer
+        Dim idParola As Integer
         While reader.Read()
             informazioni = informazioni + reader("parola") + Environment.NewLine + Environment.NewLine
             informazioni = informazioni + "Analisi grammaticale" & Environment.NewLine
             informazioni = informazioni + reader("gra") + Environment.NewLine + Environment.NewLine
             grammav = reader("gra")
-            helpid = reader("id")
+            idParola = reader("id")
             informazioni = informazioni + "Significato" & Environment.NewLine
             informazioni = informazioni + reader("signi") + Environment.NewLine + Environment.NewLine
             informazioni = informazioni + "Esempio" & Environment.NewLine
@@ -367,7 +367,7 @@ Public Class voca
         verbi = ""
         If grammav = "VERBO" Then
 
-            Dim selezioneverbo As String = "select * from verbi where id = " & Str(helpid)
+            Dim selezioneverbo As String = "select * from verbi where id = " & Str(idParola)
             Dim commandverbo As System.Data.OleDb.OleDbCommand
             commandverbo = New System.Data.OleDb.OleDbCommand(selezioneverbo, connection)
             Dim readerverbo As System.Data.OleDb.OleDbDataReader
@@ -409,9 +409,9 @@ Public Class voca
         connection = Nothing
         informazioni = informazioni & Environment.NewLine & Environment.NewLine & Environment.NewLine & verbi
         If counter > 0 Then
-            MsgBox(informazioni, MsgBoxStyle.Information, "INFORMAZIONI SU " + codicehtml)
+            MsgBox(informazioni, MsgBoxStyle.Information, "INFORMAZIONI SU " + parolaScelta)
         Else
-            MsgBox("Non ci sono altre informazioni.", MsgBoxStyle.Information, "INFORMAZIONI SU " + codicehtml)
+            MsgBox("Non ci sono altre informazioni.", MsgBoxStyle.Information, "INFORMAZIONI SU " + parolaScelta)
         End If
         txtPa.Focus()
 
@@ -514,11 +514,11 @@ Public Class voca
             connection.Open()
             '
             'codice inserito 
-            Dim helpid As Integer
+            Dim idParola As Integer
             ' IDLabel1 is bound to the ID of the current PAROLE row. The conjugation is therefore
             ' looked up for the word shown.
-            helpid = IDLabel1.Text
-            Dim selezione As String = "select * from verbi where id = " & Str(helpid)
+            idParola = IDLabel1.Text
+            Dim selezione As String = "select * from verbi where id = " & Str(idParola)
             Dim command As System.Data.OleDb.OleDbCommand
             command = New System.Data.OleDb.OleDbCommand(selezione, connection)
             Dim reader As System.Data.OleDb.OleDbDataReader
