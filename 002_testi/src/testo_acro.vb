@@ -53,16 +53,15 @@ Public Class testo_acro
     End Sub
     Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
         Dim RispSalva As Integer
-        ' salva is True while the text on screen has changes that have not been saved. MsgBox
-        ' returns 2 for Cancel and 6 for Yes. Cancel keeps the form open, and No closes without
-        ' saving.
+        ' salva is True while the text on screen has changes that have not been saved. Cancel
+        ' keeps the form open, and No closes without saving.
         If salva = True Then 'quindi vuol dire che deve salvare
             RispSalva = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di chiudere il programma?", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "SALVA IL TUO TESTO")
-            If RispSalva = 2 Then
+            If RispSalva = vbCancel Then
                 txtText.Focus()
                 Exit Sub
             End If
-            If RispSalva = 6 Then 'si
+            If RispSalva = vbYes Then 'si
                 salvami()
                 If salva = True Then Exit Sub
             End If
@@ -136,7 +135,7 @@ Public Class testo_acro
         Dim RispSal As Integer
         If salva = True Then
             RispSal = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di iniziare a comporne uno nuovo?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "SALVA")
-            If RispSal = 6 Then
+            If RispSal = vbYes Then
                 salvami()
                 If salva = True Then Exit Sub
             End If
@@ -172,7 +171,7 @@ Public Class testo_acro
         Dim RispSal As Integer
         If salva = True Then
             RispSal = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di caricarne uno già salvato?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "SALVA")
-            If RispSal = 6 Then
+            If RispSal = vbYes Then
                 salvami()
                 If salva = True Then Exit Sub
             End If

@@ -103,13 +103,13 @@ Public Class testo_sor
         '''''Esce dal programma'''''''''''''''''
         If salva Then
             Dim An As Integer
-            ' MsgBox returns 2 for Cancel and 6 for Yes. No falls through to Close without saving.
+            ' No falls through to Close without saving.
             An = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di chiudere il programma?", vbQuestion + vbYesNoCancel, "SALVA IL TUO TESTO") 'manda il messaggio con il pulsante Salva
-            If An = 2 Then
+            If An = vbCancel Then
                 txtText.Focus()
                 Exit Sub
             End If
-            If An = 6 Then 'e chiama Salva
+            If An = vbYes Then 'e chiama Salva
                 ' If the save dialog is cancelled inside salvami, the form stays open.
                 salvami()
                 If salva Then
@@ -235,7 +235,7 @@ Public Class testo_sor
         If salva Then
             Dim An As Integer
             An = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di iniziare a comporne uno nuovo?", vbYesNo + vbQuestion, "SALVA") 'manda il messaggio con il pulsante Salva
-            If An = 6 Then 'e chiama Salva
+            If An = vbYes Then 'e chiama Salva
                 salvami()
                 If salva Then Exit Sub
             End If
@@ -271,7 +271,7 @@ Public Class testo_sor
         If salva Then
             Dim An As Integer
             An = MsgBox("Vuoi salvare il testo che hai sullo schermo prima di caricarne uno già salvato?", vbYesNo + vbQuestion, "SALVA") 'manda il messaggio con il pulsante Salva
-            If An = 6 Then 'e chiama Salva
+            If An = vbYes Then 'e chiama Salva
                 salvami()
                 If salva Then Exit Sub
             End If
