@@ -152,18 +152,10 @@ Public Class testo_componi
     Private Sub cmdFine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFine.Click
         If salva Then
             Dim Risposta As Integer
-            Dim nomefile As String
             Dim myMsg, myTitle As String
-            Dim Style, Help As Integer
-            Dim criacq As OleDb.OleDbConnection
-            Dim mcmtesto As OleDb.OleDbCommand
-            Dim re_frase As OleDb.OleDbDataReader
-            Dim testo As String
-            Dim badtesto As OleDb.OleDbConnection
-            Dim suites As OleDb.OleDbCommand
+            Dim Style As Integer
             myMsg = "Vuoi salvare il testo che hai sullo schermo prima di chiudere il programma?"
             Style = CInt(MsgBoxStyle.Question) + CInt(MsgBoxStyle.YesNoCancel)
-            Help = 2
             myTitle = "SALVA IL TUO TESTO"
             ' Visualizza messaggio.
             Risposta = CInt(MsgBox(myMsg, Style, myTitle))
@@ -241,18 +233,10 @@ Public Class testo_componi
     Private Sub cmdNuo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNuo.Click
         If salva Then
             Dim Risposta As Integer
-            Dim nomefile As String
             Dim myMsg, myTitle As String
-            Dim Style, Help As Integer
-            Dim criacq As OleDb.OleDbConnection
-            Dim mcmtesto As OleDb.OleDbCommand
-            Dim re_frase As OleDb.OleDbDataReader
-            Dim testo As String
-            Dim badtesto As OleDb.OleDbConnection
-            Dim suites As OleDb.OleDbCommand
+            Dim Style As Integer
             myMsg = "Vuoi salvare il testo che hai sullo schermo prima di iniziare a comporne uno nuovo?"
             Style = CInt(MsgBoxStyle.Question) + CInt(MsgBoxStyle.YesNo)
-            Help = 2
             myTitle = "SALVA"
             Risposta = CInt(MsgBox(myMsg, Style, myTitle))
             If Risposta = MsgBoxResult.Yes Then
@@ -361,18 +345,10 @@ Public Class testo_componi
     Private Sub cmdApri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdApri.Click
         If salva Then
             Dim Risposta As Integer
-            Dim nomefile As String
             Dim myMsg, myTitle As String
-            Dim Style, Help As Integer
-            Dim criacq As OleDb.OleDbConnection
-            Dim mcmtesto As OleDb.OleDbCommand
-            Dim re_frase As OleDb.OleDbDataReader
-            Dim testo As String
-            Dim badtesto As OleDb.OleDbConnection
-            Dim suites As OleDb.OleDbCommand
+            Dim Style As Integer
             myMsg = "Vuoi salvare il testo che hai sullo schermo prima di caricarne uno già salvato?"
             Style = CInt(MsgBoxStyle.Question) + CInt(MsgBoxStyle.YesNo)
-            Help = 2
             myTitle = "SALVA"
             Risposta = CInt(MsgBox(myMsg, Style, myTitle))
             If Risposta = MsgBoxResult.Yes Then
