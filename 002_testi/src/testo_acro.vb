@@ -31,8 +31,8 @@ Public Class testo_acro
     End Sub
     ''' <summary>
     ''' mypath is the program folder, whatever folder a file dialog has made current. Both the help
-    ''' file and the starting folder of the file dialogs depend on it. The selection font and colour are set
-    ''' before avvia, so the first text written into txtText uses them.
+    ''' file and the starting folder of the file dialogs depend on it. The selection font and colour
+    ''' are set before avvia, so the first text written into txtText uses them.
     ''' </summary>
     Private Sub testo_acro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         mypath = Application.StartupPath
@@ -276,7 +276,6 @@ Public Class testo_acro
             Next
             lunglet = lung - conta
             nome = Strings.Right(letFi, lunglet)
-            letFi = Savefi.FileName
             letFi = System.IO.Path.ChangeExtension(letFi, ".cro")
             ' The .cro file is written under the full path, so it lands beside the .acr.
             file1 = System.IO.File.CreateText(letFi)
