@@ -434,10 +434,9 @@ Public Class ProveParole
         Return CStr(g.CurrentCell.Value)
     End Function
 
-    ''' <summary>A sentence cut into testo_componi's words: at spaces and . : , ? (the last piece if not blank).</summary>
+    ''' <summary>A sentence cut into testo_componi's words: at spaces and . : , ?, no piece empty.</summary>
     Private Shared Function Parti(ByVal frase As String) As String()
-        Dim p As String() = frase.Split(" .:,?".ToCharArray())
-        Return If(p.Last().Trim() = "", p.Take(p.Length - 1).ToArray(), p)
+        Return frase.Split(" .:,?".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     ''' <summary>The non-empty lines of a text.</summary>

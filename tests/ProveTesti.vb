@@ -149,19 +149,23 @@ Public Class ProveTesti
     End Sub
 
     ''' <summary>
-    ''' numeri's counts: a sentence ends at ".", "!" or "?" (a doubled mark once), a word at a space, a
-    ''' mark or an apostrophe; accented vowels count as their letter; "-" is a space, brackets "altro".
+    ''' numeri's counts, and numeri_componi's: a sentence ends at ".", "!" or "?" (a doubled mark once),
+    ''' or with the text; a word at a space, a mark or an apostrophe, and never empty; accented vowels,
+    ''' capitals too, count as their letter; "-" is a space, brackets "altro".
     ''' </summary>
     <Theory>
-    <InlineData("Il perché è qui. Ciao, l'amico! Va bene?", 3, 9, "A3 B1 C3 E5 H1 I4 L2 M1 N1 O2 P1 Q1 R1 U1 V1", "1 0 0 1 1 1 1 0")>
-    <InlineData("Città: più; però (sì) - no!? Ok.", 2, 6, "A1 C1 E1 I3 K1 N1 O3 P2 R1 S1 T2 U1", "0 1 1 1 0 1 0 2")>
-    Public Sub Numeri_conta_frasi_parole_lettere_e_segni(ByVal scritto As String, ByVal frasi As Integer, ByVal parole As Integer, ByVal lettere As String, ByVal segni As String)
-        Dim f As testo = Editore("testo", "cmdTesto")
-        Gui.Run(Sub() f.txtText.Text = scritto)
-        Dim n As numeri = Apri(Function() Forms.numeri, AddressOf f.cmdConta.PerformClick)
-        Gui.Wait(Function() n.txtNume.Text <> "")
+    <InlineData("testo", "Il perché è qui. Ciao, l'amico! Va bene?", 3, 9, "A3 B1 C3 E5 H1 I4 L2 M1 N1 O2 P1 Q1 R1 U1 V1", "1 0 0 1 1 1 1 0")>
+    <InlineData("testo", "Città: più; però (sì) - no!? Ok.", 2, 6, "A1 C1 E1 I3 K1 N1 O3 P2 R1 S1 T2 U1", "0 1 1 1 0 1 0 2")>
+    <InlineData("testo", "È l'anno 2020. Ciao ! Che bello", 3, 6, "A2 B1 C2 E3 H1 I1 L3 N2 O3", "0 0 0 1 0 1 1 0")>
+    <InlineData("testo_componi", "È l'anno 2020. Ciao !", 2, 4, "A2 C1 E1 I1 L1 N2 O2", "0 0 0 1 0 1 1 0")>
+    Public Sub Numeri_conta_frasi_parole_lettere_e_segni(ByVal forma As String, ByVal scritto As String, ByVal frasi As Integer, ByVal parole As Integer, ByVal lettere As String, ByVal segni As String)
+        Dim f As Form = Editore(forma, If(forma = "testo", "cmdTesto", "cmdComponi"))
+        Dim c As Func(Of Form, String, Object) = Function(x, nome) x.Controls.Find(nome, True)(0)
+        Gui.Run(Sub() c(f, "txtText").Text = scritto)
+        Dim n As Form = Apri(Function() CType(CallByName(Forms, Replace(forma, "testo", "numeri"), CallType.Get), Form), Sub() c(f, "cmdConta").PerformClick())
+        Gui.Wait(Function() c(n, "txtNume").Text <> "")
         Gui.Run(Sub()
-                    Assert.Equal({frasi, parole}, {n.rplFrasi.Items.Count, n.rplParole.Items.Count})
+                    Assert.Equal({frasi, parole}, {CInt(c(n, "rplFrasi").Items.Count), CInt(c(n, "rplParole").Items.Count)})
                     Assert.Equal(lettere, String.Join(" ", Enumerable.Range(0, 26).Where(Function(i) car(i) > 0).Select(Function(i) Chr(65 + i) & car(i))))
                     Assert.Equal(segni, String.Join(" ", New Short() {virgola, puntovirgola, duepunti, punto, domanda, esclama, apo, altro}))
                 End Sub)
@@ -242,7 +246,7 @@ Public Class ProveTesti
 
     ''' <summary>
     ''' testo_componi: a click on a word moves it into the text; Salva writes the .cpn and the two .cpo
-    ''' lists; Nuovo draws new words; Apri brings back text, lists and share; Conta opens
+    ''' lists; Nuovo draws new words; Apri brings back text, lists and share (0% with no lists); Conta opens
     ''' numeri_componi: the report, with the share of the words used, goes to Stampa_compo and stays
     ''' as it was after the print and the chart.
     ''' </summary>
@@ -282,6 +286,10 @@ Public Class ProveTesti
                 End Sub)
         Riattiva(n)
         Assert.Equal(conti, Gui.Run(resoconto))
+        Gui.Run(AddressOf n.Close)
+        Nuovo("storia.cpo", "storia1.cpo")
+        Dialogo(AddressOf f.cmdApri.PerformClick, "Scegli un testo", Sub(d) NomeFile(d, cpn))
+        Assert.Equal("parole usate 0,00% 0", Gui.Run(Function() f.etiPerce.Text & " " & f.proPerce.Value)) ' no lists beside the text
     End Sub
 
     ''' <summary>

@@ -78,11 +78,11 @@ Public Class numeri
                     frase += carat
                     rplFrasi.Items.Add(frase)
                     frase = ""
-                    rplParole.Items.Add(parola)
+                    If Trim(parola).Length > 0 Then rplParole.Items.Add(parola)
                     parola = ""
                 ElseIf carat = "'" Then
                     frase += carat
-                    rplParole.Items.Add(parola)
+                    If Trim(parola).Length > 0 Then rplParole.Items.Add(parola)
                     parola = ""
                 End If
 
@@ -111,11 +111,11 @@ Public Class numeri
                 parola += carat
                 ' The index is the letter's place from A: "m" becomes 77 - 65 = 12.
                 car(Asc(UCase(carat)) - 65) += 1
-            ElseIf InStr(acca, carat) > 0 Then
+            ElseIf InStr(acca, LCase(carat)) > 0 Then
 
-                ' Accented vowels are counted under their plain letter, so the letter totals
-                ' include them.
-                Select Case carat
+                ' Accented vowels, capitals too, are counted under their plain letter, so the
+                ' letter totals include them.
+                Select Case LCase(carat)
                     Case Is = "è", "é"
                         car(Asc(UCase("e")) - 65) += 1
                     Case Is = "à"
@@ -139,6 +139,9 @@ Public Class numeri
                 parola = ""
             End If
         Next
+        ' A text that ends without a mark still closes its last word and sentence.
+        If Trim(parola).Length > 0 Then rplParole.Items.Add(parola)
+        If Trim(frase).Length > 0 Then rplFrasi.Items.Add(frase)
         rplPunteg.Items.Add("virgola (,)  " & Format(virgola))
         rplPunteg.Items.Add("punto e virgola (;)  " & Format(puntovirgola))
         rplPunteg.Items.Add("due punti (:)  " & Format(duepunti))

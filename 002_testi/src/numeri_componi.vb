@@ -81,14 +81,13 @@ Public Class numeri_componi
                     frase = frase + miachar
                     rplFrasi.Items.Add(frase)
                     frase = ""
-                    ' The word is added even when empty. Together with the forced final period,
-                    ' this keeps words and sentences at one or more, so the averages never divide
-                    ' by zero.
-                    rplParole.Items.Add(miaparola)
+                    ' Only non-empty words are added, as at the space branch, so a mark after a
+                    ' space or a number adds no empty word.
+                    If Trim(miaparola).Length > 0 Then rplParole.Items.Add(miaparola)
                     miaparola = ""
                 ElseIf miachar = "'" Then
                     frase = frase + miachar
-                    rplParole.Items.Add(miaparola)
+                    If Trim(miaparola).Length > 0 Then rplParole.Items.Add(miaparola)
                     miaparola = ""
                 End If
                 Select Case miachar
@@ -116,8 +115,8 @@ Public Class numeri_componi
                 ' Only A–Z pass the test, so the index stays within 0..25. Lowercase letters share
                 ' their capital's slot.
                 car(Asc(UCase(miachar)) - Asc("A")) = car(Asc(UCase(miachar)) - Asc("A")) + 1    'calcola l'uso di ogni lettera
-            ElseIf InStr(miostrAcc, miachar) > 0 Then       'lettere con accento?
-                Select Case miachar
+            ElseIf InStr(miostrAcc, LCase(miachar)) > 0 Then       'lettere con accento?
+                Select Case LCase(miachar)
                     Case "è", "é"
                         car(Asc(UCase("e")) - Asc("A")) = car(Asc(UCase("e")) - Asc("A")) + 1
                     Case "à"

@@ -112,10 +112,13 @@ Public Class testo_componi
                 ' Space, ".", ":", "," and "?" end a word, and the separator itself is dropped.
                 ' "!" and ";" are not separators and stay attached to the word.
                 If lettera = " " Or lettera = "." Or lettera = ":" Or lettera = "," Or lettera = "?" Then
-                    rplPerso.Items.Add(uscita)
-                    ' nulet adds each word's length plus one. For "il gatto dorme." this is 3 + 6
-                    ' + 6 = 15.
-                    nulet = nulet + uscita.Length + 1
+                    ' A separator right after another ("gatto, dorme") adds no empty word.
+                    If Trim(uscita) <> "" Then
+                        rplPerso.Items.Add(uscita)
+                        ' nulet adds each word's length plus one. For "il gatto dorme." this is 3 + 6
+                        ' + 6 = 15.
+                        nulet = nulet + uscita.Length + 1
+                    End If
                     uscita = ""
                 Else
                     uscita = uscita + lettera
@@ -298,8 +301,10 @@ Public Class testo_componi
             For C = (1) To (stringa.Length)
                 lettera = Mid(stringa, C, 1)
                 If lettera = " " Or lettera = "." Or lettera = ":" Or lettera = "," Or lettera = "?" Then
-                    rplPerso.Items.Add(uscita)
-                    nulet = nulet + uscita.Length + 1
+                    If Trim(uscita) <> "" Then
+                        rplPerso.Items.Add(uscita)
+                        nulet = nulet + uscita.Length + 1
+                    End If
                     uscita = ""
                 Else
                     uscita = uscita + lettera
@@ -422,8 +427,9 @@ Public Class testo_componi
             plengt = CShort(rplPerso.Items.Count)
             tlengt = CShort(rplTesto.Items.Count)
             ' After opening, the total is remaining plus used. With 30 remaining and 10 used, it
-            ' shows "25.00%" and a bar value of 25.
-            totale = CShort((tlengt) + (plengt))
+            ' shows "25.00%" and a bar value of 25. With both lists missing it is 1, so the share
+            ' shows 0% instead of dividing by zero.
+            totale = CShort(Math.Max((tlengt) + (plengt), 1))
             etiPerce.Text = "parole usate " + Format(tlengt / totale, "##0.00%")
             ' Used words are part of the total, so the ratio stays between 0 and 1 and the bar
             ' between 0 and 100.
